@@ -1,0 +1,85 @@
+Imports System.IO.Ports
+Module functions
+
+    Function getVersion() As String
+        Dim version As String
+        version = My.Application.Info.Version.Major & "." _
+                  & My.Application.Info.Version.Minor & "." _
+                  & My.Application.Info.Version.Build & "." _
+                  & My.Application.Info.Version.Revision
+        getVersion = version
+    End Function
+
+    Function Convert_ASCII_to_Int(ByVal ascii_char As Char) As Integer
+        ' AscW returns the UTF-16 code unit, so the result can exceed 255.
+        Return (AscW(ascii_char))
+    End Function
+
+    Function Convert_Hex_to_Int(ByVal hex_data As String) As Integer
+        Dim response As Integer
+        response = Val(Convert_Hexa_to_int_step_1(hex_data))
+        Return response
+    End Function
+
+    Function Convert_Hexa_to_int_step_1(ByVal hex_data As String) As String
+        Dim eins As String
+        eins = hex_data
+        If Not (eins Is Nothing) Then
+            ' The upper bound Ceiling(len / 2 - 1) gives one slot per two characters. Length 5
+            ' gives bound 2, which holds three chunks: "ab", "cd", "e".
+            Dim strArr(Math.Ceiling((eins.Length / 2) - 1)) As String
+            Dim i As Integer = 0
+            While eins.Length > 0
+                strArr(i) = eins.Substring(0, If(eins.Length > 2, 2, eins.Length))
+                eins = eins.Substring(If(eins.Length > 2, 2, eins.Length))
+                i += 1
+            End While
+            Convert_Hexa_to_int_step_1 = (Convert_Hexa_to_int_step_2(strArr))
+
+
+        End If
+    End Function
+    Function Convert_Hexa_to_int_step_2(ByVal strArr As String()) As String
+        ' Only the first chunk is used, so at most the first two characters of the input are
+        ' converted.
+        Return If(strArr IsNot Nothing, Int(strArr(0)), Nothing)
+    End Function
+
+    Function Convert_Int_to_ASCII(ByVal int_value As Integer) As Char
+        Return (ChrW(int_value))
+    End Function
+
+    Function Convert_ASCII_to_Hex(ByVal ascii_char As Char) As String
+        Return Convert_Int_to_Hex(Convert_ASCII_to_Int(ascii_char))
+    End Function
+
+    Function Convert_Int_to_Hex(ByVal int_data As Integer) As String
+
+        ' Hex of a negative Integer gives its two's-complement form, so -1 becomes "FFFFFFFF".
+        Return Hex(int_data)
+
+
+    End Function
+
+    Function Convert_Hex_to_ASCII(ByVal hex_data As String) As Char
+        Convert_Hex_to_ASCII = Convert_Int_to_ASCII(Convert_Hex_to_Int(hex_data))
+    End Function
+
+    ''' <summary>
+    ''' Cuts the text into two-character pieces as it stands; spaces are not removed first.
+    ''' </summary>
+    Function Add_0x_to_Hex_data(ByVal hex_data As String) As String
+        Dim hex_data_with_0x As String
+        If hex_data.CompareTo("") <> 0 Then
+            hex_data_with_0x = "0x" + hex_data.Substring(0, 2)
+            hex_data = hex_data.Substring(2)
+            While Not (hex_data.CompareTo("") = 0)
+                hex_data_with_0x = hex_data_with_0x + " " + "0x" + Microsoft.VisualBasic.Left(hex_data, 2)
+                hex_data = Microsoft.VisualBasic.Right(hex_data, hex_data.Length - 2)
+            End While
+            Return hex_data_with_0x
+        Else
+            Return ""
+        End If
+    End Function
+End Module
