@@ -37,6 +37,15 @@ Partial Class Interface_Settings
         Me.Label1 = New System.Windows.Forms.Label()
         Me.ComboBox_Font_Size = New System.Windows.Forms.ComboBox()
         Me.Label10 = New System.Windows.Forms.Label()
+        Me.TabPage3 = New System.Windows.Forms.TabPage()
+        Me.CheckBox_Request_License_Agreement = New System.Windows.Forms.CheckBox()
+        Me.CheckBox_License_Accepted = New System.Windows.Forms.CheckBox()
+        Me.CheckBox_Hide_Setting_Tabs = New System.Windows.Forms.CheckBox()
+        Me.CheckBox_Terminal_Mode = New System.Windows.Forms.CheckBox()
+        Me.CheckBox_Autoscroll_RX_Data = New System.Windows.Forms.CheckBox()
+        Me.CheckBox_Show_Line_Numbers = New System.Windows.Forms.CheckBox()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.TextBox_Settings_File = New System.Windows.Forms.TextBox()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.Button2 = New System.Windows.Forms.Button()
         Me.Button3 = New System.Windows.Forms.Button()
@@ -45,12 +54,14 @@ Partial Class Interface_Settings
         Me.GroupBox_Font.SuspendLayout()
         Me.TabPage2.SuspendLayout()
         Me.GroupBox1.SuspendLayout()
+        Me.TabPage3.SuspendLayout()
         Me.SuspendLayout()
         '
         'TabControl1
         '
         Me.TabControl1.Controls.Add(Me.TabPage1)
         Me.TabControl1.Controls.Add(Me.TabPage2)
+        Me.TabControl1.Controls.Add(Me.TabPage3)
         Me.TabControl1.Location = New System.Drawing.Point(12, 12)
         Me.TabControl1.Name = "TabControl1"
         Me.TabControl1.SelectedIndex = 0
@@ -197,6 +208,100 @@ Partial Class Interface_Settings
         Me.Label10.TabIndex = 6
         Me.Label10.Text = "Size : "
         '
+        'TabPage3
+        '
+        Me.TabPage3.Controls.Add(Me.TextBox_Settings_File)
+        Me.TabPage3.Controls.Add(Me.Label3)
+        Me.TabPage3.Controls.Add(Me.CheckBox_Show_Line_Numbers)
+        Me.TabPage3.Controls.Add(Me.CheckBox_Autoscroll_RX_Data)
+        Me.TabPage3.Controls.Add(Me.CheckBox_Terminal_Mode)
+        Me.TabPage3.Controls.Add(Me.CheckBox_Hide_Setting_Tabs)
+        Me.TabPage3.Controls.Add(Me.CheckBox_License_Accepted)
+        Me.TabPage3.Controls.Add(Me.CheckBox_Request_License_Agreement)
+        Me.TabPage3.Location = New System.Drawing.Point(4, 25)
+        Me.TabPage3.Name = "TabPage3"
+        Me.TabPage3.Padding = New System.Windows.Forms.Padding(3)
+        Me.TabPage3.Size = New System.Drawing.Size(346, 209)
+        Me.TabPage3.TabIndex = 2
+        Me.TabPage3.Text = "General"
+        Me.TabPage3.UseVisualStyleBackColor = True
+        '
+        'CheckBox_Request_License_Agreement
+        '
+        Me.CheckBox_Request_License_Agreement.AutoSize = True
+        Me.CheckBox_Request_License_Agreement.Location = New System.Drawing.Point(10, 8)
+        Me.CheckBox_Request_License_Agreement.Name = "CheckBox_Request_License_Agreement"
+        Me.CheckBox_Request_License_Agreement.Size = New System.Drawing.Size(262, 21)
+        Me.CheckBox_Request_License_Agreement.TabIndex = 0
+        Me.CheckBox_Request_License_Agreement.Text = "Show the license agreement at start"
+        Me.CheckBox_Request_License_Agreement.UseVisualStyleBackColor = True
+        '
+        'CheckBox_License_Accepted
+        '
+        Me.CheckBox_License_Accepted.AutoSize = True
+        Me.CheckBox_License_Accepted.Location = New System.Drawing.Point(10, 33)
+        Me.CheckBox_License_Accepted.Name = "CheckBox_License_Accepted"
+        Me.CheckBox_License_Accepted.Size = New System.Drawing.Size(139, 21)
+        Me.CheckBox_License_Accepted.TabIndex = 1
+        Me.CheckBox_License_Accepted.Text = "License accepted"
+        Me.CheckBox_License_Accepted.UseVisualStyleBackColor = True
+        '
+        'CheckBox_Hide_Setting_Tabs
+        '
+        Me.CheckBox_Hide_Setting_Tabs.AutoSize = True
+        Me.CheckBox_Hide_Setting_Tabs.Location = New System.Drawing.Point(10, 58)
+        Me.CheckBox_Hide_Setting_Tabs.Name = "CheckBox_Hide_Setting_Tabs"
+        Me.CheckBox_Hide_Setting_Tabs.Size = New System.Drawing.Size(320, 21)
+        Me.CheckBox_Hide_Setting_Tabs.TabIndex = 2
+        Me.CheckBox_Hide_Setting_Tabs.Text = "Hide the setting tabs while the port is open"
+        Me.CheckBox_Hide_Setting_Tabs.UseVisualStyleBackColor = True
+        '
+        'CheckBox_Terminal_Mode
+        '
+        Me.CheckBox_Terminal_Mode.AutoSize = True
+        Me.CheckBox_Terminal_Mode.Location = New System.Drawing.Point(10, 83)
+        Me.CheckBox_Terminal_Mode.Name = "CheckBox_Terminal_Mode"
+        Me.CheckBox_Terminal_Mode.Size = New System.Drawing.Size(120, 21)
+        Me.CheckBox_Terminal_Mode.TabIndex = 3
+        Me.CheckBox_Terminal_Mode.Text = "Terminal mode"
+        Me.CheckBox_Terminal_Mode.UseVisualStyleBackColor = True
+        '
+        'CheckBox_Autoscroll_RX_Data
+        '
+        Me.CheckBox_Autoscroll_RX_Data.AutoSize = True
+        Me.CheckBox_Autoscroll_RX_Data.Location = New System.Drawing.Point(10, 108)
+        Me.CheckBox_Autoscroll_RX_Data.Name = "CheckBox_Autoscroll_RX_Data"
+        Me.CheckBox_Autoscroll_RX_Data.Size = New System.Drawing.Size(150, 21)
+        Me.CheckBox_Autoscroll_RX_Data.TabIndex = 4
+        Me.CheckBox_Autoscroll_RX_Data.Text = "Autoscroll RX data"
+        Me.CheckBox_Autoscroll_RX_Data.UseVisualStyleBackColor = True
+        '
+        'CheckBox_Show_Line_Numbers
+        '
+        Me.CheckBox_Show_Line_Numbers.AutoSize = True
+        Me.CheckBox_Show_Line_Numbers.Location = New System.Drawing.Point(10, 133)
+        Me.CheckBox_Show_Line_Numbers.Name = "CheckBox_Show_Line_Numbers"
+        Me.CheckBox_Show_Line_Numbers.Size = New System.Drawing.Size(150, 21)
+        Me.CheckBox_Show_Line_Numbers.TabIndex = 5
+        Me.CheckBox_Show_Line_Numbers.Text = "Show line numbers"
+        Me.CheckBox_Show_Line_Numbers.UseVisualStyleBackColor = True
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Location = New System.Drawing.Point(7, 166)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(98, 17)
+        Me.Label3.TabIndex = 6
+        Me.Label3.Text = "Settings file :"
+        '
+        'TextBox_Settings_File
+        '
+        Me.TextBox_Settings_File.Location = New System.Drawing.Point(111, 163)
+        Me.TextBox_Settings_File.Name = "TextBox_Settings_File"
+        Me.TextBox_Settings_File.Size = New System.Drawing.Size(225, 22)
+        Me.TextBox_Settings_File.TabIndex = 7
+        '
         'Button1
         '
         Me.Button1.Location = New System.Drawing.Point(278, 256)
@@ -247,6 +352,8 @@ Partial Class Interface_Settings
         Me.TabPage2.ResumeLayout(False)
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox1.PerformLayout()
+        Me.TabPage3.ResumeLayout(False)
+        Me.TabPage3.PerformLayout()
         Me.ResumeLayout(False)
 
     End Sub
@@ -268,4 +375,13 @@ Partial Class Interface_Settings
     Friend WithEvents Label10 As System.Windows.Forms.Label
     Friend WithEvents ComboBox_BackColor As System.Windows.Forms.ComboBox
     Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents CheckBox_Request_License_Agreement As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_License_Accepted As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_Hide_Setting_Tabs As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_Terminal_Mode As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_Autoscroll_RX_Data As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_Show_Line_Numbers As System.Windows.Forms.CheckBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_Settings_File As System.Windows.Forms.TextBox
 End Class

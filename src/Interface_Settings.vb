@@ -1,5 +1,5 @@
 ''' <summary>
-''' Apply and OK both call procedures.Initialize_Interface_Settings; Cancel only closes.
+''' Apply and OK both call procedures_generic.Initialize_Interface_Settings; Cancel only closes.
 ''' </summary>
 Public Class Interface_Settings
 
@@ -45,13 +45,13 @@ Public Class Interface_Settings
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         ' Apply leaves the window open, so it can be pressed again after more changes.
-        procedures.Initialize_Interface_Settings()
+        procedures_generic.Initialize_Interface_Settings()
 
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         ' Same call as Apply, made before Close so it runs while the window is still open.
-        procedures.Initialize_Interface_Settings()
+        procedures_generic.Initialize_Interface_Settings()
         Me.Close()
 
     End Sub

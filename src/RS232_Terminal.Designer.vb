@@ -95,9 +95,9 @@ Partial Class RS232_Terminal
         Me.TabPage3 = New System.Windows.Forms.TabPage
         Me.GroupBox_Parser = New System.Windows.Forms.GroupBox
         Me.CheckBox_PacketSize = New System.Windows.Forms.CheckBox
-        Me.CheckBox_Strart_Byte = New System.Windows.Forms.CheckBox
-        Me.TextBox_StartPacket_Byte = New System.Windows.Forms.TextBox
-        Me.Label_Start_Byte = New System.Windows.Forms.Label
+        Me.CheckBox_Strart_Byte_I = New System.Windows.Forms.CheckBox
+        Me.TextBox_StartPacket_Byte_I = New System.Windows.Forms.TextBox
+        Me.Label_Start_Byte_I = New System.Windows.Forms.Label
         Me.CheckBox_EnableDataFormatParser = New System.Windows.Forms.CheckBox
         Me.TextBox_DataPacketLenght = New System.Windows.Forms.TextBox
         Me.Label_Packet_Size = New System.Windows.Forms.Label
@@ -128,11 +128,47 @@ Partial Class RS232_Terminal
         Me.Flag_CD = New System.Windows.Forms.TextBox
         Me.CheckBox_DTR = New System.Windows.Forms.CheckBox
         Me.CheckBox_RTS = New System.Windows.Forms.CheckBox
-        Me.GroupBox_WriteText = New System.Windows.Forms.GroupBox
+        Me.GroupBox5 = New System.Windows.Forms.GroupBox
         Me.Text_TX_Message = New System.Windows.Forms.TextBox
         Me.RS232_Send_Button = New System.Windows.Forms.Button
-        Me.GroupBox_read_Message = New System.Windows.Forms.GroupBox
-        Me.Text_RX_Message = New System.Windows.Forms.RichTextBox
+        Me.fast_RX_Text = New FastColoredTextBoxNS.FastColoredTextBox
+        Me.Panel1 = New System.Windows.Forms.Panel
+        Me.DSR_LED_GREEN = New System.Windows.Forms.Panel
+        Me.CTS_LED_GREEN = New System.Windows.Forms.Panel
+        Me.DCD_LED_GREEN = New System.Windows.Forms.Panel
+        Me.RI_LED_GREEN = New System.Windows.Forms.Panel
+        Me.ImportFileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripMenuItem_Terminal_Mode = New System.Windows.Forms.ToolStripMenuItem
+        Me.AutoscrollRXDataToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.Hide_Ack_Signals_ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripButton_Refresh = New System.Windows.Forms.ToolStripButton
+        Me.ToolStrip_Reset_Port = New System.Windows.Forms.ToolStripButton
+        Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator
+        Me.TabsToolStrip_Hide_Setting_Tabs = New System.Windows.Forms.ToolStripButton
+        Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator
+        Me.ToolStripButton_TX_Clean = New System.Windows.Forms.ToolStripButton
+        Me.ToolStripButton_RX_Clean = New System.Windows.Forms.ToolStripButton
+        Me.CheckBox_Append_Carriage_Return = New System.Windows.Forms.CheckBox
+        Me.CheckBox_Append_New_Line_Feed = New System.Windows.Forms.CheckBox
+        Me.Label_Auto_Repeat = New System.Windows.Forms.Label
+        Me.TextBox_Auto_Repeat = New System.Windows.Forms.TextBox
+        Me.Label_Start_Byte_II = New System.Windows.Forms.Label
+        Me.TextBox_StartPacket_Byte_II = New System.Windows.Forms.TextBox
+        Me.CheckBox_Strart_Byte_II = New System.Windows.Forms.CheckBox
+        Me.Label_Parser_Data_Format = New System.Windows.Forms.Label
+        Me.ComboBox_Parser_Data_Format = New System.Windows.Forms.ComboBox
+        Me.CheckBox_Enable_Auto_Response = New System.Windows.Forms.CheckBox
+        Me.Label_Auto_Response = New System.Windows.Forms.Label
+        Me.TextBox_Auto_Response = New System.Windows.Forms.TextBox
+        Me.CheckBox_TX_RX_Prefix = New System.Windows.Forms.CheckBox
+        Me.CheckBox_Write_Signal_Events = New System.Windows.Forms.CheckBox
+        Me.GroupBox4 = New System.Windows.Forms.GroupBox
+        Me.CheckBox_Ignore_ASCII_Symbol = New System.Windows.Forms.CheckBox
+        Me.CheckBox_Ignore_CR = New System.Windows.Forms.CheckBox
+        Me.CheckBox_Ignore_LF = New System.Windows.Forms.CheckBox
+        Me.CheckBox_Delete_RX_Buffer_ASCII_Code = New System.Windows.Forms.CheckBox
+        Me.CheckBox_Delete_by_ASCII_Code_XXX = New System.Windows.Forms.CheckBox
+        Me.TextBox_Clear_RX_Buffer_ASCII_Code = New System.Windows.Forms.TextBox
         Me.SerialPort1 = New System.IO.Ports.SerialPort(Me.components)
         Me.Label13 = New System.Windows.Forms.Label
         Me.TextBox1 = New System.Windows.Forms.TextBox
@@ -159,11 +195,12 @@ Partial Class RS232_Terminal
         Me.GroupBox_Read_Buffer.SuspendLayout()
         Me.TabPage4.SuspendLayout()
         Me.GroupBox1.SuspendLayout()
+        Me.GroupBox4.SuspendLayout()
         Me.GroupBox3.SuspendLayout()
         Me.GroupBox2.SuspendLayout()
         Me.GroupBox_Handshake.SuspendLayout()
-        Me.GroupBox_WriteText.SuspendLayout()
-        Me.GroupBox_read_Message.SuspendLayout()
+        Me.GroupBox5.SuspendLayout()
+        Me.Panel1.SuspendLayout()
         Me.SuspendLayout()
         '
         'StatusStrip1
@@ -194,7 +231,7 @@ Partial Class RS232_Terminal
         '
         'FileToolStripMenuItem
         '
-        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem4, Me.ToolStripMenuItem_SaveLogData, Me.OpenLogDataToolStripMenuItem, Me.ToolStripMenuItem2, Me.ExitToolStripMenuItem})
+        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem4, Me.ToolStripMenuItem_SaveLogData, Me.OpenLogDataToolStripMenuItem, Me.ImportFileToolStripMenuItem, Me.ToolStripMenuItem2, Me.ExitToolStripMenuItem})
         Me.FileToolStripMenuItem.Name = "FileToolStripMenuItem"
         Me.FileToolStripMenuItem.Size = New System.Drawing.Size(44, 24)
         Me.FileToolStripMenuItem.Text = "&File"
@@ -314,7 +351,7 @@ Partial Class RS232_Terminal
         '
         'SetingsToolStripMenuItem
         '
-        Me.SetingsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.InterfaceToolStripMenuItem})
+        Me.SetingsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.InterfaceToolStripMenuItem, Me.ToolStripMenuItem_Terminal_Mode, Me.AutoscrollRXDataToolStripMenuItem, Me.Hide_Ack_Signals_ToolStripMenuItem})
         Me.SetingsToolStripMenuItem.Name = "SetingsToolStripMenuItem"
         Me.SetingsToolStripMenuItem.Size = New System.Drawing.Size(74, 24)
         Me.SetingsToolStripMenuItem.Text = "&Settings"
@@ -357,7 +394,7 @@ Partial Class RS232_Terminal
         '
         'ToolStrip1
         '
-        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton_ClosePort, Me.ToolStripSeparator1, Me.ToolStripButton_OpenPort})
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton_ClosePort, Me.ToolStripSeparator1, Me.ToolStripButton_OpenPort, Me.ToolStripButton_Refresh, Me.ToolStrip_Reset_Port, Me.ToolStripSeparator2, Me.TabsToolStrip_Hide_Setting_Tabs, Me.ToolStripSeparator3, Me.ToolStripButton_TX_Clean, Me.ToolStripButton_RX_Clean})
         Me.ToolStrip1.Location = New System.Drawing.Point(0, 28)
         Me.ToolStrip1.Name = "ToolStrip1"
         Me.ToolStrip1.Size = New System.Drawing.Size(1012, 25)
@@ -403,8 +440,7 @@ Partial Class RS232_Terminal
         'SplitContainer1.Panel2
         '
         Me.SplitContainer1.Panel2.Controls.Add(Me.GroupBox_Handshake)
-        Me.SplitContainer1.Panel2.Controls.Add(Me.GroupBox_WriteText)
-        Me.SplitContainer1.Panel2.Controls.Add(Me.GroupBox_read_Message)
+        Me.SplitContainer1.Panel2.Controls.Add(Me.GroupBox5)
         Me.SplitContainer1.Size = New System.Drawing.Size(1012, 655)
         Me.SplitContainer1.SplitterDistance = 374
         Me.SplitContainer1.SplitterWidth = 5
@@ -600,6 +636,8 @@ Partial Class RS232_Terminal
         '
         Me.GroupBox8.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.GroupBox8.Controls.Add(Me.Label_Auto_Repeat)
+        Me.GroupBox8.Controls.Add(Me.TextBox_Auto_Repeat)
         Me.GroupBox8.Controls.Add(Me.Label_Auto_Send)
         Me.GroupBox8.Controls.Add(Me.TextBox_Auto_Send_Value)
         Me.GroupBox8.Controls.Add(Me.CheckBox_Auto_Send_Beep)
@@ -699,6 +737,8 @@ Partial Class RS232_Terminal
         '
         Me.GroupBox6.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.GroupBox6.Controls.Add(Me.CheckBox_Append_Carriage_Return)
+        Me.GroupBox6.Controls.Add(Me.CheckBox_Append_New_Line_Feed)
         Me.GroupBox6.Controls.Add(Me.CheckBox_Carriage_Return)
         Me.GroupBox6.Controls.Add(Me.CheckBox_Echo_Sent_Data)
         Me.GroupBox6.Controls.Add(Me.CheckBox_Send_As_You_Type)
@@ -805,10 +845,18 @@ Partial Class RS232_Terminal
         '
         Me.GroupBox_Parser.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.GroupBox_Parser.Controls.Add(Me.CheckBox_Strart_Byte_II)
+        Me.GroupBox_Parser.Controls.Add(Me.TextBox_StartPacket_Byte_II)
+        Me.GroupBox_Parser.Controls.Add(Me.Label_Start_Byte_II)
+        Me.GroupBox_Parser.Controls.Add(Me.ComboBox_Parser_Data_Format)
+        Me.GroupBox_Parser.Controls.Add(Me.Label_Parser_Data_Format)
+        Me.GroupBox_Parser.Controls.Add(Me.CheckBox_Enable_Auto_Response)
+        Me.GroupBox_Parser.Controls.Add(Me.TextBox_Auto_Response)
+        Me.GroupBox_Parser.Controls.Add(Me.Label_Auto_Response)
         Me.GroupBox_Parser.Controls.Add(Me.CheckBox_PacketSize)
-        Me.GroupBox_Parser.Controls.Add(Me.CheckBox_Strart_Byte)
-        Me.GroupBox_Parser.Controls.Add(Me.TextBox_StartPacket_Byte)
-        Me.GroupBox_Parser.Controls.Add(Me.Label_Start_Byte)
+        Me.GroupBox_Parser.Controls.Add(Me.CheckBox_Strart_Byte_I)
+        Me.GroupBox_Parser.Controls.Add(Me.TextBox_StartPacket_Byte_I)
+        Me.GroupBox_Parser.Controls.Add(Me.Label_Start_Byte_I)
         Me.GroupBox_Parser.Controls.Add(Me.CheckBox_EnableDataFormatParser)
         Me.GroupBox_Parser.Controls.Add(Me.TextBox_DataPacketLenght)
         Me.GroupBox_Parser.Controls.Add(Me.Label_Packet_Size)
@@ -816,7 +864,7 @@ Partial Class RS232_Terminal
         Me.GroupBox_Parser.Margin = New System.Windows.Forms.Padding(4)
         Me.GroupBox_Parser.Name = "GroupBox_Parser"
         Me.GroupBox_Parser.Padding = New System.Windows.Forms.Padding(4)
-        Me.GroupBox_Parser.Size = New System.Drawing.Size(345, 155)
+        Me.GroupBox_Parser.Size = New System.Drawing.Size(345, 310)
         Me.GroupBox_Parser.TabIndex = 17
         Me.GroupBox_Parser.TabStop = False
         '
@@ -831,36 +879,36 @@ Partial Class RS232_Terminal
         Me.CheckBox_PacketSize.Text = "Active"
         Me.CheckBox_PacketSize.UseVisualStyleBackColor = True
         '
-        'CheckBox_Strart_Byte
+        'CheckBox_Strart_Byte_I
         '
-        Me.CheckBox_Strart_Byte.AutoSize = True
-        Me.CheckBox_Strart_Byte.Location = New System.Drawing.Point(209, 108)
-        Me.CheckBox_Strart_Byte.Margin = New System.Windows.Forms.Padding(4)
-        Me.CheckBox_Strart_Byte.Name = "CheckBox_Strart_Byte"
-        Me.CheckBox_Strart_Byte.Size = New System.Drawing.Size(68, 21)
-        Me.CheckBox_Strart_Byte.TabIndex = 25
-        Me.CheckBox_Strart_Byte.Text = "Active"
-        Me.CheckBox_Strart_Byte.UseVisualStyleBackColor = True
+        Me.CheckBox_Strart_Byte_I.AutoSize = True
+        Me.CheckBox_Strart_Byte_I.Location = New System.Drawing.Point(209, 108)
+        Me.CheckBox_Strart_Byte_I.Margin = New System.Windows.Forms.Padding(4)
+        Me.CheckBox_Strart_Byte_I.Name = "CheckBox_Strart_Byte_I"
+        Me.CheckBox_Strart_Byte_I.Size = New System.Drawing.Size(68, 21)
+        Me.CheckBox_Strart_Byte_I.TabIndex = 25
+        Me.CheckBox_Strart_Byte_I.Text = "Active"
+        Me.CheckBox_Strart_Byte_I.UseVisualStyleBackColor = True
         '
-        'TextBox_StartPacket_Byte
+        'TextBox_StartPacket_Byte_I
         '
-        Me.TextBox_StartPacket_Byte.AccessibleDescription = ""
-        Me.TextBox_StartPacket_Byte.Location = New System.Drawing.Point(127, 106)
-        Me.TextBox_StartPacket_Byte.Margin = New System.Windows.Forms.Padding(4)
-        Me.TextBox_StartPacket_Byte.Name = "TextBox_StartPacket_Byte"
-        Me.TextBox_StartPacket_Byte.Size = New System.Drawing.Size(73, 22)
-        Me.TextBox_StartPacket_Byte.TabIndex = 22
+        Me.TextBox_StartPacket_Byte_I.AccessibleDescription = ""
+        Me.TextBox_StartPacket_Byte_I.Location = New System.Drawing.Point(127, 106)
+        Me.TextBox_StartPacket_Byte_I.Margin = New System.Windows.Forms.Padding(4)
+        Me.TextBox_StartPacket_Byte_I.Name = "TextBox_StartPacket_Byte_I"
+        Me.TextBox_StartPacket_Byte_I.Size = New System.Drawing.Size(73, 22)
+        Me.TextBox_StartPacket_Byte_I.TabIndex = 22
         '
-        'Label_Start_Byte
+        'Label_Start_Byte_I
         '
-        Me.Label_Start_Byte.AutoSize = True
-        Me.Label_Start_Byte.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label_Start_Byte.Location = New System.Drawing.Point(16, 111)
-        Me.Label_Start_Byte.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label_Start_Byte.Name = "Label_Start_Byte"
-        Me.Label_Start_Byte.Size = New System.Drawing.Size(90, 17)
-        Me.Label_Start_Byte.TabIndex = 21
-        Me.Label_Start_Byte.Text = "Start Byte :"
+        Me.Label_Start_Byte_I.AutoSize = True
+        Me.Label_Start_Byte_I.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label_Start_Byte_I.Location = New System.Drawing.Point(16, 111)
+        Me.Label_Start_Byte_I.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label_Start_Byte_I.Name = "Label_Start_Byte_I"
+        Me.Label_Start_Byte_I.Size = New System.Drawing.Size(90, 17)
+        Me.Label_Start_Byte_I.TabIndex = 21
+        Me.Label_Start_Byte_I.Text = "Start Byte I :"
         '
         'CheckBox_EnableDataFormatParser
         '
@@ -930,6 +978,7 @@ Partial Class RS232_Terminal
         '
         'TabPage4
         '
+        Me.TabPage4.Controls.Add(Me.GroupBox4)
         Me.TabPage4.Controls.Add(Me.GroupBox1)
         Me.TabPage4.Controls.Add(Me.GroupBox3)
         Me.TabPage4.Controls.Add(Me.GroupBox2)
@@ -1002,6 +1051,8 @@ Partial Class RS232_Terminal
         '
         Me.GroupBox3.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.GroupBox3.Controls.Add(Me.CheckBox_TX_RX_Prefix)
+        Me.GroupBox3.Controls.Add(Me.CheckBox_Write_Signal_Events)
         Me.GroupBox3.Controls.Add(Me.CheckBox_Time_Stamp)
         Me.GroupBox3.Controls.Add(Me.RS232_DisplayReadData_Check)
         Me.GroupBox3.Location = New System.Drawing.Point(9, 19)
@@ -1089,8 +1140,12 @@ Partial Class RS232_Terminal
         '
         'GroupBox_Handshake
         '
-        Me.GroupBox_Handshake.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.GroupBox_Handshake.Anchor = CType(((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.GroupBox_Handshake.Controls.Add(Me.DCD_LED_GREEN)
+        Me.GroupBox_Handshake.Controls.Add(Me.CTS_LED_GREEN)
+        Me.GroupBox_Handshake.Controls.Add(Me.DSR_LED_GREEN)
+        Me.GroupBox_Handshake.Controls.Add(Me.RI_LED_GREEN)
         Me.GroupBox_Handshake.Controls.Add(Me.Label10)
         Me.GroupBox_Handshake.Controls.Add(Me.Flag_RI)
         Me.GroupBox_Handshake.Controls.Add(Me.Label9)
@@ -1101,7 +1156,7 @@ Partial Class RS232_Terminal
         Me.GroupBox_Handshake.Controls.Add(Me.Flag_CD)
         Me.GroupBox_Handshake.Controls.Add(Me.CheckBox_DTR)
         Me.GroupBox_Handshake.Controls.Add(Me.CheckBox_RTS)
-        Me.GroupBox_Handshake.Location = New System.Drawing.Point(14, 157)
+        Me.GroupBox_Handshake.Location = New System.Drawing.Point(14, 590)
         Me.GroupBox_Handshake.Name = "GroupBox_Handshake"
         Me.GroupBox_Handshake.Size = New System.Drawing.Size(593, 57)
         Me.GroupBox_Handshake.TabIndex = 6
@@ -1205,20 +1260,22 @@ Partial Class RS232_Terminal
         Me.CheckBox_RTS.Text = "RTS"
         Me.CheckBox_RTS.UseVisualStyleBackColor = True
         '
-        'GroupBox_WriteText
+        'GroupBox5
         '
-        Me.GroupBox_WriteText.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.GroupBox5.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.GroupBox_WriteText.Controls.Add(Me.Text_TX_Message)
-        Me.GroupBox_WriteText.Controls.Add(Me.RS232_Send_Button)
-        Me.GroupBox_WriteText.Location = New System.Drawing.Point(14, 13)
-        Me.GroupBox_WriteText.Margin = New System.Windows.Forms.Padding(4)
-        Me.GroupBox_WriteText.Name = "GroupBox_WriteText"
-        Me.GroupBox_WriteText.Padding = New System.Windows.Forms.Padding(4)
-        Me.GroupBox_WriteText.Size = New System.Drawing.Size(592, 137)
-        Me.GroupBox_WriteText.TabIndex = 1
-        Me.GroupBox_WriteText.TabStop = False
-        Me.GroupBox_WriteText.Text = "Send Message"
+        Me.GroupBox5.Controls.Add(Me.Panel1)
+        Me.GroupBox5.Controls.Add(Me.Text_TX_Message)
+        Me.GroupBox5.Controls.Add(Me.RS232_Send_Button)
+        Me.GroupBox5.Location = New System.Drawing.Point(14, 13)
+        Me.GroupBox5.Margin = New System.Windows.Forms.Padding(4)
+        Me.GroupBox5.Name = "GroupBox5"
+        Me.GroupBox5.Padding = New System.Windows.Forms.Padding(4)
+        Me.GroupBox5.Size = New System.Drawing.Size(592, 570)
+        Me.GroupBox5.TabIndex = 1
+        Me.GroupBox5.TabStop = False
+        Me.GroupBox5.Text = "Send / Read Message"
         '
         'Text_TX_Message
         '
@@ -1245,33 +1302,345 @@ Partial Class RS232_Terminal
         Me.RS232_Send_Button.Text = "&Send"
         Me.RS232_Send_Button.UseVisualStyleBackColor = True
         '
-        'GroupBox_read_Message
+        'fast_RX_Text
         '
-        Me.GroupBox_read_Message.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+        Me.fast_RX_Text.BackColor = System.Drawing.SystemColors.Window
+        Me.fast_RX_Text.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.fast_RX_Text.Location = New System.Drawing.Point(0, 0)
+        Me.fast_RX_Text.Name = "fast_RX_Text"
+        Me.fast_RX_Text.ScrollBars = System.Windows.Forms.RichTextBoxScrollBars.ForcedVertical
+        Me.fast_RX_Text.Size = New System.Drawing.Size(576, 412)
+        Me.fast_RX_Text.TabIndex = 6
+        Me.fast_RX_Text.Text = ""
+        '
+        'Panel1
+        '
+        Me.Panel1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                     Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.GroupBox_read_Message.Controls.Add(Me.Text_RX_Message)
-        Me.GroupBox_read_Message.Location = New System.Drawing.Point(14, 221)
-        Me.GroupBox_read_Message.Margin = New System.Windows.Forms.Padding(4)
-        Me.GroupBox_read_Message.Name = "GroupBox_read_Message"
-        Me.GroupBox_read_Message.Padding = New System.Windows.Forms.Padding(4)
-        Me.GroupBox_read_Message.Size = New System.Drawing.Size(592, 418)
-        Me.GroupBox_read_Message.TabIndex = 5
-        Me.GroupBox_read_Message.TabStop = False
-        Me.GroupBox_read_Message.Text = "Read Message"
+        Me.Panel1.Controls.Add(Me.fast_RX_Text)
+        Me.Panel1.Location = New System.Drawing.Point(7, 151)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(576, 412)
+        Me.Panel1.TabIndex = 2
         '
-        'Text_RX_Message
+        'DSR_LED_GREEN
         '
-        Me.Text_RX_Message.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
-                    Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.DSR_LED_GREEN.BackColor = System.Drawing.Color.Lime
+        Me.DSR_LED_GREEN.Location = New System.Drawing.Point(46, 24)
+        Me.DSR_LED_GREEN.Name = "DSR_LED_GREEN"
+        Me.DSR_LED_GREEN.Size = New System.Drawing.Size(16, 22)
+        Me.DSR_LED_GREEN.TabIndex = 29
+        Me.DSR_LED_GREEN.Visible = False
+        '
+        'CTS_LED_GREEN
+        '
+        Me.CTS_LED_GREEN.BackColor = System.Drawing.Color.Lime
+        Me.CTS_LED_GREEN.Location = New System.Drawing.Point(125, 24)
+        Me.CTS_LED_GREEN.Name = "CTS_LED_GREEN"
+        Me.CTS_LED_GREEN.Size = New System.Drawing.Size(16, 22)
+        Me.CTS_LED_GREEN.TabIndex = 30
+        Me.CTS_LED_GREEN.Visible = False
+        '
+        'DCD_LED_GREEN
+        '
+        Me.DCD_LED_GREEN.BackColor = System.Drawing.Color.Lime
+        Me.DCD_LED_GREEN.Location = New System.Drawing.Point(205, 24)
+        Me.DCD_LED_GREEN.Name = "DCD_LED_GREEN"
+        Me.DCD_LED_GREEN.Size = New System.Drawing.Size(16, 22)
+        Me.DCD_LED_GREEN.TabIndex = 31
+        Me.DCD_LED_GREEN.Visible = False
+        '
+        'RI_LED_GREEN
+        '
+        Me.RI_LED_GREEN.BackColor = System.Drawing.Color.Lime
+        Me.RI_LED_GREEN.Location = New System.Drawing.Point(283, 24)
+        Me.RI_LED_GREEN.Name = "RI_LED_GREEN"
+        Me.RI_LED_GREEN.Size = New System.Drawing.Size(16, 22)
+        Me.RI_LED_GREEN.TabIndex = 32
+        Me.RI_LED_GREEN.Visible = False
+        '
+        'ImportFileToolStripMenuItem
+        '
+        Me.ImportFileToolStripMenuItem.Name = "ImportFileToolStripMenuItem"
+        Me.ImportFileToolStripMenuItem.Size = New System.Drawing.Size(188, 24)
+        Me.ImportFileToolStripMenuItem.Text = "&Import File..."
+        '
+        'ToolStripMenuItem_Terminal_Mode
+        '
+        Me.ToolStripMenuItem_Terminal_Mode.Name = "ToolStripMenuItem_Terminal_Mode"
+        Me.ToolStripMenuItem_Terminal_Mode.Size = New System.Drawing.Size(210, 24)
+        Me.ToolStripMenuItem_Terminal_Mode.Text = "&Terminal Mode"
+        '
+        'AutoscrollRXDataToolStripMenuItem
+        '
+        Me.AutoscrollRXDataToolStripMenuItem.Name = "AutoscrollRXDataToolStripMenuItem"
+        Me.AutoscrollRXDataToolStripMenuItem.Size = New System.Drawing.Size(210, 24)
+        Me.AutoscrollRXDataToolStripMenuItem.Text = "&Autoscroll RX Data"
+        '
+        'Hide_Ack_Signals_ToolStripMenuItem
+        '
+        Me.Hide_Ack_Signals_ToolStripMenuItem.Name = "Hide_Ack_Signals_ToolStripMenuItem"
+        Me.Hide_Ack_Signals_ToolStripMenuItem.Size = New System.Drawing.Size(210, 24)
+        Me.Hide_Ack_Signals_ToolStripMenuItem.Text = "&Hide Ack Signals"
+        '
+        'ToolStripButton_Refresh
+        '
+        Me.ToolStripButton_Refresh.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ToolStripButton_Refresh.Name = "ToolStripButton_Refresh"
+        Me.ToolStripButton_Refresh.Size = New System.Drawing.Size(56, 22)
+        Me.ToolStripButton_Refresh.Text = "Refresh"
+        Me.ToolStripButton_Refresh.ToolTipText = "Refresh Port List"
+        '
+        'ToolStrip_Reset_Port
+        '
+        Me.ToolStrip_Reset_Port.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ToolStrip_Reset_Port.Name = "ToolStrip_Reset_Port"
+        Me.ToolStrip_Reset_Port.Size = New System.Drawing.Size(40, 22)
+        Me.ToolStrip_Reset_Port.Text = "Reset"
+        Me.ToolStrip_Reset_Port.ToolTipText = "Reset Serial Port"
+        '
+        'ToolStripSeparator2
+        '
+        Me.ToolStripSeparator2.Name = "ToolStripSeparator2"
+        Me.ToolStripSeparator2.Size = New System.Drawing.Size(6, 25)
+        '
+        'TabsToolStrip_Hide_Setting_Tabs
+        '
+        Me.TabsToolStrip_Hide_Setting_Tabs.CheckOnClick = True
+        Me.TabsToolStrip_Hide_Setting_Tabs.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.TabsToolStrip_Hide_Setting_Tabs.Name = "TabsToolStrip_Hide_Setting_Tabs"
+        Me.TabsToolStrip_Hide_Setting_Tabs.Size = New System.Drawing.Size(72, 22)
+        Me.TabsToolStrip_Hide_Setting_Tabs.Text = "Hide Tabs"
+        Me.TabsToolStrip_Hide_Setting_Tabs.ToolTipText = "Hide the Setting Tabs while the Port is open"
+        '
+        'ToolStripSeparator3
+        '
+        Me.ToolStripSeparator3.Name = "ToolStripSeparator3"
+        Me.ToolStripSeparator3.Size = New System.Drawing.Size(6, 25)
+        '
+        'ToolStripButton_TX_Clean
+        '
+        Me.ToolStripButton_TX_Clean.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ToolStripButton_TX_Clean.Name = "ToolStripButton_TX_Clean"
+        Me.ToolStripButton_TX_Clean.Size = New System.Drawing.Size(64, 22)
+        Me.ToolStripButton_TX_Clean.Text = "Clear TX"
+        Me.ToolStripButton_TX_Clean.ToolTipText = "Clear TX Buffer"
+        '
+        'ToolStripButton_RX_Clean
+        '
+        Me.ToolStripButton_RX_Clean.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ToolStripButton_RX_Clean.Name = "ToolStripButton_RX_Clean"
+        Me.ToolStripButton_RX_Clean.Size = New System.Drawing.Size(64, 22)
+        Me.ToolStripButton_RX_Clean.Text = "Clear RX"
+        Me.ToolStripButton_RX_Clean.ToolTipText = "Clear RX Buffer"
+        '
+        'CheckBox_Append_Carriage_Return
+        '
+        Me.CheckBox_Append_Carriage_Return.AutoSize = True
+        Me.CheckBox_Append_Carriage_Return.Location = New System.Drawing.Point(220, 67)
+        Me.CheckBox_Append_Carriage_Return.Name = "CheckBox_Append_Carriage_Return"
+        Me.CheckBox_Append_Carriage_Return.Size = New System.Drawing.Size(95, 21)
+        Me.CheckBox_Append_Carriage_Return.TabIndex = 4
+        Me.CheckBox_Append_Carriage_Return.Text = "Append CR"
+        Me.CheckBox_Append_Carriage_Return.UseVisualStyleBackColor = True
+        '
+        'CheckBox_Append_New_Line_Feed
+        '
+        Me.CheckBox_Append_New_Line_Feed.AutoSize = True
+        Me.CheckBox_Append_New_Line_Feed.Location = New System.Drawing.Point(220, 95)
+        Me.CheckBox_Append_New_Line_Feed.Name = "CheckBox_Append_New_Line_Feed"
+        Me.CheckBox_Append_New_Line_Feed.Size = New System.Drawing.Size(93, 21)
+        Me.CheckBox_Append_New_Line_Feed.TabIndex = 5
+        Me.CheckBox_Append_New_Line_Feed.Text = "Append LF"
+        Me.CheckBox_Append_New_Line_Feed.UseVisualStyleBackColor = True
+        '
+        'Label_Auto_Repeat
+        '
+        Me.Label_Auto_Repeat.AutoSize = True
+        Me.Label_Auto_Repeat.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label_Auto_Repeat.Location = New System.Drawing.Point(205, 79)
+        Me.Label_Auto_Repeat.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label_Auto_Repeat.Name = "Label_Auto_Repeat"
+        Me.Label_Auto_Repeat.Size = New System.Drawing.Size(68, 17)
+        Me.Label_Auto_Repeat.TabIndex = 19
+        Me.Label_Auto_Repeat.Text = "Repeat :"
+        '
+        'TextBox_Auto_Repeat
+        '
+        Me.TextBox_Auto_Repeat.Location = New System.Drawing.Point(275, 76)
+        Me.TextBox_Auto_Repeat.Name = "TextBox_Auto_Repeat"
+        Me.TextBox_Auto_Repeat.Size = New System.Drawing.Size(55, 22)
+        Me.TextBox_Auto_Repeat.TabIndex = 5
+        '
+        'Label_Start_Byte_II
+        '
+        Me.Label_Start_Byte_II.AutoSize = True
+        Me.Label_Start_Byte_II.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label_Start_Byte_II.Location = New System.Drawing.Point(16, 153)
+        Me.Label_Start_Byte_II.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label_Start_Byte_II.Name = "Label_Start_Byte_II"
+        Me.Label_Start_Byte_II.Size = New System.Drawing.Size(103, 17)
+        Me.Label_Start_Byte_II.TabIndex = 27
+        Me.Label_Start_Byte_II.Text = "Start Byte II :"
+        '
+        'TextBox_StartPacket_Byte_II
+        '
+        Me.TextBox_StartPacket_Byte_II.Location = New System.Drawing.Point(127, 150)
+        Me.TextBox_StartPacket_Byte_II.Name = "TextBox_StartPacket_Byte_II"
+        Me.TextBox_StartPacket_Byte_II.Size = New System.Drawing.Size(73, 22)
+        Me.TextBox_StartPacket_Byte_II.TabIndex = 28
+        '
+        'CheckBox_Strart_Byte_II
+        '
+        Me.CheckBox_Strart_Byte_II.AutoSize = True
+        Me.CheckBox_Strart_Byte_II.Location = New System.Drawing.Point(209, 152)
+        Me.CheckBox_Strart_Byte_II.Name = "CheckBox_Strart_Byte_II"
+        Me.CheckBox_Strart_Byte_II.Size = New System.Drawing.Size(68, 21)
+        Me.CheckBox_Strart_Byte_II.TabIndex = 29
+        Me.CheckBox_Strart_Byte_II.Text = "Active"
+        Me.CheckBox_Strart_Byte_II.UseVisualStyleBackColor = True
+        '
+        'Label_Parser_Data_Format
+        '
+        Me.Label_Parser_Data_Format.AutoSize = True
+        Me.Label_Parser_Data_Format.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label_Parser_Data_Format.Location = New System.Drawing.Point(16, 197)
+        Me.Label_Parser_Data_Format.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label_Parser_Data_Format.Name = "Label_Parser_Data_Format"
+        Me.Label_Parser_Data_Format.Size = New System.Drawing.Size(103, 17)
+        Me.Label_Parser_Data_Format.TabIndex = 30
+        Me.Label_Parser_Data_Format.Text = "Data Format :"
+        '
+        'ComboBox_Parser_Data_Format
+        '
+        Me.ComboBox_Parser_Data_Format.FormattingEnabled = True
+        Me.ComboBox_Parser_Data_Format.Location = New System.Drawing.Point(127, 193)
+        Me.ComboBox_Parser_Data_Format.Name = "ComboBox_Parser_Data_Format"
+        Me.ComboBox_Parser_Data_Format.Size = New System.Drawing.Size(150, 24)
+        Me.ComboBox_Parser_Data_Format.TabIndex = 31
+        '
+        'CheckBox_Enable_Auto_Response
+        '
+        Me.CheckBox_Enable_Auto_Response.AutoSize = True
+        Me.CheckBox_Enable_Auto_Response.Location = New System.Drawing.Point(16, 237)
+        Me.CheckBox_Enable_Auto_Response.Name = "CheckBox_Enable_Auto_Response"
+        Me.CheckBox_Enable_Auto_Response.Size = New System.Drawing.Size(172, 21)
+        Me.CheckBox_Enable_Auto_Response.TabIndex = 32
+        Me.CheckBox_Enable_Auto_Response.Text = "Enable Auto Response"
+        Me.CheckBox_Enable_Auto_Response.UseVisualStyleBackColor = True
+        '
+        'Label_Auto_Response
+        '
+        Me.Label_Auto_Response.AutoSize = True
+        Me.Label_Auto_Response.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label_Auto_Response.Location = New System.Drawing.Point(16, 271)
+        Me.Label_Auto_Response.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label_Auto_Response.Name = "Label_Auto_Response"
+        Me.Label_Auto_Response.Size = New System.Drawing.Size(90, 17)
+        Me.Label_Auto_Response.TabIndex = 33
+        Me.Label_Auto_Response.Text = "Response :"
+        '
+        'TextBox_Auto_Response
+        '
+        Me.TextBox_Auto_Response.Location = New System.Drawing.Point(127, 268)
+        Me.TextBox_Auto_Response.Name = "TextBox_Auto_Response"
+        Me.TextBox_Auto_Response.Size = New System.Drawing.Size(200, 22)
+        Me.TextBox_Auto_Response.TabIndex = 34
+        '
+        'CheckBox_TX_RX_Prefix
+        '
+        Me.CheckBox_TX_RX_Prefix.AutoSize = True
+        Me.CheckBox_TX_RX_Prefix.Location = New System.Drawing.Point(205, 33)
+        Me.CheckBox_TX_RX_Prefix.Name = "CheckBox_TX_RX_Prefix"
+        Me.CheckBox_TX_RX_Prefix.Size = New System.Drawing.Size(110, 21)
+        Me.CheckBox_TX_RX_Prefix.TabIndex = 20
+        Me.CheckBox_TX_RX_Prefix.Text = "TX/RX Prefix"
+        Me.CheckBox_TX_RX_Prefix.UseVisualStyleBackColor = True
+        '
+        'CheckBox_Write_Signal_Events
+        '
+        Me.CheckBox_Write_Signal_Events.AutoSize = True
+        Me.CheckBox_Write_Signal_Events.Location = New System.Drawing.Point(205, 62)
+        Me.CheckBox_Write_Signal_Events.Name = "CheckBox_Write_Signal_Events"
+        Me.CheckBox_Write_Signal_Events.Size = New System.Drawing.Size(120, 21)
+        Me.CheckBox_Write_Signal_Events.TabIndex = 21
+        Me.CheckBox_Write_Signal_Events.Text = "Signal Events"
+        Me.CheckBox_Write_Signal_Events.UseVisualStyleBackColor = True
+        '
+        'GroupBox4
+        '
+        Me.GroupBox4.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Text_RX_Message.BackColor = System.Drawing.SystemColors.Window
-        Me.Text_RX_Message.Location = New System.Drawing.Point(6, 33)
-        Me.Text_RX_Message.Name = "Text_RX_Message"
-        Me.Text_RX_Message.ScrollBars = System.Windows.Forms.RichTextBoxScrollBars.ForcedVertical
-        Me.Text_RX_Message.Size = New System.Drawing.Size(579, 378)
-        Me.Text_RX_Message.TabIndex = 6
-        Me.Text_RX_Message.Text = ""
+        Me.GroupBox4.Controls.Add(Me.TextBox_Clear_RX_Buffer_ASCII_Code)
+        Me.GroupBox4.Controls.Add(Me.CheckBox_Delete_by_ASCII_Code_XXX)
+        Me.GroupBox4.Controls.Add(Me.CheckBox_Delete_RX_Buffer_ASCII_Code)
+        Me.GroupBox4.Controls.Add(Me.CheckBox_Ignore_LF)
+        Me.GroupBox4.Controls.Add(Me.CheckBox_Ignore_CR)
+        Me.GroupBox4.Controls.Add(Me.CheckBox_Ignore_ASCII_Symbol)
+        Me.GroupBox4.Location = New System.Drawing.Point(7, 472)
+        Me.GroupBox4.Name = "GroupBox4"
+        Me.GroupBox4.Size = New System.Drawing.Size(344, 135)
+        Me.GroupBox4.TabIndex = 21
+        Me.GroupBox4.TabStop = False
+        Me.GroupBox4.Text = "Ignore / Clear"
+        '
+        'CheckBox_Ignore_ASCII_Symbol
+        '
+        Me.CheckBox_Ignore_ASCII_Symbol.AutoSize = True
+        Me.CheckBox_Ignore_ASCII_Symbol.Location = New System.Drawing.Point(16, 24)
+        Me.CheckBox_Ignore_ASCII_Symbol.Name = "CheckBox_Ignore_ASCII_Symbol"
+        Me.CheckBox_Ignore_ASCII_Symbol.Size = New System.Drawing.Size(190, 21)
+        Me.CheckBox_Ignore_ASCII_Symbol.TabIndex = 24
+        Me.CheckBox_Ignore_ASCII_Symbol.Text = "Ignore ASCII codes 0-31"
+        Me.CheckBox_Ignore_ASCII_Symbol.UseVisualStyleBackColor = True
+        '
+        'CheckBox_Ignore_CR
+        '
+        Me.CheckBox_Ignore_CR.AutoSize = True
+        Me.CheckBox_Ignore_CR.Location = New System.Drawing.Point(16, 51)
+        Me.CheckBox_Ignore_CR.Name = "CheckBox_Ignore_CR"
+        Me.CheckBox_Ignore_CR.Size = New System.Drawing.Size(91, 21)
+        Me.CheckBox_Ignore_CR.TabIndex = 25
+        Me.CheckBox_Ignore_CR.Text = "Ignore CR"
+        Me.CheckBox_Ignore_CR.UseVisualStyleBackColor = True
+        '
+        'CheckBox_Ignore_LF
+        '
+        Me.CheckBox_Ignore_LF.AutoSize = True
+        Me.CheckBox_Ignore_LF.Location = New System.Drawing.Point(140, 51)
+        Me.CheckBox_Ignore_LF.Name = "CheckBox_Ignore_LF"
+        Me.CheckBox_Ignore_LF.Size = New System.Drawing.Size(89, 21)
+        Me.CheckBox_Ignore_LF.TabIndex = 26
+        Me.CheckBox_Ignore_LF.Text = "Ignore LF"
+        Me.CheckBox_Ignore_LF.UseVisualStyleBackColor = True
+        '
+        'CheckBox_Delete_RX_Buffer_ASCII_Code
+        '
+        Me.CheckBox_Delete_RX_Buffer_ASCII_Code.AutoSize = True
+        Me.CheckBox_Delete_RX_Buffer_ASCII_Code.Location = New System.Drawing.Point(16, 78)
+        Me.CheckBox_Delete_RX_Buffer_ASCII_Code.Name = "CheckBox_Delete_RX_Buffer_ASCII_Code"
+        Me.CheckBox_Delete_RX_Buffer_ASCII_Code.Size = New System.Drawing.Size(230, 21)
+        Me.CheckBox_Delete_RX_Buffer_ASCII_Code.TabIndex = 27
+        Me.CheckBox_Delete_RX_Buffer_ASCII_Code.Text = "Clear RX buffer on DEL (127)"
+        Me.CheckBox_Delete_RX_Buffer_ASCII_Code.UseVisualStyleBackColor = True
+        '
+        'CheckBox_Delete_by_ASCII_Code_XXX
+        '
+        Me.CheckBox_Delete_by_ASCII_Code_XXX.AutoSize = True
+        Me.CheckBox_Delete_by_ASCII_Code_XXX.Location = New System.Drawing.Point(16, 105)
+        Me.CheckBox_Delete_by_ASCII_Code_XXX.Name = "CheckBox_Delete_by_ASCII_Code_XXX"
+        Me.CheckBox_Delete_by_ASCII_Code_XXX.Size = New System.Drawing.Size(205, 21)
+        Me.CheckBox_Delete_by_ASCII_Code_XXX.TabIndex = 28
+        Me.CheckBox_Delete_by_ASCII_Code_XXX.Text = "Clear RX buffer on code :"
+        Me.CheckBox_Delete_by_ASCII_Code_XXX.UseVisualStyleBackColor = True
+        '
+        'TextBox_Clear_RX_Buffer_ASCII_Code
+        '
+        Me.TextBox_Clear_RX_Buffer_ASCII_Code.Location = New System.Drawing.Point(230, 103)
+        Me.TextBox_Clear_RX_Buffer_ASCII_Code.Name = "TextBox_Clear_RX_Buffer_ASCII_Code"
+        Me.TextBox_Clear_RX_Buffer_ASCII_Code.Size = New System.Drawing.Size(55, 22)
+        Me.TextBox_Clear_RX_Buffer_ASCII_Code.TabIndex = 29
         '
         'SerialPort1
         '
@@ -1344,15 +1713,17 @@ Partial Class RS232_Terminal
         Me.TabPage4.ResumeLayout(False)
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox1.PerformLayout()
+        Me.GroupBox4.ResumeLayout(False)
+        Me.GroupBox4.PerformLayout()
         Me.GroupBox3.ResumeLayout(False)
         Me.GroupBox3.PerformLayout()
         Me.GroupBox2.ResumeLayout(False)
         Me.GroupBox2.PerformLayout()
         Me.GroupBox_Handshake.ResumeLayout(False)
         Me.GroupBox_Handshake.PerformLayout()
-        Me.GroupBox_WriteText.ResumeLayout(False)
-        Me.GroupBox_WriteText.PerformLayout()
-        Me.GroupBox_read_Message.ResumeLayout(False)
+        Me.GroupBox5.ResumeLayout(False)
+        Me.GroupBox5.PerformLayout()
+        Me.Panel1.ResumeLayout(False)
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
@@ -1366,7 +1737,7 @@ Partial Class RS232_Terminal
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripButton_OpenPort As System.Windows.Forms.ToolStripButton
     Friend WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer
-    Friend WithEvents GroupBox_WriteText As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
     Friend WithEvents PortSetting As System.Windows.Forms.TabControl
     Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
     Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
@@ -1405,13 +1776,12 @@ Partial Class RS232_Terminal
     Friend WithEvents GroupBox_Parser As System.Windows.Forms.GroupBox
     Friend WithEvents TextBox_DataPacketLenght As System.Windows.Forms.TextBox
     Friend WithEvents Label_Packet_Size As System.Windows.Forms.Label
-    Friend WithEvents TextBox_StartPacket_Byte As System.Windows.Forms.TextBox
-    Friend WithEvents Label_Start_Byte As System.Windows.Forms.Label
+    Friend WithEvents TextBox_StartPacket_Byte_I As System.Windows.Forms.TextBox
+    Friend WithEvents Label_Start_Byte_I As System.Windows.Forms.Label
     Friend WithEvents CheckBox_EnableDataFormatParser As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox_Strart_Byte As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_Strart_Byte_I As System.Windows.Forms.CheckBox
     Friend WithEvents CheckBox_PacketSize As System.Windows.Forms.CheckBox
     Friend WithEvents CheckBox_Send_As_You_Type As System.Windows.Forms.CheckBox
-    Friend WithEvents GroupBox_read_Message As System.Windows.Forms.GroupBox
     Friend WithEvents DataConverterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -1452,7 +1822,7 @@ Partial Class RS232_Terminal
     Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents OpenLogDataToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
-    Friend WithEvents Text_RX_Message As System.Windows.Forms.RichTextBox
+    Friend WithEvents fast_RX_Text As FastColoredTextBoxNS.FastColoredTextBox
     Friend WithEvents CheckBox_Echo_Sent_Data As System.Windows.Forms.CheckBox
     Friend WithEvents SetingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents InterfaceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -1473,5 +1843,42 @@ Partial Class RS232_Terminal
     Friend WithEvents Flag_CD As System.Windows.Forms.TextBox
     Friend WithEvents Label10 As System.Windows.Forms.Label
     Friend WithEvents Flag_RI As System.Windows.Forms.TextBox
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents DSR_LED_GREEN As System.Windows.Forms.Panel
+    Friend WithEvents CTS_LED_GREEN As System.Windows.Forms.Panel
+    Friend WithEvents DCD_LED_GREEN As System.Windows.Forms.Panel
+    Friend WithEvents RI_LED_GREEN As System.Windows.Forms.Panel
+    Friend WithEvents ImportFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem_Terminal_Mode As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AutoscrollRXDataToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Hide_Ack_Signals_ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripButton_Refresh As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStrip_Reset_Port As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TabsToolStrip_Hide_Setting_Tabs As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButton_TX_Clean As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton_RX_Clean As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CheckBox_Append_Carriage_Return As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_Append_New_Line_Feed As System.Windows.Forms.CheckBox
+    Friend WithEvents Label_Auto_Repeat As System.Windows.Forms.Label
+    Friend WithEvents TextBox_Auto_Repeat As System.Windows.Forms.TextBox
+    Friend WithEvents Label_Start_Byte_II As System.Windows.Forms.Label
+    Friend WithEvents TextBox_StartPacket_Byte_II As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBox_Strart_Byte_II As System.Windows.Forms.CheckBox
+    Friend WithEvents Label_Parser_Data_Format As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_Parser_Data_Format As System.Windows.Forms.ComboBox
+    Friend WithEvents CheckBox_Enable_Auto_Response As System.Windows.Forms.CheckBox
+    Friend WithEvents Label_Auto_Response As System.Windows.Forms.Label
+    Friend WithEvents TextBox_Auto_Response As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBox_TX_RX_Prefix As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_Write_Signal_Events As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox_Ignore_ASCII_Symbol As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_Ignore_CR As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_Ignore_LF As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_Delete_RX_Buffer_ASCII_Code As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_Delete_by_ASCII_Code_XXX As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBox_Clear_RX_Buffer_ASCII_Code As System.Windows.Forms.TextBox
 
 End Class

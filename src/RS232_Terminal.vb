@@ -27,9 +27,9 @@ Public Class RS232_Terminal
             ' 0x05" and 171 becomes " 0xAB".
             If inputByte > &HF Then
 
-                Add_RX_Buffer_Text(" 0x" & Hex(inputByte), RX_message_color)
+                RX_Text_append(" 0x" & Hex(inputByte), style_RX_Text)
             Else
-                Add_RX_Buffer_Text(" 0x0" & Hex(inputByte), RX_message_color)
+                RX_Text_append(" 0x0" & Hex(inputByte), style_RX_Text)
 
             End If
 
@@ -38,7 +38,7 @@ Public Class RS232_Terminal
         If (RadioButton_Integer_Read_Format.Checked = True) Then
 
             ' Str puts a leading space before non-negative numbers, so 65 is shown as "  65".
-            Add_RX_Buffer_Text(" " & Str(inputByte), RX_message_color)
+            RX_Text_append(" " & Str(inputByte), style_RX_Text)
 
         End If
 
@@ -48,11 +48,11 @@ Public Class RS232_Terminal
             ' unchanged.
             If inputByte > &H7F Then 'Checks whether the byte is an ASCII character
 
-                Add_RX_Buffer_Text(" ?", RX_message_color)
+                RX_Text_append(" ?", style_RX_Text)
 
             Else
 
-                Add_RX_Buffer_Text(" " & Chr(inputByte), RX_message_color)
+                RX_Text_append(" " & Chr(inputByte), style_RX_Text)
 
             End If
 
@@ -60,32 +60,27 @@ Public Class RS232_Terminal
 
         If CheckBox_InsertSpaceBetweenBytes.Checked = True Then
 
-            Add_RX_Buffer_Text(" ", "")
+            RX_Text_append(" ", style_RX_Text)
 
         End If
 
         If CheckBox_InsertTabBetweenBytes.Checked = True Then
 
-            Add_RX_Buffer_Text("\tab", "")
+            RX_Text_append(vbTab, style_RX_Text)
 
         End If
 
         If CheckBox_InsertCommaBetweenBytes.Checked = True Then
 
-            Add_RX_Buffer_Text(",", "")
+            RX_Text_append(",", style_RX_Text)
 
         End If
 
         If CheckBox_InsertReturnBetweenBytes.Checked = True Then
 
-            Text_RX_Message.Text = Text_RX_Message.Text & vbCr
-            Add_RX_Buffer_Text("", "\par")
+            RX_Text_new_line()
 
         End If
-
-
-        Text_RX_Message.SelectionStart = Text_RX_Message.TextLength
-        Text_RX_Message.ScrollToCaret()
 
     End Sub
 
@@ -101,6 +96,7 @@ Public Class RS232_Terminal
         Dim i As Integer
         Dim read_Byte As Byte
         Dim Num_Bytes_To_Read As Integer
+        Dim start_byte_found As Boolean
 
         Num_Bytes_To_Read = SerialPort1.BytesToRead
 
@@ -109,20 +105,37 @@ Public Class RS232_Terminal
 
 
             read_Byte = SerialPort1.ReadByte
-            TX_Data_Counter = TX_Data_Counter + 1
+            RX_Data_Counter = RX_Data_Counter + 1
+
+            ' Display options: a clear code empties the view, ignored codes are not shown or parsed.
+            If ((CheckBox_Delete_RX_Buffer_ASCII_Code.Checked = True) And (read_Byte = 127)) Or ((CheckBox_Delete_by_ASCII_Code_XXX.Checked = True) And (read_Byte = Val(TextBox_Clear_RX_Buffer_ASCII_Code.Text))) Then
+                RS232_Clear_RX_Buffer()
+                Continue For
+            End If
+            If ((CheckBox_Ignore_ASCII_Symbol.Checked = True) And (read_Byte < 32)) Or ((CheckBox_Ignore_CR.Checked = True) And (read_Byte = 13)) Or ((CheckBox_Ignore_LF.Checked = True) And (read_Byte = 10)) Then
+                Continue For
+            End If
+
+            ' With start byte II ticked, a start is the byte II that directly follows a byte I.
+            If CheckBox_Strart_Byte_II.Checked = True Then
+                start_byte_found = (received_flag = 1) And (read_Byte = start_parsing_byte_II)
+                received_flag = If(read_Byte = start_parsing_byte_I, 1, 0)
+            Else
+                start_byte_found = (read_Byte = start_parsing_byte_I)
+            End If
 
 
             ' Parsing Unit
-            If (CheckBox_EnableDataFormatParser.Checked = True) And (CheckBox_Strart_Byte.Checked = True) And (CheckBox_PacketSize.Checked = True) Then
+            If (CheckBox_EnableDataFormatParser.Checked = True) And (CheckBox_Strart_Byte_I.Checked = True) And (CheckBox_PacketSize.Checked = True) Then
                 ' With both start byte and packet size active, the first start byte arms the
                 ' packet. A start byte that comes while a packet is still armed breaks the line
                 ' and restarts the count.
-                If (read_Byte = start_parsing_byte) Then
+                If start_byte_found Then
                     If start_token_found = False Then
                         start_token_found = True
                     Else
 
-                        Add_RX_Buffer_Text("", "\par")
+                        RX_Text_new_line()
 
                         char_per_line = 0
                         start_token_found = True
@@ -133,13 +146,14 @@ Public Class RS232_Terminal
 
             ' With the start byte alone, every start byte begins a new line, whether or not a
             ' packet is already armed.
-            If (CheckBox_EnableDataFormatParser.Checked = True) And (CheckBox_Strart_Byte.Checked = True) And (CheckBox_PacketSize.Checked = False) Then
-                If (read_Byte = start_parsing_byte) Then
+            If (CheckBox_EnableDataFormatParser.Checked = True) And (CheckBox_Strart_Byte_I.Checked = True) And (CheckBox_PacketSize.Checked = False) Then
+                If start_byte_found Then
 
-                    Add_RX_Buffer_Text("", "\par")
+                    RX_Text_new_line()
 
                     start_token_found = True
                     char_per_line = 0
+                    Send_Auto_Response()
                 End If
 
             End If
@@ -147,7 +161,7 @@ Public Class RS232_Terminal
             ' This runs after the start byte checks above, so the start byte itself is shown and
             ' counted as the first byte of its packet. For example, with size 4 and the stream S a
             ' b c d, S a b c make one line and d stays hidden until the next S.
-            If (CheckBox_EnableDataFormatParser.Checked = True) And (CheckBox_Strart_Byte.Checked = True) And (CheckBox_PacketSize.Checked = True) Then
+            If (CheckBox_EnableDataFormatParser.Checked = True) And (CheckBox_Strart_Byte_I.Checked = True) And (CheckBox_PacketSize.Checked = True) Then
 
                 ' The count only advances while display is on, so turning display off pauses
                 ' packet counting instead of skipping ahead.
@@ -160,13 +174,14 @@ Public Class RS232_Terminal
                     ' after every byte. Non-numeric text makes the conversion throw.
                     If char_per_line >= Int(TextBox_DataPacketLenght.Text) Then
 
-                        Add_RX_Buffer_Text(" RX: ", "\b\par" & RX_message_color)
-                        Add_RX_Buffer_Text("", "\b0")
+                        RX_Text_new_line()
+                        RX_Text_append(" RX: ", style_RX_label)
 
                         char_per_line = 0
                         ' Disarming hides every byte after a full packet until the next start byte
                         ' arrives.
                         start_token_found = False
+                        Send_Auto_Response()
 
                     End If
                 End If
@@ -176,7 +191,7 @@ Public Class RS232_Terminal
             ' Just When parser is enabled and Start Byte is unchecked
             'Just a packet size causes a line break
 
-            If (CheckBox_EnableDataFormatParser.Checked = True) And (CheckBox_Strart_Byte.Checked = False) And (CheckBox_PacketSize.Checked = True) Then
+            If (CheckBox_EnableDataFormatParser.Checked = True) And (CheckBox_Strart_Byte_I.Checked = False) And (CheckBox_PacketSize.Checked = True) Then
 
                 ' There is no start byte here, so every byte counts and a header line is written
                 ' after each group of packet size bytes.
@@ -187,11 +202,12 @@ Public Class RS232_Terminal
 
                     If char_per_line >= Int(TextBox_DataPacketLenght.Text) Then
 
-                        Add_RX_Buffer_Text(" RX: ", "\b\par" & RX_message_color)
-                        Add_RX_Buffer_Text("", "\b0")
+                        RX_Text_new_line()
+                        RX_Text_append(" RX: ", style_RX_label)
 
                         char_per_line = 0
                         start_token_found = False
+                        Send_Auto_Response()
 
                     End If
                 End If
@@ -201,7 +217,7 @@ Public Class RS232_Terminal
 
             ' Bytes before the first start byte are hidden. This loop never clears
             ' start_token_found in this mode, so after the first start byte everything is shown.
-            If (CheckBox_EnableDataFormatParser.Checked = True) And (CheckBox_Strart_Byte.Checked = True) And (CheckBox_PacketSize.Checked = False) Then
+            If (CheckBox_EnableDataFormatParser.Checked = True) And (CheckBox_Strart_Byte_I.Checked = True) And (CheckBox_PacketSize.Checked = False) Then
 
                 If (RS232_DisplayReadData_Check.Checked = True) And (start_token_found = True) Then
 
@@ -210,7 +226,7 @@ Public Class RS232_Terminal
                 End If
             End If
 
-            If (CheckBox_EnableDataFormatParser.Checked = True) And (CheckBox_Strart_Byte.Checked = False) And (CheckBox_PacketSize.Checked = False) Then
+            If (CheckBox_EnableDataFormatParser.Checked = True) And (CheckBox_Strart_Byte_I.Checked = False) And (CheckBox_PacketSize.Checked = False) Then
 
                 If (RS232_DisplayReadData_Check.Checked = True) Then
 
@@ -233,10 +249,7 @@ Public Class RS232_Terminal
         Next i
 
 
-        ' Scrolling and the statistics refresh happen once per batch, not once per byte.
-        Text_RX_Message.SelectionStart = Text_RX_Message.TextLength
-        Text_RX_Message.ScrollToCaret()
-
+        ' The statistics refresh happens once per batch, not once per byte.
         Update_Statistics()
 
     End Sub
@@ -262,6 +275,7 @@ Public Class RS232_Terminal
 
         If SerialPort1.CtsHolding = True Then
             Flag_CTS.BackColor = Color.Green
+            CTS_LED_GREEN.Visible = True
 
             CTS_Event_Counter = CTS_Event_Counter + 1
             Update_Statistics()
@@ -270,28 +284,33 @@ Public Class RS232_Terminal
         Else
 
             Flag_CTS.BackColor = Color.Gray
+            CTS_LED_GREEN.Visible = False
 
         End If
 
         If SerialPort1.CDHolding = True Then
             Flag_CD.BackColor = Color.Green
+            DCD_LED_GREEN.Visible = True
             CDC_Event_Counter = CDC_Event_Counter + 1
             Update_Statistics()
 
 
         Else
             Flag_CD.BackColor = Color.Gray
+            DCD_LED_GREEN.Visible = False
 
         End If
 
         If SerialPort1.DsrHolding = True Then
             Flag_DSR.BackColor = Color.Green
+            DSR_LED_GREEN.Visible = True
             DSR_Event_Counter = DSR_Event_Counter + 1
             Update_Statistics()
 
 
         Else
             Flag_DSR.BackColor = Color.Gray
+            DSR_LED_GREEN.Visible = False
 
         End If
 
@@ -308,8 +327,10 @@ Public Class RS232_Terminal
 
         If Flag_RI.BackColor = Color.Green Then
             Flag_RI.BackColor = Color.Gray
+            RI_LED_GREEN.Visible = False
         Else
             Flag_RI.BackColor = Color.Green
+            RI_LED_GREEN.Visible = True
             RI_Event_Counter = RI_Event_Counter + 1
             Update_Statistics()
 
@@ -326,6 +347,31 @@ Public Class RS232_Terminal
         'Detects a RI event
         If (e.EventType = SerialPinChange.Ring) Then
             Me.Invoke(New EventHandler(AddressOf Safe_Ring_Handler))
+        End If
+
+        Me.Invoke(New Action(Of SerialPinChange)(AddressOf Write_Signal_Event), e.EventType)
+
+    End Sub
+
+    ''' <summary>
+    ''' With "write signal events" ticked, each pin event writes the line and its new state.
+    ''' </summary>
+    Private Sub Write_Signal_Event(ByVal event_type As SerialPinChange)
+
+        If CheckBox_Write_Signal_Events.Checked = True Then
+            RX_Text_new_line()
+            Select Case event_type
+                Case SerialPinChange.CtsChanged
+                    RX_Text_append("CTS : " & If(SerialPort1.CtsHolding, "ON", "OFF"), style_Message_Text)
+                Case SerialPinChange.DsrChanged
+                    RX_Text_append("DSR : " & If(SerialPort1.DsrHolding, "ON", "OFF"), style_Message_Text)
+                Case SerialPinChange.CDChanged
+                    RX_Text_append("CD : " & If(SerialPort1.CDHolding, "ON", "OFF"), style_Message_Text)
+                Case SerialPinChange.Ring
+                    RX_Text_append("RI : " & If(RI_LED_GREEN.Visible, "ON", "OFF"), style_Message_Text)
+                Case Else
+                    RX_Text_append(event_type.ToString(), style_Message_Text)
+            End Select
         End If
 
     End Sub
@@ -366,6 +412,7 @@ Public Class RS232_Terminal
         Else
             ToolStripMenuItem_ClearTXBuffer.Enabled = False
         End If
+        ToolStripButton_TX_Clean.Enabled = ToolStripMenuItem_ClearTXBuffer.Enabled
 
         Update_Statistics()
 
@@ -397,15 +444,15 @@ Public Class RS232_Terminal
 
     End Sub
 
-    Private Sub ClearTXBufferToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem_ClearTXBuffer.Click
+    Private Sub ClearTXBufferToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem_ClearTXBuffer.Click, ToolStripButton_TX_Clean.Click
 
         RS232_Clear_TX_Buffer()
 
     End Sub
 
-    Private Sub ClearRXBufferToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem_ClearRXBuffer.Click
+    Private Sub ClearRXBufferToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem_ClearRXBuffer.Click, ToolStripButton_RX_Clean.Click
 
-        RS232_Clear_RX_Buffer(font_type, font_size)
+        RS232_Clear_RX_Buffer()
 
     End Sub
 
@@ -419,8 +466,10 @@ Public Class RS232_Terminal
 
         If (CheckBox_EnableDataFormatParser.Checked = True) Then
             ParsingOptions_Enable()
+            Auto_Response_Enable()
         Else
             ParsingOptions_Disable()
+            Auto_Response_Disable()
         End If
     End Sub
 
@@ -504,7 +553,7 @@ Public Class RS232_Terminal
 
     End Sub
 
-    Private Sub RefreshPortToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshPortToolStripMenuItem.Click
+    Private Sub RefreshPortToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshPortToolStripMenuItem.Click, ToolStripButton_Refresh.Click
 
         ' Any failure while listing ports is treated as no ports. The port is closed and the
         ' selected name is cleared.
@@ -529,13 +578,13 @@ Public Class RS232_Terminal
 
     Private Sub ASCIITableToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ASCIITableToolStripMenuItem.Click
 
-        ASCII_Table.Show()
+        Tool_ASCII_Table.Show()
 
     End Sub
 
     Private Sub DataConverterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DataConverterToolStripMenuItem.Click
 
-        Data_Converter.Show()
+        Tool_Data_Converter.Show()
 
     End Sub
 
@@ -553,6 +602,7 @@ Public Class RS232_Terminal
 
         Text_TX_Message.CharacterCasing = CharacterCasing.Upper
         CheckBox_Send_As_You_Type.Enabled = False
+        If RadioButton_Hex_Write_Format.Checked Then write_data_format = "HEX"
 
         Update_Statistics()
 
@@ -562,6 +612,7 @@ Public Class RS232_Terminal
 
         Text_TX_Message.CharacterCasing = CharacterCasing.Normal
         CheckBox_Send_As_You_Type.Enabled = True
+        If RadioButton_ASCII_Write_Format.Checked Then write_data_format = "ASCII"
 
         Update_Statistics()
 
@@ -571,6 +622,7 @@ Public Class RS232_Terminal
 
         Text_TX_Message.CharacterCasing = CharacterCasing.Normal
         CheckBox_Send_As_You_Type.Enabled = False
+        If RadioButton_Int_Write_Format.Checked Then write_data_format = "INT"
 
         Update_Statistics()
     End Sub
@@ -636,7 +688,7 @@ Public Class RS232_Terminal
 
     Private Sub Text_RX_Message_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
-        If Text_RX_Message.Text <> "" Then
+        If fast_RX_Text.Text <> "" Then
             ToolStripMenuItem_ClearRXBuffer.Enabled = True
             ToolStripMenuItem_SaveLogData.Enabled = True
         Else
@@ -672,7 +724,8 @@ Public Class RS232_Terminal
         ' The start byte is recomputed whenever the read format changes, so its text is read again
         ' under the new format.
         Compute_Parsing_Byte()
-        TextBox_StartPacket_Byte.CharacterCasing = CharacterCasing.Upper
+        TextBox_StartPacket_Byte_I.CharacterCasing = CharacterCasing.Upper
+        If RadioButton_Hexadecimal_Read_Format.Checked Then display_data_format = "HEX"
 
         Update_Statistics()
 
@@ -680,7 +733,8 @@ Public Class RS232_Terminal
 
     Private Sub RadioButton_ASCII_Read_Format_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_ASCII_Read_Format.CheckedChanged
         Compute_Parsing_Byte()
-        TextBox_StartPacket_Byte.CharacterCasing = CharacterCasing.Normal
+        TextBox_StartPacket_Byte_I.CharacterCasing = CharacterCasing.Normal
+        If RadioButton_ASCII_Read_Format.Checked Then display_data_format = "ASCII"
 
         Update_Statistics()
 
@@ -689,13 +743,14 @@ Public Class RS232_Terminal
     Private Sub RadioButton_Integer_Read_Format_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_Integer_Read_Format.CheckedChanged
 
         Compute_Parsing_Byte()
+        If RadioButton_Integer_Read_Format.Checked Then display_data_format = "INT"
         Update_Statistics()
 
     End Sub
 
-    Private Sub TextBox_StartPacket_Byte_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_StartPacket_Byte.TextChanged
+    Private Sub TextBox_StartPacket_Byte_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_StartPacket_Byte_I.TextChanged, TextBox_StartPacket_Byte_II.TextChanged, ComboBox_Parser_Data_Format.TextChanged
         Compute_Parsing_Byte()
-        TextBox_StartPacket_Byte.CharacterCasing = CharacterCasing.Normal
+        TextBox_StartPacket_Byte_I.CharacterCasing = CharacterCasing.Normal
 
     End Sub
 
@@ -740,25 +795,30 @@ Public Class RS232_Terminal
     End Sub
 
     ''' <summary>
-    ''' Typing into the receive box is blocked, while text appended by code still goes in.
+    ''' Typing into the receive box is blocked, while text appended by code still goes in. In
+    ''' terminal mode each typed key is sent instead; the echo option decides what is shown.
     ''' </summary>
-    Private Sub Text_RX_Message_KeyPress1(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Text_RX_Message.KeyPress
+    Private Sub Text_RX_Message_KeyPress1(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles fast_RX_Text.KeyPress
 
+        If ToolStripMenuItem_Terminal_Mode.Checked = True Then
+            RS232_SendMessage(e.KeyChar)
+        End If
 
         e.Handled = True
 
     End Sub
 
-    Private Sub Text_RX_Message_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Text_RX_Message.TextChanged
+    Private Sub Text_RX_Message_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fast_RX_Text.TextChanged
 
         ' Trim keeps Clear and Save disabled while the box holds only whitespace.
-        If Trim(Text_RX_Message.Text) <> "" Then
+        If Trim(fast_RX_Text.Text) <> "" Then
             ToolStripMenuItem_ClearRXBuffer.Enabled = True
             ToolStripMenuItem_SaveLogData.Enabled = True
         Else
             ToolStripMenuItem_ClearRXBuffer.Enabled = False
             ToolStripMenuItem_SaveLogData.Enabled = False
         End If
+        ToolStripButton_RX_Clean.Enabled = ToolStripMenuItem_ClearRXBuffer.Enabled
 
     End Sub
 
@@ -798,9 +858,8 @@ Public Class RS232_Terminal
 
             ' Starts a bold " RX: " header line, so the first packet begins on its own labelled
             ' line.
-            Add_RX_Buffer_Text("", "\par")
-            Add_RX_Buffer_Text(" RX: ", "\b" & RX_message_color)
-            Add_RX_Buffer_Text("", "\b0")
+            RX_Text_new_line()
+            RX_Text_append(" RX: ", style_RX_label)
 
         End If
 
@@ -850,6 +909,57 @@ Public Class RS232_Terminal
     Private Sub Flag_CD_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Flag_CD.KeyPress
 
         e.Handled = True
+
+    End Sub
+
+    Private Sub ToolStrip_Reset_Port_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStrip_Reset_Port.Click
+
+        Reset_Port()
+
+    End Sub
+
+    Private Sub ImportFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImportFileToolStripMenuItem.Click
+
+        Import_File()
+
+    End Sub
+
+    Private Sub ToolStripMenuItem_Terminal_Mode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem_Terminal_Mode.Click
+
+        set_Terminal_Mode(Not ToolStripMenuItem_Terminal_Mode.Checked)
+
+    End Sub
+
+    Private Sub AutoscrollRXDataToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AutoscrollRXDataToolStripMenuItem.Click
+
+        set_RX_Text_autoscroll(Not get_RX_Text_autoscroll())
+
+    End Sub
+
+    ''' <summary>
+    ''' The check button toggles itself before Click; with the port open the setting tabs follow at
+    ''' once, as they do on open and close.
+    ''' </summary>
+    Private Sub TabsToolStrip_Hide_Setting_Tabs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabsToolStrip_Hide_Setting_Tabs.Click
+
+        set_hide_settings_tabs(TabsToolStrip_Hide_Setting_Tabs.Checked)
+        If SerialPort1.IsOpen Then
+            SplitContainer1.Panel1Collapsed = TabsToolStrip_Hide_Setting_Tabs.Checked
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Start byte II can only follow a ticked start byte I.
+    ''' </summary>
+    Private Sub CheckBox_Strart_Byte_I_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_Strart_Byte_I.CheckedChanged
+
+        Initialize_Parser()
+        CheckBox_Strart_Byte_II.Enabled = CheckBox_Strart_Byte_I.Checked
+        TextBox_StartPacket_Byte_II.Enabled = CheckBox_Strart_Byte_I.Checked
+        If CheckBox_Strart_Byte_I.Checked = False Then
+            CheckBox_Strart_Byte_II.Checked = False
+        End If
 
     End Sub
 

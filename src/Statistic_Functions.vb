@@ -103,6 +103,59 @@ Module Statistic_Functions
         ComputeMessageLength_Hex = length_counter
     End Function
 
+    Sub Update_Statistics()
+
+        Try
+            With RS232_Terminal
+                ' Refreshes Label_MessageLength for the current write format before the labels are
+                ' filled.
+                Statistics.Label_MessageLength.Text = Str(ComputeMessageLength(.Text_TX_Message.Text))
+
+                ' The menu item is only ever enabled here. Initialize_Statistics disables it and
+                ' then calls this with all counters at zero, so it stays disabled until traffic is
+                ' counted.
+                If (RX_Data_Counter > 0 Or TX_Data_Counter > 0) Then
+                    RS232_Terminal.ClearCountersToolStripMenuItem.Enabled = True
+                End If
+                With Statistics
+                    .Label_RX_Data_Counter.Text = Str(RX_Data_Counter)
+                    .Label_TX_Data_Counter.Text = Str(TX_Data_Counter)
+                    .Label_DSR_Event_Counter.Text = Str(DSR_Event_Counter)
+                    .Label_CTS_Event_Counter.Text = Str(CTS_Event_Counter)
+                    .Label_CDC_Event_Counter.Text = Str(CDC_Event_Counter)
+                    .Label_RI_Event_Counter.Text = Str(RI_Event_Counter)
+                End With
+
+                If (.RadioButton_Hexadecimal_Read_Format.Checked = True) Then
+                    Statistics.Label_RX_Data_Format.Text = "Hex"
+                End If
+
+                If (.RadioButton_ASCII_Read_Format.Checked = True) Then
+                    Statistics.Label_RX_Data_Format.Text = "ASCII"
+                End If
+
+                If (.RadioButton_Integer_Read_Format.Checked = True) Then
+                    Statistics.Label_RX_Data_Format.Text = "Int"
+                End If
+
+                If (RS232_Terminal.RadioButton_Hex_Write_Format.Checked = True) Then
+                    Statistics.Label_Data_Format.Text = "Hex"
+                End If
+
+                If (RS232_Terminal.RadioButton_ASCII_Write_Format.Checked = True) Then
+                    Statistics.Label_Data_Format.Text = "ASCII"
+                End If
+
+                If (RS232_Terminal.RadioButton_Int_Write_Format.Checked = True) Then
+                    Statistics.Label_Data_Format.Text = "Int"
+                End If
+            End With
+
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
     ''' <summary>
     ''' Resets every line statistic together, so the counts start again from zero.
     ''' </summary>

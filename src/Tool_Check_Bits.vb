@@ -433,7 +433,7 @@ Public Class Tool_Check_Bits
             FileOpen(1, SaveFileDialog1.FileName, OpenMode.Output)
 
             ' This header line is skipped on import.
-            PrintLine(1, "RS232 Terminal Version : " + getVersion())
+            PrintLine(1, "RS232 Terminal Version : " + version.getVersion())
 
             ' Labels are trimmed on export, so leading and trailing spaces are lost in a save and
             ' reload.

@@ -103,7 +103,7 @@ Public Class Tool_Macros
 
             ' The order of these lines is the file format that ImportMacrosToolStripMenuItem_Click
             ' reads back line by line; any change must be made in both places.
-            PrintLine(1, "RS232 Terminal Version : " & getVersion())
+            PrintLine(1, "RS232 Terminal Version : " & version.getVersion())
             ' Trim drops leading and trailing spaces, so a macro such as "AT " is saved and later
             ' loaded as "AT".
             PrintLine(1, Trim(Button_Macro_1.Text))

@@ -592,7 +592,7 @@ Public Class Tool_Sliders
 
             ' Import reads this header line and then discards it, so its text may change freely.
             ' Its position as line one may not.
-            PrintLine(1, "RS232 Terminal Version : " & getVersion())
+            PrintLine(1, "RS232 Terminal Version : " & version.getVersion())
 
             ' From here on the order must match the import exactly: 4 names, then Max, Min and
             ' Enable for each slider, then prefix flag, prefix text, index flag, append flag,

@@ -1,6 +1,15 @@
 Module Variables
 
     Public start_parsing_byte As Integer
+    Public start_parsing_byte_I As Integer
+    Public start_parsing_byte_II As Integer
+    ''' <summary>
+    ''' "ASCII", "HEX" or "INT", set by the write and read format radio buttons of the main window.
+    ''' </summary>
+    Public write_data_format As String
+    Public display_data_format As String
+    Public received_flag As Integer
+    Public wrong_char_format_counter As Integer
     Public received_text As String
     Public RX_message_color As String
     Public TX_message_color As String

@@ -41,8 +41,27 @@ Module functions
     End Function
     Function Convert_Hexa_to_int_step_2(ByVal strArr As String()) As String
         ' Only the first chunk is used, so at most the first two characters of the input are
-        ' converted.
-        Return If(strArr IsNot Nothing, Int(strArr(0)), Nothing)
+        ' converted, read as hexadecimal digits: "41" gives 65 and "0A" gives 10.
+        Return If(strArr IsNot Nothing, Int("&H" & strArr(0)), Nothing)
+    End Function
+
+    ''' <summary>
+    ''' Key filters of the tool windows: the code of a digit, or of a key at code 32 and below, comes
+    ''' back; any other key counts as a wrong key and gives 0.
+    ''' </summary>
+    Function check_integer_format(ByVal key_code As Integer) As Integer
+        If ((key_code > 57 Or key_code < 48) And key_code > 32) Then
+            set_Wrong_Character_pressed()
+            Return 0
+        End If
+        Return key_code
+    End Function
+
+    Function check_HEX_format(ByVal key_code As Integer) As Integer
+        If InStr("ABCDEFabcdef", ChrW(key_code)) > 0 Then
+            Return key_code
+        End If
+        Return check_integer_format(key_code)
     End Function
 
     Function Convert_Int_to_ASCII(ByVal int_value As Integer) As Char

@@ -127,7 +127,7 @@ Module porcedure_Import_Export_Settings
                FileOpen(1, .SaveFileDialog1.FileName, OpenMode.Output)
                ' The version line is written first, so on import the mismatch notice appears
                ' before any other line changes the form.
-               PrintLine(1, RS232_TERMINAL_VERSION_C & " : " & getVersion())
+               PrintLine(1, RS232_TERMINAL_VERSION_C & " : " & version.getVersion())
                'General Setup
                PrintLine(1, "")
                PrintLine(1, COM_PORT_C & " : " & .RS232_PortName.Text)
@@ -363,8 +363,8 @@ Module porcedure_Import_Export_Settings
          ' The version is compared as exact text. A file with no version line raises no notice.
          ' Either way, the remaining lines are still applied after the message is closed.
          If (parameter_type = RS232_TERMINAL_VERSION_C) Then
-            If (parameter_value <> getVersion()) Then
-               MsgBox("The imported settings version is " & parameter_value & " while the application one is " & getVersion() & ". Please check for the settings before opening the Terminal connection and export it to the new version format.", MsgBoxStyle.Information, "Info")
+            If (parameter_value <> version.getVersion()) Then
+               MsgBox("The imported settings version is " & parameter_value & " while the application one is " & version.getVersion() & ". Please check for the settings before opening the Terminal connection and export it to the new version format.", MsgBoxStyle.Information, "Info")
             End If
          End If
          If (parameter_type = COM_PORT_C) Then

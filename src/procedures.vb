@@ -647,59 +647,6 @@ Module procedures
         RS232_Terminal.Text_RX_Message.Rtf = received_text
     End Sub
 
-    Sub Update_Statistics()
-
-        Try
-            With RS232_Terminal
-                ' Refreshes Label_MessageLength for the current write format before the labels are
-                ' filled.
-                ComputeMessageLength()
-
-                ' The menu item is only ever enabled here. Initialize_Statistics disables it and
-                ' then calls this with all counters at zero, so it stays disabled until traffic is
-                ' counted.
-                If (RX_Data_Counter > 0 Or TX_Data_Counter > 0) Then
-                    RS232_Terminal.ClearCountersToolStripMenuItem.Enabled = True
-                End If
-                With Statistics
-                    .Label_RX_Data_Counter.Text = Str(RX_Data_Counter)
-                    .Label_TX_Data_Counter.Text = Str(TX_Data_Counter)
-                    .Label_DSR_Event_Counter.Text = Str(DSR_Event_Counter)
-                    .Label_CTS_Event_Counter.Text = Str(CTS_Event_Counter)
-                    .Label_CDC_Event_Counter.Text = Str(CDC_Event_Counter)
-                    .Label_RI_Event_Counter.Text = Str(RI_Event_Counter)
-                End With
-
-                If (.RadioButton_Hexadecimal_Read_Format.Checked = True) Then
-                    Statistics.Label_RX_Data_Format.Text = "Hex"
-                End If
-
-                If (.RadioButton_ASCII_Read_Format.Checked = True) Then
-                    Statistics.Label_RX_Data_Format.Text = "ASCII"
-                End If
-
-                If (.RadioButton_Integer_Read_Format.Checked = True) Then
-                    Statistics.Label_RX_Data_Format.Text = "Int"
-                End If
-
-                If (RS232_Terminal.RadioButton_Hex_Write_Format.Checked = True) Then
-                    Statistics.Label_Data_Format.Text = "Hex"
-                End If
-
-                If (RS232_Terminal.RadioButton_ASCII_Write_Format.Checked = True) Then
-                    Statistics.Label_Data_Format.Text = "ASCII"
-                End If
-
-                If (RS232_Terminal.RadioButton_Int_Write_Format.Checked = True) Then
-                    Statistics.Label_Data_Format.Text = "Int"
-                End If
-            End With
-
-        Catch ex As Exception
-
-        End Try
-    End Sub
-
     Sub Initialize_Statistics()
         RX_Data_Counter = 0
         TX_Data_Counter = 0
