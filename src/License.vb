@@ -8,7 +8,6 @@ Public Class License
     Private accepted As Boolean
 
     Private Sub License_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        accepted = False
         TextBox_License.Text = "RS232 Terminal " + version.getVersion + vbCrLf + vbCrLf + _
             "Use of this program requires that you accept its license agreement." + vbCrLf + vbCrLf + _
             "Press Accept to accept it and use the program. Press Decline if you do not accept it; the agreement will be shown again at the next start."
@@ -30,6 +29,7 @@ Public Class License
         Else
             configuration_license_is_accepted = NOT_ACCEPTED_C
         End If
+        accepted = False
         store_configuration()
     End Sub
 End Class

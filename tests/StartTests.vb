@@ -1,0 +1,42 @@
+Imports RS232_Terminal.My
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Public Class StartTests
+
+    <Fact>
+    Public Sub The_program_starts_behind_the_license_agreement()
+        UI.Run(Sub()
+                   File.Delete(Path.Combine(UI.Folder, "RS232 Terminal.cof"))
+                   UI.Answer(UI.Click("License", "Button_Accept"))
+                   Dim main As RS232_Terminal.RS232_Terminal = MyProject.Forms.RS232_Terminal
+                   main.Show()
+                   Assert.False(MyProject.Forms.License.Visible)
+                   Assert.Equal("115200", main.RS232_BaudRate.Text.Trim())
+                   Assert.Equal("1000", main.TextBox_Auto_Send_Value.Text)
+                   Assert.Contains("LICENSE_ACCEPTED : ACCEPTED", File.ReadAllText("RS232 Terminal.cof"))
+                   main.Close()
+
+                   ' A second start finds the acceptance and shows no dialog; after Decline it does.
+                   Dim shown As Integer = 0
+                   Dim count_and_accept = Function(f As Form)
+                                              If f.Name <> "License" Then Return False
+                                              shown += 1
+                                              CType(f, RS232_Terminal.License).Button_Accept.PerformClick()
+                                              Return True
+                                          End Function
+                   UI.Answer(count_and_accept)
+                   MyProject.Forms.RS232_Terminal.Show()
+                   UI.Wait(300)
+                   Assert.Equal(0, shown)
+                   UI.Forget()
+                   UI.Answer(UI.Click("License", "Button_Decline"))
+                   MyProject.Forms.RS232_Terminal.LicenseToolStripMenuItem.PerformClick()
+                   Assert.Contains("LICENSE_ACCEPTED : NOT_ACCEPTED", File.ReadAllText("RS232 Terminal.cof"))
+                   MyProject.Forms.RS232_Terminal.Close()
+                   UI.Answer(count_and_accept)
+                   MyProject.Forms.RS232_Terminal.Show()
+                   Assert.Equal(1, shown)
+               End Sub)
+    End Sub
+End Class

@@ -1,0 +1,102 @@
+Imports System.Collections.Generic
+Imports System.Reflection
+Imports System.Threading
+
+''' <summary>
+''' Runs the test code on one UI thread with a message loop, in a temporary working folder (the
+''' configuration file is opened relative to it), and answers modal windows as a user would: each
+''' pending answer is tried on the open windows, and any other message box is closed with OK and
+''' its text kept in Messages.
+''' </summary>
+Public Module UI
+    Public ReadOnly Messages As New List(Of String)
+    Public ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "rs232-tests-" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly answers As New List(Of Func(Of Form, Boolean))
+    Private context As SynchronizationContext
+
+    Private Sub Start()
+        If context IsNot Nothing Then Return
+        Directory.CreateDirectory(Folder)
+        Environment.CurrentDirectory = Folder
+        Dim ready As New ManualResetEvent(False)
+        Dim thread As New Thread(Sub()
+                                     context = New WindowsFormsSynchronizationContext()
+                                     Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
+                                     AddHandler timer.Tick, AddressOf Answer_Open_Windows
+                                     timer.Start()
+                                     ready.Set()
+                                     Application.Run()
+                                 End Sub)
+        thread.SetApartmentState(ApartmentState.STA)
+        thread.IsBackground = True
+        thread.Start()
+        ready.WaitOne()
+    End Sub
+
+    Public Sub Run(ByVal action As Action)
+        Start()
+        Dim failure As Exception = Nothing
+        context.Send(Sub()
+                         Try
+                             action()
+                         Catch ex As Exception
+                             failure = ex
+                         End Try
+                     End Sub, Nothing)
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    ''' <summary>The next open window for which answer returns True is answered by it.</summary>
+    Public Sub Answer(ByVal answer As Func(Of Form, Boolean))
+        SyncLock answers
+            answers.Add(answer)
+        End SyncLock
+    End Sub
+
+    ''' <summary>Drops the answers that no window has used.</summary>
+    Public Sub Forget()
+        SyncLock answers
+            answers.Clear()
+        End SyncLock
+    End Sub
+
+    ''' <summary>Clicks the named button of the open window of that name.</summary>
+    Public Function Click(ByVal window As String, ByVal button As String) As Func(Of Form, Boolean)
+        Return Function(f As Form)
+                   If f.Name <> window OrElse Not f.Visible Then Return False
+                   CType(f.Controls.Find(button, True)(0), Button).PerformClick()
+                   Return True
+               End Function
+    End Function
+
+    ''' <summary>Pumps the message loop for the given time, so timers and invoked events run.</summary>
+    Public Sub Wait(ByVal milliseconds As Integer)
+        Dim until As Date = Now.AddMilliseconds(milliseconds)
+        Do While Now < until
+            Application.DoEvents()
+            Thread.Sleep(10)
+        Loop
+    End Sub
+
+    Private Sub Answer_Open_Windows(ByVal sender As Object, ByVal e As EventArgs)
+        For Each f As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form)())
+            SyncLock answers
+                For Each pending In answers.ToArray()
+                    If pending(f) Then
+                        answers.Remove(pending)
+                        Exit For
+                    End If
+                Next
+            End SyncLock
+            If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
+                Dim text As String = ""
+                For Each field In f.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic)
+                    If field.FieldType Is GetType(String) Then text &= CStr(field.GetValue(f))
+                Next
+                Messages.Add(text)
+                f.DialogResult = DialogResult.OK
+                f.Close()
+            End If
+        Next
+    End Sub
+End Module
