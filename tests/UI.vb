@@ -18,6 +18,7 @@ Public Module UI
         If context IsNot Nothing Then Return
         Directory.CreateDirectory(Folder)
         Environment.CurrentDirectory = Folder
+        Serial_Events.Start()
         Dim ready As New ManualResetEvent(False)
         Dim thread As New Thread(Sub()
                                      context = New WindowsFormsSynchronizationContext()
