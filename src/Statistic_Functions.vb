@@ -76,7 +76,7 @@ Module Statistic_Functions
 
     Function ComputeMessageLength_Hex(ByVal TX_data As String) As ULong
 
-        Dim hex_length_string As String = RS232_Terminal.Text_TX_Message.Text
+        Dim hex_length_string As String = TX_data
         hex_length_string = Trim(hex_length_string)
         Dim hex_char_string As String
 

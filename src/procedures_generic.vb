@@ -359,7 +359,7 @@ Module procedures_generic
                 End If
 
                 'Increment Tx Message Counter
-                TX_Data_Counter = TX_Data_Counter + ComputeMessageLength(RS232_Terminal.Text_TX_Message.Text, "none")
+                TX_Data_Counter = TX_Data_Counter + ComputeMessageLength(message, "none")
             End With
 
         Catch ex As Exception

@@ -7,6 +7,7 @@ Public Class StartTests
     <Fact>
     Public Sub The_program_starts_behind_the_license_agreement()
         UI.Run(Sub()
+                   Terminal.Stop()
                    File.Delete(Path.Combine(UI.Folder, "RS232 Terminal.cof"))
                    UI.Answer(UI.Click("License", "Button_Accept"))
                    Dim main As RS232_Terminal.RS232_Terminal = MyProject.Forms.RS232_Terminal

@@ -8,7 +8,9 @@ Imports RS232_Terminal.My
 Public Module Terminal
     Private far_end As SerialPort
 
+    ''' <summary>A new main window each time: what an earlier test left open is closed first.</summary>
     Public Function Start() As RS232_Terminal.RS232_Terminal
+        [Stop]()
         UI.Answer(UI.Click("License", "Button_Accept"))
         Dim main As RS232_Terminal.RS232_Terminal = MyProject.Forms.RS232_Terminal
         main.Show()
@@ -26,7 +28,7 @@ Public Module Terminal
     End Function
 
     Public Sub [Stop]()
-        MyProject.Forms.RS232_Terminal.Close()
+        MyProject.Forms.RS232_Terminal = Nothing
     End Sub
 
     Public Function Far() As SerialPort
@@ -46,7 +48,7 @@ Public Module Terminal
     ''' <summary>What the far end has received so far.</summary>
     Public Function Received_At_Far() As String
         UI.Wait(200)
-        Return Far().ReadExisting()
+        Return If(Far().BytesToRead = 0, "", Far().ReadExisting())
     End Function
 
     Public Sub Set_Lines(ByVal lines As String)

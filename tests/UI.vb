@@ -70,6 +70,21 @@ Public Module UI
                End Function
     End Function
 
+    ''' <summary>Types the file name into the open file dialog and presses its Open (or Save) button.</summary>
+    Public Function Pick_File(ByVal dialog As FileDialog, ByVal file_name As String) As Func(Of Form, Boolean)
+        Return Function(f As Form)
+                   Dim name_box = CType(Dialog_Part(dialog, "fileNameComboBox"), ComboBox)
+                   If Not name_box.Visible Then Return False
+                   name_box.Text = file_name
+                   CType(Dialog_Part(dialog, "openSaveButton"), Button).PerformClick()
+                   Return True
+               End Function
+    End Function
+
+    Private Function Dialog_Part(ByVal dialog As FileDialog, ByVal part As String) As Object
+        Return GetType(FileDialog).GetField(part, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(dialog)
+    End Function
+
     ''' <summary>Pumps the message loop for the given time, so timers and invoked events run.</summary>
     Public Sub Wait(ByVal milliseconds As Integer)
         Dim until As Date = Now.AddMilliseconds(milliseconds)
