@@ -239,6 +239,7 @@ Partial Class Interface_Settings
         'CheckBox_License_Accepted
         '
         Me.CheckBox_License_Accepted.AutoSize = True
+        Me.CheckBox_License_Accepted.Enabled = False
         Me.CheckBox_License_Accepted.Location = New System.Drawing.Point(10, 33)
         Me.CheckBox_License_Accepted.Name = "CheckBox_License_Accepted"
         Me.CheckBox_License_Accepted.Size = New System.Drawing.Size(139, 21)

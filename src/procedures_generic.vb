@@ -918,6 +918,7 @@ Module procedures_generic
             Else
                 set_hide_settings_tabs("SHOW_SETTINGS")
             End If
+            RS232_Terminal.TabsToolStrip_Hide_Setting_Tabs.Checked = .CheckBox_Hide_Setting_Tabs.Checked
 
             'check if the terminal should enter terminal mode
             set_Terminal_Mode(.CheckBox_Terminal_Mode.Checked)
