@@ -189,8 +189,9 @@ Public Class Tool_Check_Bits
         End If
 
         ' check_bits is always between 0 and 255, for example bits 0, 3 and 7 give 1 + 8 + 128 =
-        ' 137 (0x89).
+        ' 137 (0x89). Below 16 it is padded to two digits, which the hex sender needs.
         send_data_hex = Convert_Int_to_Hex(check_bits)
+        If check_bits < 16 Then send_data_hex = "0" & send_data_hex
 
         If (CheckBox_Prepend_Data.Checked = True) Then
             send_data = TextBox_Prepend_Data.Text

@@ -1,7 +1,8 @@
 ' Stand-in for the FastColoredTextBox library (FastColoredTextBoxNS), which no package registry
 ' here serves: only the members this program calls, on a RichTextBox. AppendText writes in the
-' style's colour and font style, GoEnd moves to the end and scrolls there, and ShowLineNumbers
-' shows the numbers of the visible lines in a gutter beside the text.
+' style's colour and font style and leaves the caret where it was, GoEnd moves to the end and
+' scrolls there, and ShowLineNumbers shows the numbers of the visible lines in a gutter beside
+' the text.
 Namespace FastColoredTextBoxNS
 
     Public Class TextStyle
@@ -23,12 +24,14 @@ Namespace FastColoredTextBoxNS
 
         Public Overloads Sub AppendText(ByVal text As String, ByVal style As TextStyle)
             Dim keep_read_only As Boolean = Me.ReadOnly
+            Dim keep_start As Integer = SelectionStart, keep_length As Integer = SelectionLength
             Me.ReadOnly = False
             SelectionStart = TextLength
             SelectionLength = 0
             SelectionColor = CType(style.ForeBrush, SolidBrush).Color
             SelectionFont = New Font(Font, style.FontStyle)
             SelectedText = text
+            Me.Select(keep_start, keep_length)
             Me.ReadOnly = keep_read_only
         End Sub
 

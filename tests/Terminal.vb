@@ -33,7 +33,7 @@ Public Module Terminal
 
     Public Function Far() As SerialPort
         If far_end Is Nothing Then
-            far_end = New SerialPort(Environment.GetEnvironmentVariable("RS232_FAR"), 115200) With {.ReadTimeout = 2000}
+            far_end = New SerialPort(Environment.GetEnvironmentVariable("RS232_FAR"), 115200) With {.ReadTimeout = 2000, .Encoding = Text.Encoding.GetEncoding(28591)}
             far_end.Open()
         End If
         Return far_end
