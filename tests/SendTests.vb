@@ -121,6 +121,11 @@ Public Class SendTests
                    Assert.Equal("", main.fast_RX_Text.Text)
                    main.ToolStripButton_ClosePort.PerformClick()
                    Assert.False(main.SerialPort1.IsOpen)
+                   main.RS232_PortName.Text = "/dev/no-such-port"
+                   main.ToolStripButton_OpenPort.PerformClick()
+                   UI.Wait(200)
+                   Assert.Equal("Port is not Valid", UI.Messages(UI.Messages.Count - 1).Substring(0, 17))
+                   Assert.False(main.SerialPort1.IsOpen)
                    main.ToolStripButton_Refresh.PerformClick()
                    Assert.Equal("/dev/ttyUSB0", main.RS232_PortName.Text)
                    Terminal.Stop()

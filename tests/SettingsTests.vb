@@ -10,7 +10,7 @@ Public Class SettingsTests
                       Dim dialog = CType(f, RS232_Terminal.Interface_Settings)
                       change(dialog)
                       dialog.Button3.PerformClick()
-                      Return True
+                      Return Not dialog.Visible
                   End Function)
         main.InterfaceToolStripMenuItem.PerformClick()
     End Sub

@@ -22,8 +22,9 @@ Public Class StartTests
                    Dim shown As Integer = 0
                    Dim count_and_accept = Function(f As Form)
                                               If f.Name <> "License" Then Return False
-                                              shown += 1
                                               CType(f, RS232_Terminal.License).Button_Accept.PerformClick()
+                                              If f.Visible Then Return False
+                                              shown += 1
                                               Return True
                                           End Function
                    UI.Answer(count_and_accept)

@@ -13,6 +13,7 @@ Public Module UI
     Public ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "rs232-tests-" & Guid.NewGuid().ToString("N"))
     Private ReadOnly answers As New List(Of Func(Of Form, Boolean))
     Private context As SynchronizationContext
+    Private stuck As Boolean
 
     Private Sub Start()
         If context IsNot Nothing Then Return
@@ -34,20 +35,35 @@ Public Module UI
         ready.WaitOne()
     End Sub
 
+    ''' <summary>
+    ''' Runs the action on the UI thread. An action still waiting after two minutes (a window that
+    ''' nothing answered) fails its test, and the tests after it fail at once.
+    ''' </summary>
     Public Sub Run(ByVal action As Action)
         Start()
+        If stuck Then Throw New TimeoutException("An earlier test left the UI thread waiting.")
         Dim failure As Exception = Nothing
-        context.Send(Sub()
+        Dim done As New ManualResetEvent(False)
+        context.Post(Sub()
                          Try
                              action()
                          Catch ex As Exception
                              failure = ex
+                         Finally
+                             done.Set()
                          End Try
                      End Sub, Nothing)
+        If Not done.WaitOne(TimeSpan.FromMinutes(2)) Then
+            stuck = True
+            Throw New TimeoutException("The test did not end within two minutes.")
+        End If
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
-    ''' <summary>The next open window for which answer returns True is answered by it.</summary>
+    ''' <summary>
+    ''' The next open window for which answer returns True (it has answered and closed the window)
+    ''' is answered by it; a window not yet ready to take the answer is tried again.
+    ''' </summary>
     Public Sub Answer(ByVal answer As Func(Of Form, Boolean))
         SyncLock answers
             answers.Add(answer)
@@ -66,7 +82,7 @@ Public Module UI
         Return Function(f As Form)
                    If f.Name <> window OrElse Not f.Visible Then Return False
                    CType(f.Controls.Find(button, True)(0), Button).PerformClick()
-                   Return True
+                   Return Not f.Visible
                End Function
     End Function
 
@@ -77,7 +93,7 @@ Public Module UI
                    If Not name_box.Visible Then Return False
                    name_box.Text = file_name
                    CType(Dialog_Part(dialog, "openSaveButton"), Button).PerformClick()
-                   Return True
+                   Return Not name_box.Visible
                End Function
     End Function
 
