@@ -48,6 +48,13 @@ Public Class ToolsTests
                    Assert.Equal("41", converter.OutputData_Text.Text)
                    converter.Input_HEX_RadioButton.Checked = True
                    converter.Output_ASCII_RadioButton.Checked = True
+                   Dim keys As New List(Of Char)
+                   For Each key In "aG"
+                       Dim press As New KeyPressEventArgs(key)
+                       converter.InputData_Text.GetType().GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(converter.InputData_Text, {press})
+                       keys.Add(press.KeyChar)
+                   Next
+                   Assert.Equal({"a"c, ChrW(0)}, keys)
                    converter.InputData_Text.Text = "42"
                    Assert.Equal("B", converter.OutputData_Text.Text)
 
