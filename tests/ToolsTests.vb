@@ -119,6 +119,17 @@ Public Class ToolsTests
                    main.RadioButton_Hex_Write_Format.Checked = True
                    Raise(sliders.Slider_1, "OnScroll")
                    Assert.Contains("not compatible with HEX", UI.Messages(UI.Messages.Count - 1))
+
+                   Dim slider_file As String = Path.Combine(UI.Folder, Guid.NewGuid().ToString("N") & ".sld")
+                   sliders.Slider_1_Lable.Text = "Speed"
+                   UI.Answer(UI.Pick_File(sliders.SaveFileDialog1, slider_file))
+                   sliders.ExportSettingsToolStripMenuItem.PerformClick()
+                   sliders.Slider_1_Lable.Text = "Slider 1"
+                   sliders.TextBox_Slider_1_Max.Text = "100"
+                   UI.Answer(UI.Pick_File(sliders.OpenFileDialog1, slider_file))
+                   sliders.ImportSettingsToolStripMenuItem.PerformClick()
+                   Assert.Equal("Speed", sliders.Slider_1_Lable.Text)
+                   Assert.Equal("255", sliders.TextBox_Slider_1_Max.Text)
                    sliders.Close()
                    Terminal.Stop()
                End Sub)
@@ -138,6 +149,15 @@ Public Class ToolsTests
                    bits.CheckBox_Bit_7.Checked = True
                    bits.Button1.PerformClick()
                    Assert.Equal({1, &H89}, Text.Encoding.GetEncoding(28591).GetBytes(Terminal.Received_At_Far()).Select(Function(b) CInt(b)).ToArray())
+
+                   Dim bits_file As String = Path.Combine(UI.Folder, Guid.NewGuid().ToString("N") & ".cbt")
+                   bits.TextBox_Label_Bit_0.Text = "Motor"
+                   UI.Answer(UI.Pick_File(bits.SaveFileDialog1, bits_file))
+                   bits.ExportToolStripMenuItem.PerformClick()
+                   bits.TextBox_Label_Bit_0.Text = "Bit 0"
+                   UI.Answer(UI.Pick_File(main.OpenFileDialog1, bits_file))
+                   bits.ImportSettingsToolStripMenuItem.PerformClick()
+                   Assert.Equal("Motor", bits.Label_Bit_0.Text)
                    bits.Close()
                    Terminal.Stop()
                End Sub)
@@ -194,6 +214,15 @@ Public Class ToolsTests
                              End Function)
                    main.AboutToolStripMenuItem.PerformClick()
                    Assert.Contains("2.0.0", about)
+                   Dim history As String = ""
+                   UI.Answer(Function(f As Form)
+                                 If f.Name <> "History" OrElse Not f.Visible Then Return False
+                                 history = CType(f, RS232_Terminal.History).TextBox_History.Text
+                                 f.Close()
+                                 Return True
+                             End Function)
+                   main.HistoryToolStripMenuItem.PerformClick()
+                   Assert.Contains("2.0.0 (current version)", history)
                    Terminal.Stop()
                End Sub)
     End Sub
