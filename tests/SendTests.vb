@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 Public Class SendTests
 
     Private Shared Sub Type_Into(ByVal box As Control, ByVal key As Char)

@@ -1,5 +1,3 @@
-Imports RS232_Terminal.My
-
 Public Class SettingsTests
     Private Const COF As String = "RS232 Terminal.cof"
 

@@ -1,5 +1,3 @@
-Imports RS232_Terminal.My
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Class StartTests

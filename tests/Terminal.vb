@@ -1,6 +1,3 @@
-Imports System.IO.Ports
-Imports RS232_Terminal.My
-
 ''' <summary>
 ''' Starts the main window as a user does (accepting the license when it is asked for), opens the
 ''' stand-in device at /dev/ttyUSB0, and talks to its far end.

@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports RS232_Terminal.My
-
 Public Class ToolsTests
 
     Private Shared Sub Raise(ByVal target As Control, ByVal method As String)

@@ -1,7 +1,3 @@
-Imports System.Collections.Generic
-Imports System.Reflection
-Imports System.Threading
-
 ''' <summary>
 ''' Runs the test code on one UI thread with a message loop, in a temporary working folder (the
 ''' configuration file is opened relative to it), and answers modal windows as a user would: each

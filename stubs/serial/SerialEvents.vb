@@ -3,12 +3,6 @@
 ' components of the open windows and, from a background thread as the Windows driver does, raises
 ' DataReceived when new bytes wait and PinChanged when an input line in the control file named by
 ' RS232_LINES changes (Ring for RI).
-Imports System.Collections.Generic
-Imports System.IO
-Imports System.IO.Ports
-Imports System.Reflection
-Imports System.Threading
-Imports System.Windows.Forms
 
 Public Module Serial_Events
     Private Const ANY_INSTANCE As BindingFlags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
