@@ -111,9 +111,8 @@ Module Statistic_Functions
                 ' filled.
                 Statistics.Label_MessageLength.Text = Str(ComputeMessageLength(.Text_TX_Message.Text))
 
-                ' The menu item is only ever enabled here. Initialize_Statistics disables it and
-                ' then calls this with all counters at zero, so it stays disabled until traffic is
-                ' counted.
+                ' The menu item is only ever enabled here. Initialize_Statistics disables it, so it
+                ' stays disabled until traffic is counted.
                 If (RX_Data_Counter > 0 Or TX_Data_Counter > 0) Then
                     RS232_Terminal.ClearCountersToolStripMenuItem.Enabled = True
                 End If
