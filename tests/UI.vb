@@ -17,18 +17,26 @@ Public Module UI
         Environment.CurrentDirectory = Folder
         Serial_Events.Start()
         Dim ready As New ManualResetEvent(False)
+        Dim failure As Exception = Nothing
         Dim thread As New Thread(Sub()
-                                     context = New WindowsFormsSynchronizationContext()
-                                     Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
-                                     AddHandler timer.Tick, AddressOf Answer_Open_Windows
-                                     timer.Start()
-                                     ready.Set()
+                                     Try
+                                         context = New WindowsFormsSynchronizationContext()
+                                         Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
+                                         AddHandler timer.Tick, AddressOf Answer_Open_Windows
+                                         timer.Start()
+                                     Catch ex As Exception
+                                         failure = ex
+                                         Return
+                                     Finally
+                                         ready.Set()
+                                     End Try
                                      Application.Run()
                                  End Sub)
         thread.SetApartmentState(ApartmentState.STA)
         thread.IsBackground = True
         thread.Start()
         ready.WaitOne()
+        If failure IsNot Nothing Then Throw New Exception("The UI thread did not start: " & failure.Message, failure)
     End Sub
 
     ''' <summary>

@@ -21,6 +21,7 @@ Public Module Serial_Events
             Thread.Sleep(20)
             Try
                 Dim lines As String = Read_Lines()
+                If lines = "" Then lines = last_lines ' the file is being rewritten
                 For Each port In Open_Ports()
                     Dim count As Integer = port.BytesToRead
                     Dim seen As Integer = 0
@@ -44,7 +45,9 @@ Public Module Serial_Events
     Private Function Read_Lines() As String
         Dim path As String = Environment.GetEnvironmentVariable("RS232_LINES")
         If path Is Nothing OrElse Not File.Exists(path) Then Return ""
-        Return File.ReadAllText(path)
+        Using reader As New StreamReader(New FileStream(path, FileMode.Open, FileAccess.Read, FileShare.ReadWrite))
+            Return reader.ReadToEnd()
+        End Using
     End Function
 
     Private Function Line_Is_High(ByVal lines As String, ByVal name As String) As Boolean
