@@ -1,7 +1,7 @@
 ''' <summary>
 ''' The license agreement shown by check_license and Help > License. Accept stores the acceptance
 ''' and stops the dialog at start; Decline or closing the window stores it as not accepted, so the
-''' dialog comes back at the next start.
+''' dialog comes back at the next start (at start, check_license then ends the program).
 ''' </summary>
 Public Class License
 

@@ -73,6 +73,8 @@ Module procedure_configuration
             Call read_configuration()
             If (configuration_show_license = YES_C) Or (configuration_license_is_accepted = NOT_ACCEPTED_C) Then
                 Call License.ShowDialog()
+                ' Without Accept the program ends here, before its main window shows.
+                If configuration_license_is_accepted <> ACCEPTED_C Then End
             End If
         Else
             'create configuration file & write default settings
@@ -105,6 +107,7 @@ Module procedure_configuration
             Call read_configuration()
             ' On first start the dialog always appears, whatever the defaults just written say.
             Call License.ShowDialog()
+            If configuration_license_is_accepted <> ACCEPTED_C Then End
         End If
     End Sub
     ''' <summary>

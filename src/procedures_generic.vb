@@ -340,7 +340,7 @@ Module procedures_generic
                     If .RadioButton_Hex_Write_Format.Checked = True Then
                         ' In hex format the echo shows each byte with a 0x prefix instead of the
                         ' raw text.
-                        RX_Text_append(" " + Add_0x_to_Hex_data(message), style_TX_Text)
+                        RX_Text_append(" " + Add_0x_to_Hex_data(Replace(message, " ", "")), style_TX_Text)
                     Else
                         RX_Text_append(message, style_TX_Text)
                     End If

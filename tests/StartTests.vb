@@ -39,4 +39,21 @@ Public Class StartTests
                    Assert.Equal(1, shown)
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub Declining_the_license_at_start_ends_the_program()
+        Dim folder As String = Path.Combine(UI.Folder, "decline")
+        Directory.CreateDirectory(folder)
+        Dim program = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "RS232_Terminal.exe") & """") With {.WorkingDirectory = folder, .UseShellExecute = False})
+        Try
+            ' A mouse click on Decline, at its place in the 480 x 214 dialog as the display scales it.
+            Dim click = Process.Start(New ProcessStartInfo("bash", "-c 'eval $(timeout 60 xdotool search --sync --onlyvisible --name ""^License Agreement$"" getwindowgeometry --shell)" &
+                                      " && xdotool mousemove --window $WINDOW $((WIDTH * 418 / 480)) $((HEIGHT * 188 / 214)) click 1'") With {.UseShellExecute = False})
+            Assert.True(click.WaitForExit(70000) AndAlso click.ExitCode = 0)
+            Assert.True(program.WaitForExit(30000), "The main window opened after Decline.")
+            Assert.Contains("LICENSE_ACCEPTED : NOT_ACCEPTED", File.ReadAllText(Path.Combine(folder, "RS232 Terminal.cof")))
+        Finally
+            If Not program.HasExited Then program.Kill()
+        End Try
+    End Sub
 End Class
