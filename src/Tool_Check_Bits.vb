@@ -336,9 +336,8 @@ Public Class Tool_Check_Bits
 
     Private Sub ImportSettingsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImportSettingsToolStripMenuItem.Click
 
-        ' If the file has fewer lines, LineInput throws partway through and the exception is
-        ' swallowed. Fields read before that point keep their imported values and no message is
-        ' shown.
+        ' If the file has fewer lines, LineInput throws partway through. Fields read before that
+        ' point keep their imported values; the file is closed and an error message is shown.
         Try
             Dim data_format As String
             With RS232_Terminal
@@ -416,7 +415,8 @@ Public Class Tool_Check_Bits
             End With
 
         Catch ex As Exception
-
+            FileClose(1)
+            MsgBox("An error occured while opening the file!", MsgBoxStyle.Exclamation, "File Error")
         End Try
     End Sub
 

@@ -237,7 +237,7 @@ Public Class Tool_Macros
 
             If Me.OpenFileDialog1.FileName <> "" Then
                 ' A file shorter than 22 lines makes LineInput throw, which lands in the Catch
-                ' below; any fields already read keep their new values.
+                ' below; any fields already read keep their new values, and the file is closed.
                 FileOpen(1, OpenFileDialog1.FileName, OpenMode.Input)
 
                 ' Each LineInput here must match one PrintLine in
@@ -334,6 +334,7 @@ Public Class Tool_Macros
             End If
 
         Catch ex As Exception
+            FileClose(1)
             MsgBox("An error occured while opening the file!", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "File Error")
         End Try
 

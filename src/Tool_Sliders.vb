@@ -133,9 +133,10 @@ Public Class Tool_Sliders
         msg = Trim(Str(slider_value))
 
         ' Zero padding applies only when the ASCII write format is selected, even if the box is
-        ' checked. Each branch picks the Max box by slider_index.
+        ' checked. Each branch picks the Max box by the slider number, the index less the offset.
+        Dim slider_number As Integer = slider_index - Val(ComboBox_Slider_Offset.Text)
         If CheckBox_Append_0.Checked And RS232_Terminal.RadioButton_ASCII_Write_Format.Checked Then
-            If slider_index = 1 Then
+            If slider_number = 1 Then
                 ' Pads to the digit count of that slider's Max text. For example, Max 255 and
                 ' value 7 give 007. When the value is already that long, div is 0 or less and the
                 ' loop does not run.
@@ -144,19 +145,19 @@ Public Class Tool_Sliders
                     msg = "0" & msg
                 Next
             End If
-            If slider_index = 2 Then
+            If slider_number = 2 Then
                 Dim div As Integer = Len(Trim(TextBox_Slider_2_Max.Text)) - Len(msg)
                 For i = 1 To div
                     msg = "0" & msg
                 Next
             End If
-            If slider_index = 3 Then
+            If slider_number = 3 Then
                 Dim div As Integer = Len(Trim(TextBox_Slider_3_Max.Text)) - Len(msg)
                 For i = 1 To div
                     msg = "0" & msg
                 Next
             End If
-            If slider_index = 4 Then
+            If slider_number = 4 Then
                 Dim div As Integer = Len(Trim(TextBox_Slider_4_Max.Text)) - Len(msg)
                 For i = 1 To div
                     msg = "0" & msg
@@ -577,12 +578,16 @@ Public Class Tool_Sliders
             End If
         Catch ex As Exception
             ' LineInput throws once the file has fewer than 23 lines, so a short or foreign file
-            ' ends up here. Controls filled before the failing line keep their new values.
+            ' ends up here. Controls filled before the failing line keep their new values, and the
+            ' file is closed.
+            FileClose(1)
             MsgBox("An error occured while opening the file!", MsgBoxStyle.Exclamation, "File Error")
         End Try
     End Sub
 
     Private Sub ExportSettingsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExportSettingsToolStripMenuItem.Click
+        ' Cleared first, as on import, so a cancelled dialog leaves the name empty.
+        SaveFileDialog1.FileName = ""
         SaveFileDialog1.Filter = "Terminal Slider File (*.sld)|*.sld"
         SaveFileDialog1.ShowDialog()
         ' The export writes only when a file name is set. FileOpen in Output mode replaces any

@@ -85,16 +85,17 @@ Module functions
     End Function
 
     ''' <summary>
-    ''' Cuts the text into two-character pieces as it stands; spaces are not removed first.
+    ''' Cuts the text into two-character pieces as it stands; spaces are not removed first. With an
+    ''' odd length the last piece has one character, e.g. "410" gives "0x41 0x0".
     ''' </summary>
     Function Add_0x_to_Hex_data(ByVal hex_data As String) As String
         Dim hex_data_with_0x As String
         If hex_data.CompareTo("") <> 0 Then
-            hex_data_with_0x = "0x" + hex_data.Substring(0, 2)
-            hex_data = hex_data.Substring(2)
+            hex_data_with_0x = "0x" + Microsoft.VisualBasic.Left(hex_data, 2)
+            hex_data = Mid(hex_data, 3)
             While Not (hex_data.CompareTo("") = 0)
                 hex_data_with_0x = hex_data_with_0x + " " + "0x" + Microsoft.VisualBasic.Left(hex_data, 2)
-                hex_data = Microsoft.VisualBasic.Right(hex_data, hex_data.Length - 2)
+                hex_data = Mid(hex_data, 3)
             End While
             Return hex_data_with_0x
         Else

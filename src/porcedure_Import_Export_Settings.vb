@@ -40,7 +40,7 @@ Module porcedure_Import_Export_Settings
    Private Const ENABLE_AUTO_SEND_ENABLE_C As String = "ENABLE_AUTO_SEND_ENABLE"
 
    Private Const AUTO_SEND_BEEP_CHECK_C As String = "AUTO_SEND_BEEP_CHECK"
-   Private Const AUTO_SEND_BEEP_ENABLE_C As String = "ENABLE_AUTO_SEND_ENABLE"
+   Private Const AUTO_SEND_BEEP_ENABLE_C As String = "AUTO_SEND_BEEP_ENABLE"
 
    Private Const AUTO_SEND_VALUE_C As String = "AUTO_SEND_VALUE"
    Private Const AUTO_REPEAT_C As String = "AUTO_REPEAT"
@@ -118,6 +118,9 @@ Module porcedure_Import_Export_Settings
    Public Sub export_settings()
       Try
          With RS232_Terminal
+            ' Cleared first, as on import, so a cancelled dialog leaves the name empty and nothing
+            ' is written.
+            .SaveFileDialog1.FileName = ""
             .SaveFileDialog1.Filter = "Export Settings (*.rst)|*.rst"
             .SaveFileDialog1.ShowDialog()
             If (.SaveFileDialog1.FileName <> "") Then
@@ -252,7 +255,10 @@ Module porcedure_Import_Export_Settings
             End If
          End With
       Catch ex As Exception
-
+         ' A file that cannot be written, such as one another program holds open, is released and
+         ' reported, so the settings are not taken as saved.
+         FileClose(1)
+         MsgBox(ex.Message, MsgBoxStyle.Exclamation, "File Error")
       End Try
    End Sub
 
@@ -287,7 +293,10 @@ Module porcedure_Import_Export_Settings
             End If
          End With
       Catch ex As Exception
-
+         ' A line that cannot be read or applied ends the import here; the lines before it stay
+         ' applied. The file is released for the next import or export.
+         FileClose(1)
+         MsgBox("An error occured while opening the file!", MsgBoxStyle.Exclamation, "File Error")
       End Try
    End Sub
 
@@ -514,7 +523,7 @@ Module porcedure_Import_Export_Settings
                .CheckBox_Auto_Send_Beep.Checked = False
             End If
          End If
-         If (parameter_type = "ENABLE_AUTO_SEND_ENABLE") Then
+         If (parameter_type = AUTO_SEND_BEEP_ENABLE_C) Then
             If (parameter_value = "True") Then
                .CheckBox_Auto_Send_Beep.Enabled = True
             Else

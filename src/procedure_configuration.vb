@@ -113,7 +113,7 @@ Module procedure_configuration
     ''' <summary>
     ''' Lines are applied in file order, so a key that appears twice keeps its last value. A failure
     ''' on any line, such as a non-numeric font size, ends reading there with no message. Keys
-    ''' already read keep their values and set_colors is not applied.
+    ''' already read keep their values, set_colors is not applied and the file is closed.
     ''' </summary>
     Public Sub read_configuration()
         Dim txt As String
@@ -135,7 +135,7 @@ Module procedure_configuration
             Call set_colors()
             FileClose(1)
         Catch ex As Exception
-
+            FileClose(1)
         End Try
     End Sub
     ''' <summary>

@@ -253,7 +253,7 @@ Module procedures
             End If
 
 
-            RX_Data_Counter = RX_Data_Counter + Val(Statistics.Label_MessageLength.Text)
+            TX_Data_Counter = TX_Data_Counter + Val(Statistics.Label_MessageLength.Text)
             Update_Statistics()
 
         End With
@@ -281,8 +281,9 @@ Module procedures
 
     Sub RS232_OpenPort()
         ' Runs before the Try, so a setting that SerialPort rejects throws to the caller and does
-        ' not reach the error box below.
-        RS232_set_port_parameters()
+        ' not reach the error box below. With no port name it is skipped, so the no-port message
+        ' below is shown.
+        If RS232_Terminal.RS232_PortName.Text <> "" Then RS232_set_port_parameters()
 
         Try
             With RS232_Terminal
@@ -483,6 +484,8 @@ Module procedures
 
     Public Sub SaveLogFile()
         With RS232_Terminal
+            ' Cleared first, as on open, so a cancelled dialog leaves the name empty.
+            .SaveFileDialog1.FileName = ""
             .SaveFileDialog1.Filter = "Log File (*.log)|*.log"
             .SaveFileDialog1.ShowDialog()
 
@@ -545,6 +548,7 @@ Module procedures
         sends_hex = Trim(sends_hex)
         length = sends_hex.Length
         counter = 0
+        Statistics.Label_MessageLength.Text = Str(counter)
 
         For i As Integer = 1 To length
             ' Counts the same pairs RS232_SendMessage_Hex would send. "0A 1B 2" gives 2: "0A",
@@ -643,6 +647,8 @@ Module procedures
         ' The whole document is reassigned to the control each time, so every append costs time in
         ' proportion to everything logged since the last clear.
         Dim spliter As String = Microsoft.VisualBasic.Left(received_text, received_text.Length - 1)
+        ' The text is plain, so the RTF marks \, { and } in it are escaped.
+        text_to_add = Replace(Replace(Replace(text_to_add, "\", "\\"), "{", "\{"), "}", "\}")
         received_text = spliter + control_words + text_to_add + "}"
         RS232_Terminal.Text_RX_Message.Rtf = received_text
     End Sub

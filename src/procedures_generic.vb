@@ -270,6 +270,7 @@ Module procedures_generic
                         FileClose(1)
                     End If
                 Catch ex As Exception
+                    FileClose(1)
                     MsgBox("Loading the prefered settings failed, the standard ones will be used. Make sure that the settings file exist. ", MsgBoxStyle.Exclamation)
                     ' Closing resets the controls to the closed-port state.
                     RS232_ClosePort()
@@ -394,8 +395,9 @@ Module procedures_generic
         Try
 
             ' Parameters are copied from the controls on every open, so Reset_Port reopens with
-            ' whatever the controls show at that moment.
-            RS232_set_port_parameters()
+            ' whatever the controls show at that moment. With no port name they are not copied, so
+            ' the no-port message below is shown.
+            If RS232_Terminal.RS232_PortName.Text <> "" Then RS232_set_port_parameters()
             With RS232_Terminal
 
                 'Checking if a Port is Available before open the Port
@@ -612,6 +614,7 @@ Module procedures_generic
             .CheckBox_Strart_Byte_I.Enabled = True
             ' Echo of sent data is switched off while parsing is enabled.
             .CheckBox_Echo_Sent_Data.Enabled = False
+            .CheckBox_Echo_Sent_Data.Checked = False
             .CheckBox_Strart_Byte_II.Enabled = False
             .Label_Start_Byte_II.Enabled = True
             .TextBox_StartPacket_Byte_II.Enabled = False

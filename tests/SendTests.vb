@@ -56,6 +56,10 @@ Public Class SendTests
                    main.Text_TX_Message.Text = "41 42 0A"
                    main.RS232_Send_Button.PerformClick()
                    Assert.Equal(vbLf & " 0x41 0x42 0x0A" & vbLf, main.fast_RX_Text.Text.Replace(vbCr, ""))
+                   RS232_Terminal.RS232_Clear_RX_Buffer()
+                   main.Text_TX_Message.Text = "410"
+                   main.RS232_Send_Button.PerformClick()
+                   Assert.Equal(vbLf & " 0x41 0x0" & vbLf, main.fast_RX_Text.Text.Replace(vbCr, ""))
 
                    main.RadioButton_ASCII_Write_Format.Checked = True
                    main.CheckBox_TX_RX_Prefix.Checked = True
@@ -63,7 +67,7 @@ Public Class SendTests
                    main.Text_TX_Message.Text = "Hi"
                    main.RS232_Send_Button.PerformClick()
                    Assert.Equal(vbLf & vbLf & "TX : Hi", main.fast_RX_Text.Text.Replace(vbCr, ""))
-                   Assert.Equal("A" & vbLf & "AB" & vbLf & "Hi", Terminal.Received_At_Far())
+                   Assert.Equal("A" & vbLf & "AB" & vbLf & "AHi", Terminal.Received_At_Far())
                    Terminal.Stop()
                End Sub)
     End Sub

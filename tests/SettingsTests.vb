@@ -32,6 +32,9 @@ Public Class SettingsTests
     <Fact>
     Public Sub A_colour_and_font_change_reaches_the_file_and_the_views()
         UI.Run(Sub()
+                   ' A font size that does not read stops reading the file, which is still released.
+                   Terminal.Start()
+                   File.WriteAllText(COF, Text.RegularExpressions.Regex.Replace(File.ReadAllText(COF), "FONT_SIZE : .*", "FONT_SIZE : x"))
                    Dim main = Terminal.Start()
                    Change_Interface(main, Sub(dialog)
                                               dialog.ComboBox_RX_Color.Text = "Red"
@@ -65,6 +68,10 @@ Public Class SettingsTests
                    Assert.Equal("9600", main.RS232_BaudRate.Text)
                    Assert.True(main.RadioButton_Int_Write_Format.Checked)
                    Assert.True(main.CheckBox_Clear_TX_BufferAsSent.Checked)
+                   ' A line without a colon stops the file with a message; the file is released.
+                   File.AppendAllLines(settings_file, {"no colon"})
+                   main = Terminal.Start()
+                   Assert.Contains("prefered settings failed", UI.Messages(UI.Messages.Count - 1))
 
                    Change_Interface(main, Sub(dialog) dialog.TextBox_Settings_File.Text = Path.Combine(UI.Folder, "missing.rst"))
                    Assert.Contains("START_UP_CONFIGURATION : NO_FILE", File.ReadAllText(COF))

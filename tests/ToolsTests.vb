@@ -90,6 +90,10 @@ Public Class ToolsTests
                    macros.ExportMacrosToolStripMenuItem.PerformClick()
                    macros.ClearMacrosToolStripMenuItem.PerformClick()
                    Assert.Equal("", macros.TextBox_Macro_1.Text)
+                   Dim short_file As String = Path.Combine(UI.Folder, "short.txt")
+                   File.WriteAllLines(short_file, {"RS232 Terminal Version : 2.0.0", "Short"})
+                   UI.Answer(UI.Pick_File(macros.OpenFileDialog1, short_file))
+                   macros.ImportMacrosToolStripMenuItem.PerformClick()
                    UI.Answer(UI.Pick_File(macros.OpenFileDialog1, macro_file))
                    macros.ImportMacrosToolStripMenuItem.PerformClick()
                    Assert.Equal("AT", macros.TextBox_Macro_1.Text)
@@ -112,6 +116,9 @@ Public Class ToolsTests
                    sliders.Slider_1.Value = 7
                    Raise(sliders.Slider_1, "OnScroll")
                    Assert.Equal("1007", Terminal.Received_At_Far())
+                   sliders.ComboBox_Slider_Offset.Text = "4"
+                   Raise(sliders.Slider_1, "OnScroll")
+                   Assert.Equal("5007", Terminal.Received_At_Far())
 
                    main.RadioButton_Hex_Write_Format.Checked = True
                    Raise(sliders.Slider_1, "OnScroll")
@@ -123,6 +130,12 @@ Public Class ToolsTests
                    sliders.ExportSettingsToolStripMenuItem.PerformClick()
                    sliders.Slider_1_Lable.Text = "Slider 1"
                    sliders.TextBox_Slider_1_Max.Text = "100"
+                   UI.Answer(UI.Cancel_File(sliders.SaveFileDialog1))
+                   sliders.ExportSettingsToolStripMenuItem.PerformClick()
+                   Dim short_file As String = Path.Combine(UI.Folder, "short.txt")
+                   File.WriteAllLines(short_file, {"RS232 Terminal Version : 2.0.0", "Short"})
+                   UI.Answer(UI.Pick_File(sliders.OpenFileDialog1, short_file))
+                   sliders.ImportSettingsToolStripMenuItem.PerformClick()
                    UI.Answer(UI.Pick_File(sliders.OpenFileDialog1, slider_file))
                    sliders.ImportSettingsToolStripMenuItem.PerformClick()
                    Assert.Equal("Speed", sliders.Slider_1_Lable.Text)
@@ -146,12 +159,17 @@ Public Class ToolsTests
                    bits.CheckBox_Bit_7.Checked = True
                    bits.Button1.PerformClick()
                    Assert.Equal({1, &H89}, Text.Encoding.GetEncoding(28591).GetBytes(Terminal.Received_At_Far()).Select(Function(b) CInt(b)).ToArray())
+                   Assert.Equal(2UL, RS232_Terminal.TX_Data_Counter)
 
                    Dim bits_file As String = Path.Combine(UI.Folder, Guid.NewGuid().ToString("N") & ".cbt")
                    bits.TextBox_Label_Bit_0.Text = "Motor"
                    UI.Answer(UI.Pick_File(bits.SaveFileDialog1, bits_file))
                    bits.ExportToolStripMenuItem.PerformClick()
                    bits.TextBox_Label_Bit_0.Text = "Bit 0"
+                   Dim short_file As String = Path.Combine(UI.Folder, "short.txt")
+                   File.WriteAllLines(short_file, {"RS232 Terminal Version : 2.0.0", "Short"})
+                   UI.Answer(UI.Pick_File(main.OpenFileDialog1, short_file))
+                   bits.ImportSettingsToolStripMenuItem.PerformClick()
                    UI.Answer(UI.Pick_File(main.OpenFileDialog1, bits_file))
                    bits.ImportSettingsToolStripMenuItem.PerformClick()
                    Assert.Equal("Motor", bits.Label_Bit_0.Text)
@@ -166,16 +184,36 @@ Public Class ToolsTests
                    Dim main = Terminal.Start()
                    main.RS232_BaudRate.Text = "9600"
                    main.CheckBox_Ignore_CR.Checked = True
+                   main.CheckBox_Auto_Send_Beep.Enabled = False
                    Dim settings_file As String = Path.Combine(UI.Folder, Guid.NewGuid().ToString("N") & ".rst")
                    UI.Answer(UI.Pick_File(main.SaveFileDialog1, settings_file))
                    RS232_Terminal.export_settings()
                    Assert.Contains("BAUD_RATE : 9600", File.ReadAllText(settings_file))
                    main.RS232_BaudRate.Text = "115200"
                    main.CheckBox_Ignore_CR.Checked = False
+                   UI.Answer(UI.Cancel_File(main.SaveFileDialog1))
+                   RS232_Terminal.export_settings()
+                   Assert.Contains("BAUD_RATE : 9600", File.ReadAllText(settings_file))
+
+                   ' A line without a colon stops an import; the file is released for the next one.
+                   Dim bad_file As String = Path.Combine(UI.Folder, "bad.rst")
+                   File.WriteAllLines(bad_file, {"BAUD_RATE : 4800", "no colon"})
+                   UI.Answer(UI.Pick_File(main.OpenFileDialog1, bad_file))
+                   RS232_Terminal.import_settings()
                    UI.Answer(UI.Pick_File(main.OpenFileDialog1, settings_file))
                    RS232_Terminal.import_settings()
                    Assert.Equal("9600", main.RS232_BaudRate.Text)
                    Assert.True(main.CheckBox_Ignore_CR.Checked)
+                   Assert.True(main.CheckBox_Auto_Send.Enabled)
+                   Assert.False(main.CheckBox_Auto_Send_Beep.Enabled)
+
+                   ' A file that another program holds open is not written, and the user is told.
+                   main.SaveFileDialog1.OverwritePrompt = False
+                   Using File.Open(settings_file, FileMode.Open, FileAccess.Read, FileShare.None)
+                       UI.Answer(UI.Pick_File(main.SaveFileDialog1, settings_file))
+                       RS232_Terminal.export_settings()
+                   End Using
+                   Assert.Contains("Sharing violation", UI.Messages(UI.Messages.Count - 1))
                    Terminal.Stop()
                End Sub)
     End Sub

@@ -97,7 +97,17 @@ Public Module UI
                    If Not name_box.Visible Then Return False
                    name_box.Text = file_name
                    CType(Dialog_Part(dialog, "openSaveButton"), Button).PerformClick()
-                   Return Not name_box.Visible
+                   Return True
+               End Function
+    End Function
+
+    ''' <summary>Presses the Cancel button of the open file dialog.</summary>
+    Public Function Cancel_File(ByVal dialog As FileDialog) As Func(Of Form, Boolean)
+        Return Function(f As Form)
+                   Dim cancel = CType(Dialog_Part(dialog, "cancelButton"), Button)
+                   If Not cancel.Visible Then Return False
+                   cancel.PerformClick()
+                   Return True
                End Function
     End Function
 
