@@ -3,7 +3,7 @@
 ''' form's controls. Controls are read and written directly, so import overwrites whatever the form
 ''' currently shows.
 ''' </summary>
-Module porcedure_Import_Export_Settings
+Module procedure_Import_Export_Settings
 
    ''' <summary>
    ''' These key strings are the file format. If one changes, files saved earlier lose that setting

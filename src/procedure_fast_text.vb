@@ -1,4 +1,4 @@
-Module preocedure_fast_text
+Module procedure_fast_text
 
 #Region "ENUMs / DEFINITIONs"
 
