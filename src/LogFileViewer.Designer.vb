@@ -19,25 +19,25 @@ Partial Class LogFileViewer
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.RichTextBox_LogFileViwer = New System.Windows.Forms.RichTextBox()
+        Me.RichTextBox_LogFileViewer = New System.Windows.Forms.RichTextBox()
         Me.SuspendLayout()
         '
-        'RichTextBox_LogFileViwer
+        'RichTextBox_LogFileViewer
         '
-        Me.RichTextBox_LogFileViwer.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.RichTextBox_LogFileViwer.Location = New System.Drawing.Point(0, 0)
-        Me.RichTextBox_LogFileViwer.Name = "RichTextBox_LogFileViwer"
-        Me.RichTextBox_LogFileViwer.ReadOnly = True
-        Me.RichTextBox_LogFileViwer.Size = New System.Drawing.Size(640, 480)
-        Me.RichTextBox_LogFileViwer.TabIndex = 0
-        Me.RichTextBox_LogFileViwer.Text = ""
+        Me.RichTextBox_LogFileViewer.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.RichTextBox_LogFileViewer.Location = New System.Drawing.Point(0, 0)
+        Me.RichTextBox_LogFileViewer.Name = "RichTextBox_LogFileViewer"
+        Me.RichTextBox_LogFileViewer.ReadOnly = True
+        Me.RichTextBox_LogFileViewer.Size = New System.Drawing.Size(640, 480)
+        Me.RichTextBox_LogFileViewer.TabIndex = 0
+        Me.RichTextBox_LogFileViewer.Text = ""
         '
         'LogFileViewer
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 16.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(640, 480)
-        Me.Controls.Add(Me.RichTextBox_LogFileViwer)
+        Me.Controls.Add(Me.RichTextBox_LogFileViewer)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Sizable
         Me.MaximizeBox = False
         Me.MinimizeBox = False
@@ -49,5 +49,5 @@ Partial Class LogFileViewer
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents RichTextBox_LogFileViwer As System.Windows.Forms.RichTextBox
+    Friend WithEvents RichTextBox_LogFileViewer As System.Windows.Forms.RichTextBox
 End Class

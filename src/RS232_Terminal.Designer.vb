@@ -47,7 +47,7 @@ Partial Class RS232_Terminal
         Me.DataConverterToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripMenuItem6 = New System.Windows.Forms.ToolStripSeparator
         Me.StatisticsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.SetingsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SettingsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.InterfaceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -95,11 +95,11 @@ Partial Class RS232_Terminal
         Me.TabPage3 = New System.Windows.Forms.TabPage
         Me.GroupBox_Parser = New System.Windows.Forms.GroupBox
         Me.CheckBox_PacketSize = New System.Windows.Forms.CheckBox
-        Me.CheckBox_Strart_Byte_I = New System.Windows.Forms.CheckBox
+        Me.CheckBox_Start_Byte_I = New System.Windows.Forms.CheckBox
         Me.TextBox_StartPacket_Byte_I = New System.Windows.Forms.TextBox
         Me.Label_Start_Byte_I = New System.Windows.Forms.Label
         Me.CheckBox_EnableDataFormatParser = New System.Windows.Forms.CheckBox
-        Me.TextBox_DataPacketLenght = New System.Windows.Forms.TextBox
+        Me.TextBox_DataPacketLength = New System.Windows.Forms.TextBox
         Me.Label_Packet_Size = New System.Windows.Forms.Label
         Me.GroupBox_Read_Buffer = New System.Windows.Forms.GroupBox
         Me.Label12 = New System.Windows.Forms.Label
@@ -154,7 +154,7 @@ Partial Class RS232_Terminal
         Me.TextBox_Auto_Repeat = New System.Windows.Forms.TextBox
         Me.Label_Start_Byte_II = New System.Windows.Forms.Label
         Me.TextBox_StartPacket_Byte_II = New System.Windows.Forms.TextBox
-        Me.CheckBox_Strart_Byte_II = New System.Windows.Forms.CheckBox
+        Me.CheckBox_Start_Byte_II = New System.Windows.Forms.CheckBox
         Me.Label_Parser_Data_Format = New System.Windows.Forms.Label
         Me.ComboBox_Parser_Data_Format = New System.Windows.Forms.ComboBox
         Me.CheckBox_Enable_Auto_Response = New System.Windows.Forms.CheckBox
@@ -221,7 +221,7 @@ Partial Class RS232_Terminal
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.ActionToolStripMenuItem, Me.ToolToolStripMenuItem, Me.SetingsToolStripMenuItem, Me.HelpToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.ActionToolStripMenuItem, Me.ToolToolStripMenuItem, Me.SettingsToolStripMenuItem, Me.HelpToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Padding = New System.Windows.Forms.Padding(8, 2, 0, 2)
@@ -349,12 +349,12 @@ Partial Class RS232_Terminal
         Me.StatisticsToolStripMenuItem.Size = New System.Drawing.Size(178, 24)
         Me.StatisticsToolStripMenuItem.Text = "St&atistics"
         '
-        'SetingsToolStripMenuItem
+        'SettingsToolStripMenuItem
         '
-        Me.SetingsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.InterfaceToolStripMenuItem, Me.ToolStripMenuItem_Terminal_Mode, Me.AutoscrollRXDataToolStripMenuItem, Me.Hide_Ack_Signals_ToolStripMenuItem})
-        Me.SetingsToolStripMenuItem.Name = "SetingsToolStripMenuItem"
-        Me.SetingsToolStripMenuItem.Size = New System.Drawing.Size(74, 24)
-        Me.SetingsToolStripMenuItem.Text = "&Settings"
+        Me.SettingsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.InterfaceToolStripMenuItem, Me.ToolStripMenuItem_Terminal_Mode, Me.AutoscrollRXDataToolStripMenuItem, Me.Hide_Ack_Signals_ToolStripMenuItem})
+        Me.SettingsToolStripMenuItem.Name = "SettingsToolStripMenuItem"
+        Me.SettingsToolStripMenuItem.Size = New System.Drawing.Size(74, 24)
+        Me.SettingsToolStripMenuItem.Text = "&Settings"
         '
         'InterfaceToolStripMenuItem
         '
@@ -845,7 +845,7 @@ Partial Class RS232_Terminal
         '
         Me.GroupBox_Parser.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.GroupBox_Parser.Controls.Add(Me.CheckBox_Strart_Byte_II)
+        Me.GroupBox_Parser.Controls.Add(Me.CheckBox_Start_Byte_II)
         Me.GroupBox_Parser.Controls.Add(Me.TextBox_StartPacket_Byte_II)
         Me.GroupBox_Parser.Controls.Add(Me.Label_Start_Byte_II)
         Me.GroupBox_Parser.Controls.Add(Me.ComboBox_Parser_Data_Format)
@@ -854,11 +854,11 @@ Partial Class RS232_Terminal
         Me.GroupBox_Parser.Controls.Add(Me.TextBox_Auto_Response)
         Me.GroupBox_Parser.Controls.Add(Me.Label_Auto_Response)
         Me.GroupBox_Parser.Controls.Add(Me.CheckBox_PacketSize)
-        Me.GroupBox_Parser.Controls.Add(Me.CheckBox_Strart_Byte_I)
+        Me.GroupBox_Parser.Controls.Add(Me.CheckBox_Start_Byte_I)
         Me.GroupBox_Parser.Controls.Add(Me.TextBox_StartPacket_Byte_I)
         Me.GroupBox_Parser.Controls.Add(Me.Label_Start_Byte_I)
         Me.GroupBox_Parser.Controls.Add(Me.CheckBox_EnableDataFormatParser)
-        Me.GroupBox_Parser.Controls.Add(Me.TextBox_DataPacketLenght)
+        Me.GroupBox_Parser.Controls.Add(Me.TextBox_DataPacketLength)
         Me.GroupBox_Parser.Controls.Add(Me.Label_Packet_Size)
         Me.GroupBox_Parser.Location = New System.Drawing.Point(8, 141)
         Me.GroupBox_Parser.Margin = New System.Windows.Forms.Padding(4)
@@ -879,16 +879,16 @@ Partial Class RS232_Terminal
         Me.CheckBox_PacketSize.Text = "Active"
         Me.CheckBox_PacketSize.UseVisualStyleBackColor = True
         '
-        'CheckBox_Strart_Byte_I
+        'CheckBox_Start_Byte_I
         '
-        Me.CheckBox_Strart_Byte_I.AutoSize = True
-        Me.CheckBox_Strart_Byte_I.Location = New System.Drawing.Point(209, 108)
-        Me.CheckBox_Strart_Byte_I.Margin = New System.Windows.Forms.Padding(4)
-        Me.CheckBox_Strart_Byte_I.Name = "CheckBox_Strart_Byte_I"
-        Me.CheckBox_Strart_Byte_I.Size = New System.Drawing.Size(68, 21)
-        Me.CheckBox_Strart_Byte_I.TabIndex = 25
-        Me.CheckBox_Strart_Byte_I.Text = "Active"
-        Me.CheckBox_Strart_Byte_I.UseVisualStyleBackColor = True
+        Me.CheckBox_Start_Byte_I.AutoSize = True
+        Me.CheckBox_Start_Byte_I.Location = New System.Drawing.Point(209, 108)
+        Me.CheckBox_Start_Byte_I.Margin = New System.Windows.Forms.Padding(4)
+        Me.CheckBox_Start_Byte_I.Name = "CheckBox_Start_Byte_I"
+        Me.CheckBox_Start_Byte_I.Size = New System.Drawing.Size(68, 21)
+        Me.CheckBox_Start_Byte_I.TabIndex = 25
+        Me.CheckBox_Start_Byte_I.Text = "Active"
+        Me.CheckBox_Start_Byte_I.UseVisualStyleBackColor = True
         '
         'TextBox_StartPacket_Byte_I
         '
@@ -922,14 +922,14 @@ Partial Class RS232_Terminal
         Me.CheckBox_EnableDataFormatParser.Text = "Enable Data Parser"
         Me.CheckBox_EnableDataFormatParser.UseVisualStyleBackColor = False
         '
-        'TextBox_DataPacketLenght
+        'TextBox_DataPacketLength
         '
-        Me.TextBox_DataPacketLenght.Location = New System.Drawing.Point(127, 49)
-        Me.TextBox_DataPacketLenght.Margin = New System.Windows.Forms.Padding(4)
-        Me.TextBox_DataPacketLenght.Name = "TextBox_DataPacketLenght"
-        Me.TextBox_DataPacketLenght.Size = New System.Drawing.Size(73, 22)
-        Me.TextBox_DataPacketLenght.TabIndex = 19
-        Me.TextBox_DataPacketLenght.Text = "1"
+        Me.TextBox_DataPacketLength.Location = New System.Drawing.Point(127, 49)
+        Me.TextBox_DataPacketLength.Margin = New System.Windows.Forms.Padding(4)
+        Me.TextBox_DataPacketLength.Name = "TextBox_DataPacketLength"
+        Me.TextBox_DataPacketLength.Size = New System.Drawing.Size(73, 22)
+        Me.TextBox_DataPacketLength.TabIndex = 19
+        Me.TextBox_DataPacketLength.Text = "1"
         '
         'Label_Packet_Size
         '
@@ -1491,15 +1491,15 @@ Partial Class RS232_Terminal
         Me.TextBox_StartPacket_Byte_II.Size = New System.Drawing.Size(73, 22)
         Me.TextBox_StartPacket_Byte_II.TabIndex = 28
         '
-        'CheckBox_Strart_Byte_II
+        'CheckBox_Start_Byte_II
         '
-        Me.CheckBox_Strart_Byte_II.AutoSize = True
-        Me.CheckBox_Strart_Byte_II.Location = New System.Drawing.Point(209, 152)
-        Me.CheckBox_Strart_Byte_II.Name = "CheckBox_Strart_Byte_II"
-        Me.CheckBox_Strart_Byte_II.Size = New System.Drawing.Size(68, 21)
-        Me.CheckBox_Strart_Byte_II.TabIndex = 29
-        Me.CheckBox_Strart_Byte_II.Text = "Active"
-        Me.CheckBox_Strart_Byte_II.UseVisualStyleBackColor = True
+        Me.CheckBox_Start_Byte_II.AutoSize = True
+        Me.CheckBox_Start_Byte_II.Location = New System.Drawing.Point(209, 152)
+        Me.CheckBox_Start_Byte_II.Name = "CheckBox_Start_Byte_II"
+        Me.CheckBox_Start_Byte_II.Size = New System.Drawing.Size(68, 21)
+        Me.CheckBox_Start_Byte_II.TabIndex = 29
+        Me.CheckBox_Start_Byte_II.Text = "Active"
+        Me.CheckBox_Start_Byte_II.UseVisualStyleBackColor = True
         '
         'Label_Parser_Data_Format
         '
@@ -1774,12 +1774,12 @@ Partial Class RS232_Terminal
     Friend WithEvents ASCIITableToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CheckBox_Clear_TX_BufferAsSent As System.Windows.Forms.CheckBox
     Friend WithEvents GroupBox_Parser As System.Windows.Forms.GroupBox
-    Friend WithEvents TextBox_DataPacketLenght As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_DataPacketLength As System.Windows.Forms.TextBox
     Friend WithEvents Label_Packet_Size As System.Windows.Forms.Label
     Friend WithEvents TextBox_StartPacket_Byte_I As System.Windows.Forms.TextBox
     Friend WithEvents Label_Start_Byte_I As System.Windows.Forms.Label
     Friend WithEvents CheckBox_EnableDataFormatParser As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox_Strart_Byte_I As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_Start_Byte_I As System.Windows.Forms.CheckBox
     Friend WithEvents CheckBox_PacketSize As System.Windows.Forms.CheckBox
     Friend WithEvents CheckBox_Send_As_You_Type As System.Windows.Forms.CheckBox
     Friend WithEvents DataConverterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -1824,7 +1824,7 @@ Partial Class RS232_Terminal
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents fast_RX_Text As FastColoredTextBoxNS.FastColoredTextBox
     Friend WithEvents CheckBox_Echo_Sent_Data As System.Windows.Forms.CheckBox
-    Friend WithEvents SetingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents InterfaceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CheckBox_Carriage_Return As System.Windows.Forms.CheckBox
     Friend WithEvents CheckBox_Time_Stamp As System.Windows.Forms.CheckBox
@@ -1865,7 +1865,7 @@ Partial Class RS232_Terminal
     Friend WithEvents TextBox_Auto_Repeat As System.Windows.Forms.TextBox
     Friend WithEvents Label_Start_Byte_II As System.Windows.Forms.Label
     Friend WithEvents TextBox_StartPacket_Byte_II As System.Windows.Forms.TextBox
-    Friend WithEvents CheckBox_Strart_Byte_II As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_Start_Byte_II As System.Windows.Forms.CheckBox
     Friend WithEvents Label_Parser_Data_Format As System.Windows.Forms.Label
     Friend WithEvents ComboBox_Parser_Data_Format As System.Windows.Forms.ComboBox
     Friend WithEvents CheckBox_Enable_Auto_Response As System.Windows.Forms.CheckBox

@@ -117,7 +117,7 @@ Public Class RS232_Terminal
             End If
 
             ' With start byte II ticked, a start is the byte II that directly follows a byte I.
-            If CheckBox_Strart_Byte_II.Checked = True Then
+            If CheckBox_Start_Byte_II.Checked = True Then
                 start_byte_found = (received_flag = 1) And (read_Byte = start_parsing_byte_II)
                 received_flag = If(read_Byte = start_parsing_byte_I, 1, 0)
             Else
@@ -126,7 +126,7 @@ Public Class RS232_Terminal
 
 
             ' Parsing Unit
-            If (CheckBox_EnableDataFormatParser.Checked = True) And (CheckBox_Strart_Byte_I.Checked = True) And (CheckBox_PacketSize.Checked = True) Then
+            If (CheckBox_EnableDataFormatParser.Checked = True) And (CheckBox_Start_Byte_I.Checked = True) And (CheckBox_PacketSize.Checked = True) Then
                 ' With both start byte and packet size active, the first start byte arms the
                 ' packet. A start byte that comes while a packet is still armed breaks the line
                 ' and restarts the count.
@@ -146,7 +146,7 @@ Public Class RS232_Terminal
 
             ' With the start byte alone, every start byte begins a new line, whether or not a
             ' packet is already armed.
-            If (CheckBox_EnableDataFormatParser.Checked = True) And (CheckBox_Strart_Byte_I.Checked = True) And (CheckBox_PacketSize.Checked = False) Then
+            If (CheckBox_EnableDataFormatParser.Checked = True) And (CheckBox_Start_Byte_I.Checked = True) And (CheckBox_PacketSize.Checked = False) Then
                 If start_byte_found Then
 
                     RX_Text_new_line()
@@ -161,7 +161,7 @@ Public Class RS232_Terminal
             ' This runs after the start byte checks above, so the start byte itself is shown and
             ' counted as the first byte of its packet. For example, with size 4 and the stream S a
             ' b c d, S a b c make one line and d stays hidden until the next S.
-            If (CheckBox_EnableDataFormatParser.Checked = True) And (CheckBox_Strart_Byte_I.Checked = True) And (CheckBox_PacketSize.Checked = True) Then
+            If (CheckBox_EnableDataFormatParser.Checked = True) And (CheckBox_Start_Byte_I.Checked = True) And (CheckBox_PacketSize.Checked = True) Then
 
                 ' The count only advances while display is on, so turning display off pauses
                 ' packet counting instead of skipping ahead.
@@ -172,7 +172,7 @@ Public Class RS232_Terminal
 
                     ' Int floors the text, so "2.7" gives 2. A size of 0 or below ends a packet
                     ' after every byte. Non-numeric text makes the conversion throw.
-                    If char_per_line >= Int(TextBox_DataPacketLenght.Text) Then
+                    If char_per_line >= Int(TextBox_DataPacketLength.Text) Then
 
                         RX_Text_new_line()
                         RX_Text_append(" RX: ", style_RX_label)
@@ -191,7 +191,7 @@ Public Class RS232_Terminal
             ' Just When parser is enabled and Start Byte is unchecked
             'Just a packet size causes a line break
 
-            If (CheckBox_EnableDataFormatParser.Checked = True) And (CheckBox_Strart_Byte_I.Checked = False) And (CheckBox_PacketSize.Checked = True) Then
+            If (CheckBox_EnableDataFormatParser.Checked = True) And (CheckBox_Start_Byte_I.Checked = False) And (CheckBox_PacketSize.Checked = True) Then
 
                 ' There is no start byte here, so every byte counts and a header line is written
                 ' after each group of packet size bytes.
@@ -200,7 +200,7 @@ Public Class RS232_Terminal
 
                     RS232_WriteRX_Buffer_Text(read_Byte)
 
-                    If char_per_line >= Int(TextBox_DataPacketLenght.Text) Then
+                    If char_per_line >= Int(TextBox_DataPacketLength.Text) Then
 
                         RX_Text_new_line()
                         RX_Text_append(" RX: ", style_RX_label)
@@ -217,7 +217,7 @@ Public Class RS232_Terminal
 
             ' Bytes before the first start byte are hidden. This loop never clears
             ' start_token_found in this mode, so after the first start byte everything is shown.
-            If (CheckBox_EnableDataFormatParser.Checked = True) And (CheckBox_Strart_Byte_I.Checked = True) And (CheckBox_PacketSize.Checked = False) Then
+            If (CheckBox_EnableDataFormatParser.Checked = True) And (CheckBox_Start_Byte_I.Checked = True) And (CheckBox_PacketSize.Checked = False) Then
 
                 If (RS232_DisplayReadData_Check.Checked = True) And (start_token_found = True) Then
 
@@ -226,7 +226,7 @@ Public Class RS232_Terminal
                 End If
             End If
 
-            If (CheckBox_EnableDataFormatParser.Checked = True) And (CheckBox_Strart_Byte_I.Checked = False) And (CheckBox_PacketSize.Checked = False) Then
+            If (CheckBox_EnableDataFormatParser.Checked = True) And (CheckBox_Start_Byte_I.Checked = False) And (CheckBox_PacketSize.Checked = False) Then
 
                 If (RS232_DisplayReadData_Check.Checked = True) Then
 
@@ -828,7 +828,7 @@ Public Class RS232_Terminal
 
     End Sub
 
-    Private Sub SetingsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SetingsToolStripMenuItem.Click
+    Private Sub SettingsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SettingsToolStripMenuItem.Click
 
     End Sub
 
@@ -952,13 +952,13 @@ Public Class RS232_Terminal
     ''' <summary>
     ''' Start byte II can only follow a ticked start byte I.
     ''' </summary>
-    Private Sub CheckBox_Strart_Byte_I_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_Strart_Byte_I.CheckedChanged
+    Private Sub CheckBox_Start_Byte_I_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_Start_Byte_I.CheckedChanged
 
         Initialize_Parser()
-        CheckBox_Strart_Byte_II.Enabled = CheckBox_Strart_Byte_I.Checked
-        TextBox_StartPacket_Byte_II.Enabled = CheckBox_Strart_Byte_I.Checked
-        If CheckBox_Strart_Byte_I.Checked = False Then
-            CheckBox_Strart_Byte_II.Checked = False
+        CheckBox_Start_Byte_II.Enabled = CheckBox_Start_Byte_I.Checked
+        TextBox_StartPacket_Byte_II.Enabled = CheckBox_Start_Byte_I.Checked
+        If CheckBox_Start_Byte_I.Checked = False Then
+            CheckBox_Start_Byte_II.Checked = False
         End If
 
     End Sub

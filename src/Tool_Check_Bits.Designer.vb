@@ -76,7 +76,7 @@ Partial Class Tool_Check_Bits
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripSeparator()
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SettingsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.KeepTheWindowForntToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.KeepTheWindowFrontToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.GroupBox4 = New System.Windows.Forms.GroupBox()
@@ -602,18 +602,18 @@ Partial Class Tool_Check_Bits
         '
         'SettingsToolStripMenuItem
         '
-        Me.SettingsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.KeepTheWindowForntToolStripMenuItem})
+        Me.SettingsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.KeepTheWindowFrontToolStripMenuItem})
         Me.SettingsToolStripMenuItem.Name = "SettingsToolStripMenuItem"
         Me.SettingsToolStripMenuItem.Size = New System.Drawing.Size(61, 20)
         Me.SettingsToolStripMenuItem.Text = "&Settings"
         '
-        'KeepTheWindowForntToolStripMenuItem
+        'KeepTheWindowFrontToolStripMenuItem
         '
-        Me.KeepTheWindowForntToolStripMenuItem.Checked = True
-        Me.KeepTheWindowForntToolStripMenuItem.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.KeepTheWindowForntToolStripMenuItem.Name = "KeepTheWindowForntToolStripMenuItem"
-        Me.KeepTheWindowForntToolStripMenuItem.Size = New System.Drawing.Size(206, 22)
-        Me.KeepTheWindowForntToolStripMenuItem.Text = "&Keep the window on Top"
+        Me.KeepTheWindowFrontToolStripMenuItem.Checked = True
+        Me.KeepTheWindowFrontToolStripMenuItem.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.KeepTheWindowFrontToolStripMenuItem.Name = "KeepTheWindowFrontToolStripMenuItem"
+        Me.KeepTheWindowFrontToolStripMenuItem.Size = New System.Drawing.Size(206, 22)
+        Me.KeepTheWindowFrontToolStripMenuItem.Text = "&Keep the window on Top"
         '
         'GroupBox1
         '
@@ -798,7 +798,7 @@ Partial Class Tool_Check_Bits
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents SettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents KeepTheWindowForntToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KeepTheWindowFrontToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ImportSettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog

@@ -321,16 +321,16 @@ Public Class Tool_Check_Bits
 
     End Sub
 
-    Private Sub KeepTheWindowForntToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeepTheWindowForntToolStripMenuItem.Click
+    Private Sub KeepTheWindowFrontToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeepTheWindowFrontToolStripMenuItem.Click
 
         ' The menu item does not check itself on click, so this handler flips the state by hand.
         ' It starts checked, which matches the form's initial TopMost setting.
-        If KeepTheWindowForntToolStripMenuItem.Checked = True Then
-            KeepTheWindowForntToolStripMenuItem.Checked = False
+        If KeepTheWindowFrontToolStripMenuItem.Checked = True Then
+            KeepTheWindowFrontToolStripMenuItem.Checked = False
         Else
-            KeepTheWindowForntToolStripMenuItem.Checked = True
+            KeepTheWindowFrontToolStripMenuItem.Checked = True
         End If
-        Me.TopMost = KeepTheWindowForntToolStripMenuItem.Checked
+        Me.TopMost = KeepTheWindowFrontToolStripMenuItem.Checked
 
     End Sub
 

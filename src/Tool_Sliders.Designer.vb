@@ -23,10 +23,10 @@ Partial Class Tool_Sliders
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
-        Me.Slider_4_Lable = New System.Windows.Forms.Label()
-        Me.Slider_3_Lable = New System.Windows.Forms.Label()
-        Me.Slider_2_Lable = New System.Windows.Forms.Label()
-        Me.Slider_1_Lable = New System.Windows.Forms.Label()
+        Me.Slider_4_Label = New System.Windows.Forms.Label()
+        Me.Slider_3_Label = New System.Windows.Forms.Label()
+        Me.Slider_2_Label = New System.Windows.Forms.Label()
+        Me.Slider_1_Label = New System.Windows.Forms.Label()
         Me.Slider_4 = New System.Windows.Forms.TrackBar()
         Me.Slider_3 = New System.Windows.Forms.TrackBar()
         Me.Slider_2 = New System.Windows.Forms.TrackBar()
@@ -93,10 +93,10 @@ Partial Class Tool_Sliders
         '
         'GroupBox1
         '
-        Me.GroupBox1.Controls.Add(Me.Slider_4_Lable)
-        Me.GroupBox1.Controls.Add(Me.Slider_3_Lable)
-        Me.GroupBox1.Controls.Add(Me.Slider_2_Lable)
-        Me.GroupBox1.Controls.Add(Me.Slider_1_Lable)
+        Me.GroupBox1.Controls.Add(Me.Slider_4_Label)
+        Me.GroupBox1.Controls.Add(Me.Slider_3_Label)
+        Me.GroupBox1.Controls.Add(Me.Slider_2_Label)
+        Me.GroupBox1.Controls.Add(Me.Slider_1_Label)
         Me.GroupBox1.Controls.Add(Me.Slider_4)
         Me.GroupBox1.Controls.Add(Me.Slider_3)
         Me.GroupBox1.Controls.Add(Me.Slider_2)
@@ -113,53 +113,53 @@ Partial Class Tool_Sliders
         Me.GroupBox1.TabIndex = 0
         Me.GroupBox1.TabStop = False
         '
-        'Slider_4_Lable
+        'Slider_4_Label
         '
-        Me.Slider_4_Lable.AutoSize = True
-        Me.Slider_4_Lable.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.Slider_4_Lable.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Slider_4_Lable.ForeColor = System.Drawing.SystemColors.HotTrack
-        Me.Slider_4_Lable.Location = New System.Drawing.Point(351, 241)
-        Me.Slider_4_Lable.Name = "Slider_4_Lable"
-        Me.Slider_4_Lable.Size = New System.Drawing.Size(50, 13)
-        Me.Slider_4_Lable.TabIndex = 7
-        Me.Slider_4_Lable.Text = "Slider 4"
+        Me.Slider_4_Label.AutoSize = True
+        Me.Slider_4_Label.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Slider_4_Label.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Slider_4_Label.ForeColor = System.Drawing.SystemColors.HotTrack
+        Me.Slider_4_Label.Location = New System.Drawing.Point(351, 241)
+        Me.Slider_4_Label.Name = "Slider_4_Label"
+        Me.Slider_4_Label.Size = New System.Drawing.Size(50, 13)
+        Me.Slider_4_Label.TabIndex = 7
+        Me.Slider_4_Label.Text = "Slider 4"
         '
-        'Slider_3_Lable
+        'Slider_3_Label
         '
-        Me.Slider_3_Lable.AutoSize = True
-        Me.Slider_3_Lable.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.Slider_3_Lable.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Slider_3_Lable.ForeColor = System.Drawing.SystemColors.HotTrack
-        Me.Slider_3_Lable.Location = New System.Drawing.Point(245, 241)
-        Me.Slider_3_Lable.Name = "Slider_3_Lable"
-        Me.Slider_3_Lable.Size = New System.Drawing.Size(50, 13)
-        Me.Slider_3_Lable.TabIndex = 6
-        Me.Slider_3_Lable.Text = "Slider 3"
+        Me.Slider_3_Label.AutoSize = True
+        Me.Slider_3_Label.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Slider_3_Label.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Slider_3_Label.ForeColor = System.Drawing.SystemColors.HotTrack
+        Me.Slider_3_Label.Location = New System.Drawing.Point(245, 241)
+        Me.Slider_3_Label.Name = "Slider_3_Label"
+        Me.Slider_3_Label.Size = New System.Drawing.Size(50, 13)
+        Me.Slider_3_Label.TabIndex = 6
+        Me.Slider_3_Label.Text = "Slider 3"
         '
-        'Slider_2_Lable
+        'Slider_2_Label
         '
-        Me.Slider_2_Lable.AutoSize = True
-        Me.Slider_2_Lable.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.Slider_2_Lable.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Slider_2_Lable.ForeColor = System.Drawing.SystemColors.HotTrack
-        Me.Slider_2_Lable.Location = New System.Drawing.Point(137, 241)
-        Me.Slider_2_Lable.Name = "Slider_2_Lable"
-        Me.Slider_2_Lable.Size = New System.Drawing.Size(50, 13)
-        Me.Slider_2_Lable.TabIndex = 5
-        Me.Slider_2_Lable.Text = "Slider 2"
+        Me.Slider_2_Label.AutoSize = True
+        Me.Slider_2_Label.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Slider_2_Label.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Slider_2_Label.ForeColor = System.Drawing.SystemColors.HotTrack
+        Me.Slider_2_Label.Location = New System.Drawing.Point(137, 241)
+        Me.Slider_2_Label.Name = "Slider_2_Label"
+        Me.Slider_2_Label.Size = New System.Drawing.Size(50, 13)
+        Me.Slider_2_Label.TabIndex = 5
+        Me.Slider_2_Label.Text = "Slider 2"
         '
-        'Slider_1_Lable
+        'Slider_1_Label
         '
-        Me.Slider_1_Lable.AutoSize = True
-        Me.Slider_1_Lable.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.Slider_1_Lable.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Slider_1_Lable.ForeColor = System.Drawing.SystemColors.HotTrack
-        Me.Slider_1_Lable.Location = New System.Drawing.Point(31, 241)
-        Me.Slider_1_Lable.Name = "Slider_1_Lable"
-        Me.Slider_1_Lable.Size = New System.Drawing.Size(50, 13)
-        Me.Slider_1_Lable.TabIndex = 4
-        Me.Slider_1_Lable.Text = "Slider 1"
+        Me.Slider_1_Label.AutoSize = True
+        Me.Slider_1_Label.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Slider_1_Label.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Slider_1_Label.ForeColor = System.Drawing.SystemColors.HotTrack
+        Me.Slider_1_Label.Location = New System.Drawing.Point(31, 241)
+        Me.Slider_1_Label.Name = "Slider_1_Label"
+        Me.Slider_1_Label.Size = New System.Drawing.Size(50, 13)
+        Me.Slider_1_Label.TabIndex = 4
+        Me.Slider_1_Label.Text = "Slider 1"
         '
         'Slider_4
         '
@@ -752,10 +752,10 @@ Partial Class Tool_Sliders
     Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents KeepTheWindowOnTopToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents Slider_4_Lable As System.Windows.Forms.Label
-    Friend WithEvents Slider_3_Lable As System.Windows.Forms.Label
-    Friend WithEvents Slider_2_Lable As System.Windows.Forms.Label
-    Friend WithEvents Slider_1_Lable As System.Windows.Forms.Label
+    Friend WithEvents Slider_4_Label As System.Windows.Forms.Label
+    Friend WithEvents Slider_3_Label As System.Windows.Forms.Label
+    Friend WithEvents Slider_2_Label As System.Windows.Forms.Label
+    Friend WithEvents Slider_1_Label As System.Windows.Forms.Label
     Friend WithEvents Slider_4_TextBox As System.Windows.Forms.TextBox
     Friend WithEvents Slider_3_TextBox As System.Windows.Forms.TextBox
     Friend WithEvents Slider_2_TextBox As System.Windows.Forms.TextBox

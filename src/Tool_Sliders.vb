@@ -419,61 +419,61 @@ Public Class Tool_Sliders
     ''' Clicking a slider's name swaps the label for an edit box holding the same text. Only Enter
     ''' in that box swaps back and keeps the new name.
     ''' </summary>
-    Private Sub Label14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Slider_1_Lable.Click
+    Private Sub Label14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Slider_1_Label.Click
         Slider_1_TextBox.Visible = True
-        Slider_1_Lable.Visible = False
-        Slider_1_TextBox.Text = Slider_1_Lable.Text
+        Slider_1_Label.Visible = False
+        Slider_1_TextBox.Text = Slider_1_Label.Text
     End Sub
 
     Private Sub Slider_1_TextBox_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Slider_1_TextBox.KeyPress
         ' Other keys, and leaving the box, keep the edit box shown and the label hidden.
         If e.KeyChar = ChrW(Keys.Enter) Then
             Slider_1_TextBox.Visible = False
-            Slider_1_Lable.Visible = True
-            Slider_1_Lable.Text = Slider_1_TextBox.Text
+            Slider_1_Label.Visible = True
+            Slider_1_Label.Text = Slider_1_TextBox.Text
         End If
     End Sub
 
-    Private Sub Slider_2_Lable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Slider_2_Lable.Click
+    Private Sub Slider_2_Label_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Slider_2_Label.Click
         Slider_2_TextBox.Visible = True
-        Slider_2_Lable.Visible = False
-        Slider_2_TextBox.Text = Slider_2_Lable.Text
+        Slider_2_Label.Visible = False
+        Slider_2_TextBox.Text = Slider_2_Label.Text
     End Sub
 
     Private Sub Slider_2_TextBox_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Slider_2_TextBox.KeyPress
         If e.KeyChar = ChrW(Keys.Enter) Then
             Slider_2_TextBox.Visible = False
-            Slider_2_Lable.Visible = True
-            Slider_2_Lable.Text = Slider_2_TextBox.Text
+            Slider_2_Label.Visible = True
+            Slider_2_Label.Text = Slider_2_TextBox.Text
         End If
     End Sub
 
-    Private Sub Slider_3_Lable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Slider_3_Lable.Click
+    Private Sub Slider_3_Label_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Slider_3_Label.Click
         Slider_3_TextBox.Visible = True
-        Slider_3_Lable.Visible = False
-        Slider_3_TextBox.Text = Slider_3_Lable.Text
+        Slider_3_Label.Visible = False
+        Slider_3_TextBox.Text = Slider_3_Label.Text
     End Sub
 
     Private Sub Slider_3_TextBox_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Slider_3_TextBox.KeyPress
         If e.KeyChar = ChrW(Keys.Enter) Then
             Slider_3_TextBox.Visible = False
-            Slider_3_Lable.Visible = True
-            Slider_3_Lable.Text = Slider_3_TextBox.Text
+            Slider_3_Label.Visible = True
+            Slider_3_Label.Text = Slider_3_TextBox.Text
         End If
     End Sub
 
 
-    Private Sub Slider_4_Lable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Slider_4_Lable.Click
+    Private Sub Slider_4_Label_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Slider_4_Label.Click
         Slider_4_TextBox.Visible = True
-        Slider_4_Lable.Visible = False
-        Slider_4_TextBox.Text = Slider_4_Lable.Text
+        Slider_4_Label.Visible = False
+        Slider_4_TextBox.Text = Slider_4_Label.Text
     End Sub
 
     Private Sub Slider_4_TextBox_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Slider_4_TextBox.KeyPress
         If e.KeyChar = ChrW(Keys.Enter) Then
             Slider_4_TextBox.Visible = False
-            Slider_4_Lable.Visible = True
-            Slider_4_Lable.Text = Slider_4_TextBox.Text
+            Slider_4_Label.Visible = True
+            Slider_4_Label.Text = Slider_4_TextBox.Text
         End If
     End Sub
 
@@ -493,10 +493,10 @@ Public Class Tool_Sliders
                 ' from the last line.
                 macro_file_imported_write_format = Trim(LineInput(1))
 
-                Slider_1_Lable.Text = Trim(LineInput(1))
-                Slider_2_Lable.Text = Trim(LineInput(1))
-                Slider_3_Lable.Text = Trim(LineInput(1))
-                Slider_4_Lable.Text = Trim(LineInput(1))
+                Slider_1_Label.Text = Trim(LineInput(1))
+                Slider_2_Label.Text = Trim(LineInput(1))
+                Slider_3_Label.Text = Trim(LineInput(1))
+                Slider_4_Label.Text = Trim(LineInput(1))
 
                 ' Max is assigned before Min so that the Min handler checks the file's Min against
                 ' the new Max. If the file's Max is below the current Min, the Max handler resets
@@ -602,10 +602,10 @@ Public Class Tool_Sliders
             ' From here on the order must match the import exactly: 4 names, then Max, Min and
             ' Enable for each slider, then prefix flag, prefix text, index flag, append flag,
             ' offset and write format.
-            PrintLine(1, Trim(Slider_1_Lable.Text))
-            PrintLine(1, Trim(Slider_2_Lable.Text))
-            PrintLine(1, Trim(Slider_3_Lable.Text))
-            PrintLine(1, Trim(Slider_4_Lable.Text))
+            PrintLine(1, Trim(Slider_1_Label.Text))
+            PrintLine(1, Trim(Slider_2_Label.Text))
+            PrintLine(1, Trim(Slider_3_Label.Text))
+            PrintLine(1, Trim(Slider_4_Label.Text))
 
             PrintLine(1, Trim(TextBox_Slider_1_Max.Text))
             PrintLine(1, Trim(TextBox_Slider_1_Min.Text))

@@ -185,15 +185,15 @@ Module procedure_Import_Export_Settings
 
                PrintLine(1, PACKET_SIZE_CHECK_C & " : " & Str(.CheckBox_PacketSize.Checked))
                PrintLine(1, PACKET_SIZE_ENABLE_C & " : " & Str(.CheckBox_PacketSize.Enabled))
-               PrintLine(1, DATA_PACKET_LENGTH_C & " : " & .TextBox_DataPacketLenght.Text)
+               PrintLine(1, DATA_PACKET_LENGTH_C & " : " & .TextBox_DataPacketLength.Text)
 
-               PrintLine(1, START_BYTE_A_CHECK_C & " : " & Str(.CheckBox_Strart_Byte_I.Checked))
-               PrintLine(1, START_BYTE_A_ENABLE_C & " : " & Str(.CheckBox_Strart_Byte_I.Enabled))
+               PrintLine(1, START_BYTE_A_CHECK_C & " : " & Str(.CheckBox_Start_Byte_I.Checked))
+               PrintLine(1, START_BYTE_A_ENABLE_C & " : " & Str(.CheckBox_Start_Byte_I.Enabled))
 
                PrintLine(1, DATA_PACKET_START_BYTE_A_C & " : " & .TextBox_StartPacket_Byte_I.Text)
 
-               PrintLine(1, START_BYTE_B_CHECK_C & " : " & Str(.CheckBox_Strart_Byte_II.Checked))
-               PrintLine(1, START_BYTE_B_ENABLE_C & " : " & Str(.CheckBox_Strart_Byte_II.Enabled))
+               PrintLine(1, START_BYTE_B_CHECK_C & " : " & Str(.CheckBox_Start_Byte_II.Checked))
+               PrintLine(1, START_BYTE_B_ENABLE_C & " : " & Str(.CheckBox_Start_Byte_II.Enabled))
 
                PrintLine(1, DATA_PACKET_START_BYTE_B_C & " : " & .TextBox_StartPacket_Byte_II.Text)
 
@@ -572,22 +572,22 @@ Module procedure_Import_Export_Settings
             End If
          End If
          If (parameter_type = DATA_PACKET_LENGTH_C) Then
-            .TextBox_DataPacketLenght.Text = parameter_value
+            .TextBox_DataPacketLength.Text = parameter_value
          End If
 
 
          If (parameter_type = START_BYTE_A_CHECK_C) Then
             If (parameter_value = "True") Then
-               .CheckBox_Strart_Byte_I.Checked = True
+               .CheckBox_Start_Byte_I.Checked = True
             Else
-               .CheckBox_Strart_Byte_I.Checked = False
+               .CheckBox_Start_Byte_I.Checked = False
             End If
          End If
          If (parameter_type = START_BYTE_A_ENABLE_C) Then
             If (parameter_value = "True") Then
-               .CheckBox_Strart_Byte_I.Enabled = True
+               .CheckBox_Start_Byte_I.Enabled = True
             Else
-               .CheckBox_Strart_Byte_I.Enabled = False
+               .CheckBox_Start_Byte_I.Enabled = False
             End If
          End If
 
@@ -597,16 +597,16 @@ Module procedure_Import_Export_Settings
 
          If (parameter_type = START_BYTE_B_CHECK_C) Then
             If (parameter_value = "True") Then
-               .CheckBox_Strart_Byte_II.Checked = True
+               .CheckBox_Start_Byte_II.Checked = True
             Else
-               .CheckBox_Strart_Byte_II.Checked = False
+               .CheckBox_Start_Byte_II.Checked = False
             End If
          End If
          If (parameter_type = START_BYTE_B_ENABLE_C) Then
             If (parameter_value = "True") Then
-               .CheckBox_Strart_Byte_II.Enabled = True
+               .CheckBox_Start_Byte_II.Enabled = True
             Else
-               .CheckBox_Strart_Byte_II.Enabled = False
+               .CheckBox_Start_Byte_II.Enabled = False
             End If
          End If
 

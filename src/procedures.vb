@@ -461,24 +461,24 @@ Module procedures
 
     Sub ParsingOptions_Enable()
         With RS232_Terminal
-            .TextBox_DataPacketLenght.Enabled = True
+            .TextBox_DataPacketLength.Enabled = True
             .TextBox_StartPacket_Byte.Enabled = True
             .Label_Packet_Size.Enabled = True
             .Label_Start_Byte.Enabled = True
             .CheckBox_PacketSize.Enabled = True
-            .CheckBox_Strart_Byte.Enabled = True
+            .CheckBox_Start_Byte.Enabled = True
         End With
     End Sub
 
 
     Sub ParsingOptions_Disable()
         With RS232_Terminal
-            .TextBox_DataPacketLenght.Enabled = False
+            .TextBox_DataPacketLength.Enabled = False
             .TextBox_StartPacket_Byte.Enabled = False
             .Label_Packet_Size.Enabled = False
             .Label_Start_Byte.Enabled = False
             .CheckBox_PacketSize.Enabled = False
-            .CheckBox_Strart_Byte.Enabled = False
+            .CheckBox_Start_Byte.Enabled = False
         End With
     End Sub
 
@@ -503,7 +503,7 @@ Module procedures
         Dim line As String
         Try
             With RS232_Terminal
-                LogFileViewer.RichTextBox_LogFileViwer.Text = ""
+                LogFileViewer.RichTextBox_LogFileViewer.Text = ""
                 ' Cleared so that a cancelled dialog leaves the name empty and nothing is read.
                 .OpenFileDialog1.FileName = ""
                 .OpenFileDialog1.Filter = "Log File (*.log)|*.log| All Files (*.*)|*.*"
@@ -513,7 +513,7 @@ Module procedures
                     While Not EOF(1)
                         line = LineInput(1)
                         ' LineInput strips line endings, so CrLf is added back after each line.
-                        LogFileViewer.RichTextBox_LogFileViwer.Text = LogFileViewer.RichTextBox_LogFileViwer.Text + line + ControlChars.CrLf
+                        LogFileViewer.RichTextBox_LogFileViewer.Text = LogFileViewer.RichTextBox_LogFileViewer.Text + line + ControlChars.CrLf
                     End While
 
                     LogFileViewer.Show()

@@ -606,16 +606,16 @@ Module procedures_generic
 
     Public Sub ParsingOptions_Enable()
         With RS232_Terminal
-            .TextBox_DataPacketLenght.Enabled = True
+            .TextBox_DataPacketLength.Enabled = True
             .TextBox_StartPacket_Byte_I.Enabled = True
             .Label_Packet_Size.Enabled = True
             .Label_Start_Byte_I.Enabled = True
             .CheckBox_PacketSize.Enabled = True
-            .CheckBox_Strart_Byte_I.Enabled = True
+            .CheckBox_Start_Byte_I.Enabled = True
             ' Echo of sent data is switched off while parsing is enabled.
             .CheckBox_Echo_Sent_Data.Enabled = False
             .CheckBox_Echo_Sent_Data.Checked = False
-            .CheckBox_Strart_Byte_II.Enabled = False
+            .CheckBox_Start_Byte_II.Enabled = False
             .Label_Start_Byte_II.Enabled = True
             .TextBox_StartPacket_Byte_II.Enabled = False
             .ComboBox_Parser_Data_Format.Enabled = True
@@ -625,22 +625,22 @@ Module procedures_generic
 
     Public Sub ParsingOptions_Disable()
         With RS232_Terminal
-            .TextBox_DataPacketLenght.Enabled = False
+            .TextBox_DataPacketLength.Enabled = False
             .TextBox_StartPacket_Byte_I.Enabled = False
             .Label_Packet_Size.Enabled = False
             .Label_Start_Byte_I.Enabled = False
             .CheckBox_PacketSize.Enabled = False
-            .CheckBox_Strart_Byte_I.Enabled = False
+            .CheckBox_Start_Byte_I.Enabled = False
             .CheckBox_Echo_Sent_Data.Enabled = True
             .Label_Start_Byte_II.Enabled = False
             .TextBox_StartPacket_Byte_II.Enabled = False
-            .CheckBox_Strart_Byte_II.Enabled = False
+            .CheckBox_Start_Byte_II.Enabled = False
             ' Unchecking as well as disabling keeps a greyed-out option from staying active; echo
             ' is re-enabled but left unchecked.
             .CheckBox_PacketSize.Checked = False
-            .CheckBox_Strart_Byte_I.Checked = False
+            .CheckBox_Start_Byte_I.Checked = False
             .CheckBox_Echo_Sent_Data.Checked = False
-            .CheckBox_Strart_Byte_II.Checked = False
+            .CheckBox_Start_Byte_II.Checked = False
             .ComboBox_Parser_Data_Format.Enabled = False
             .Label_Parser_Data_Format.Enabled = False
         End With
@@ -684,7 +684,7 @@ Module procedures_generic
 
                 Dim LineOfText As String
                 ' Cleared first so a second open does not append to the previous log.
-                LogFileViewer.RichTextBox_LogFileViwer.Text = ""
+                LogFileViewer.RichTextBox_LogFileViewer.Text = ""
 
                 .OpenFileDialog1.FileName = ""
                 .OpenFileDialog1.Filter = ("Log File (*.log)|*.log |Text File (*.txt)|*.txt |Reach Text File (*.rtf)|*.rtf |All Files (*.*)|*.*")
@@ -697,7 +697,7 @@ Module procedures_generic
                     Do Until EOF(1)
                         LineOfText = LineInput(1)
                         ' Lines are re-joined with CR LF, since LineInput strips the line ending.
-                        LogFileViewer.RichTextBox_LogFileViwer.Text += LineOfText + vbCrLf
+                        LogFileViewer.RichTextBox_LogFileViewer.Text += LineOfText + vbCrLf
                     Loop
                     LogFileViewer.Show()
 

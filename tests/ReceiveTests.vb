@@ -67,11 +67,11 @@ Public Class ReceiveTests
                    Dim main = Terminal.Start_Open()
                    main.RadioButton_ASCII_Read_Format.Checked = True
                    main.CheckBox_EnableDataFormatParser.Checked = True
-                   Assert.False(main.CheckBox_Strart_Byte_II.Enabled)
+                   Assert.False(main.CheckBox_Start_Byte_II.Enabled)
                    main.ComboBox_Parser_Data_Format.Text = "Hexadecimal"
                    main.TextBox_StartPacket_Byte_I.Text = "53"
-                   main.CheckBox_Strart_Byte_I.Checked = True
-                   Assert.True(main.CheckBox_Strart_Byte_II.Enabled)
+                   main.CheckBox_Start_Byte_I.Checked = True
+                   Assert.True(main.CheckBox_Start_Byte_II.Enabled)
                    RS232_Terminal.RS232_Clear_RX_Buffer()
                    Terminal.Send_From_Far(AscW("x"), AscW("S"), AscW("a"), AscW("S"), AscW("b"))
                    Assert.Equal({"", " S a", " S b"}, main.fast_RX_Text.Text.Replace(vbCr, "").Split(CChar(vbLf)))
@@ -80,18 +80,18 @@ Public Class ReceiveTests
                    main.ComboBox_Parser_Data_Format.Text = "ASCII"
                    main.TextBox_StartPacket_Byte_I.Text = "S"
                    main.TextBox_StartPacket_Byte_II.Text = "T"
-                   main.CheckBox_Strart_Byte_II.Checked = True
+                   main.CheckBox_Start_Byte_II.Checked = True
                    RS232_Terminal.RS232_Clear_RX_Buffer()
                    Terminal.Send_From_Far(AscW("S"), AscW("a"), AscW("S"), AscW("T"), AscW("b"))
                    Assert.Equal({"", " T b"}, main.fast_RX_Text.Text.Replace(vbCr, "").Split(CChar(vbLf)))
-                   main.CheckBox_Strart_Byte_I.Checked = False
-                   Assert.False(main.CheckBox_Strart_Byte_II.Checked)
+                   main.CheckBox_Start_Byte_I.Checked = False
+                   Assert.False(main.CheckBox_Start_Byte_II.Checked)
 
                    ' Packet size alone: a header line after each full packet, and the auto response.
                    main.RadioButton_ASCII_Write_Format.Checked = True
                    main.CheckBox_Enable_Auto_Response.Checked = True
                    main.TextBox_Auto_Response.Text = "OK"
-                   main.TextBox_DataPacketLenght.Text = "2"
+                   main.TextBox_DataPacketLength.Text = "2"
                    main.CheckBox_PacketSize.Checked = True
                    RS232_Terminal.RS232_Clear_RX_Buffer()
                    Terminal.Send_From_Far(AscW("a"), AscW("b"), AscW("c"))

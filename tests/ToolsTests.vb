@@ -125,10 +125,10 @@ Public Class ToolsTests
                    Assert.Contains("not compatible with HEX", UI.Messages(UI.Messages.Count - 1))
 
                    Dim slider_file As String = Path.Combine(UI.Folder, Guid.NewGuid().ToString("N") & ".sld")
-                   sliders.Slider_1_Lable.Text = "Speed"
+                   sliders.Slider_1_Label.Text = "Speed"
                    UI.Answer(UI.Pick_File(sliders.SaveFileDialog1, slider_file))
                    sliders.ExportSettingsToolStripMenuItem.PerformClick()
-                   sliders.Slider_1_Lable.Text = "Slider 1"
+                   sliders.Slider_1_Label.Text = "Slider 1"
                    sliders.TextBox_Slider_1_Max.Text = "100"
                    UI.Answer(UI.Cancel_File(sliders.SaveFileDialog1))
                    sliders.ExportSettingsToolStripMenuItem.PerformClick()
@@ -138,7 +138,7 @@ Public Class ToolsTests
                    sliders.ImportSettingsToolStripMenuItem.PerformClick()
                    UI.Answer(UI.Pick_File(sliders.OpenFileDialog1, slider_file))
                    sliders.ImportSettingsToolStripMenuItem.PerformClick()
-                   Assert.Equal("Speed", sliders.Slider_1_Lable.Text)
+                   Assert.Equal("Speed", sliders.Slider_1_Label.Text)
                    Assert.Equal("255", sliders.TextBox_Slider_1_Max.Text)
                    sliders.Close()
                    Terminal.Stop()
@@ -237,7 +237,7 @@ Public Class ToolsTests
                    Assert.Equal(" A B C", File.ReadAllText(log_file).TrimEnd())
                    UI.Answer(UI.Pick_File(main.OpenFileDialog1, log_file))
                    main.OpenLogDataToolStripMenuItem.PerformClick()
-                   Assert.Contains(" A B C", MyProject.Forms.LogFileViewer.RichTextBox_LogFileViwer.Text)
+                   Assert.Contains(" A B C", MyProject.Forms.LogFileViewer.RichTextBox_LogFileViewer.Text)
                    MyProject.Forms.LogFileViewer.Close()
 
                    Dim about As String = ""
