@@ -46,9 +46,9 @@ Partial Class Interface_Settings
         Me.CheckBox_Show_Line_Numbers = New System.Windows.Forms.CheckBox()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.TextBox_Settings_File = New System.Windows.Forms.TextBox()
-        Me.Button1 = New System.Windows.Forms.Button()
-        Me.Button2 = New System.Windows.Forms.Button()
-        Me.Button3 = New System.Windows.Forms.Button()
+        Me.Button_Cancel = New System.Windows.Forms.Button()
+        Me.Button_Apply = New System.Windows.Forms.Button()
+        Me.Button_OK = New System.Windows.Forms.Button()
         Me.TabControl1.SuspendLayout()
         Me.TabPage1.SuspendLayout()
         Me.GroupBox_Font.SuspendLayout()
@@ -303,41 +303,41 @@ Partial Class Interface_Settings
         Me.TextBox_Settings_File.Size = New System.Drawing.Size(225, 22)
         Me.TextBox_Settings_File.TabIndex = 7
         '
-        'Button1
+        'Button_Cancel
         '
-        Me.Button1.Location = New System.Drawing.Point(278, 256)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(84, 29)
-        Me.Button1.TabIndex = 1
-        Me.Button1.Text = "&Cancel"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.Button_Cancel.Location = New System.Drawing.Point(278, 256)
+        Me.Button_Cancel.Name = "Button_Cancel"
+        Me.Button_Cancel.Size = New System.Drawing.Size(84, 29)
+        Me.Button_Cancel.TabIndex = 1
+        Me.Button_Cancel.Text = "&Cancel"
+        Me.Button_Cancel.UseVisualStyleBackColor = True
         '
-        'Button2
+        'Button_Apply
         '
-        Me.Button2.Location = New System.Drawing.Point(96, 257)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(74, 28)
-        Me.Button2.TabIndex = 2
-        Me.Button2.Text = "&Apply"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.Button_Apply.Location = New System.Drawing.Point(96, 257)
+        Me.Button_Apply.Name = "Button_Apply"
+        Me.Button_Apply.Size = New System.Drawing.Size(74, 28)
+        Me.Button_Apply.TabIndex = 2
+        Me.Button_Apply.Text = "&Apply"
+        Me.Button_Apply.UseVisualStyleBackColor = True
         '
-        'Button3
+        'Button_OK
         '
-        Me.Button3.Location = New System.Drawing.Point(188, 256)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(74, 28)
-        Me.Button3.TabIndex = 3
-        Me.Button3.Text = "&OK"
-        Me.Button3.UseVisualStyleBackColor = True
+        Me.Button_OK.Location = New System.Drawing.Point(188, 256)
+        Me.Button_OK.Name = "Button_OK"
+        Me.Button_OK.Size = New System.Drawing.Size(74, 28)
+        Me.Button_OK.TabIndex = 3
+        Me.Button_OK.Text = "&OK"
+        Me.Button_OK.UseVisualStyleBackColor = True
         '
         'Interface_Settings
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 16.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(376, 293)
-        Me.Controls.Add(Me.Button3)
-        Me.Controls.Add(Me.Button2)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.Button_OK)
+        Me.Controls.Add(Me.Button_Apply)
+        Me.Controls.Add(Me.Button_Cancel)
         Me.Controls.Add(Me.TabControl1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
@@ -361,8 +361,8 @@ Partial Class Interface_Settings
     Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
     Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
     Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button_Cancel As System.Windows.Forms.Button
+    Friend WithEvents Button_Apply As System.Windows.Forms.Button
     Friend WithEvents GroupBox_Font As System.Windows.Forms.GroupBox
     Friend WithEvents ComboBox_TX_Color As System.Windows.Forms.ComboBox
     Friend WithEvents Label9 As System.Windows.Forms.Label
@@ -375,7 +375,7 @@ Partial Class Interface_Settings
     Friend WithEvents ComboBox_Font_Size As System.Windows.Forms.ComboBox
     Friend WithEvents Label10 As System.Windows.Forms.Label
     Friend WithEvents ComboBox_BackColor As System.Windows.Forms.ComboBox
-    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button_OK As System.Windows.Forms.Button
     Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
     Friend WithEvents CheckBox_Request_License_Agreement As System.Windows.Forms.CheckBox
     Friend WithEvents CheckBox_License_Accepted As System.Windows.Forms.CheckBox

@@ -3,7 +3,7 @@
 ''' </summary>
 Public Class Interface_Settings
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button_Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Cancel.Click
         ' Aborts all modifications and closes the window
         Me.Close()
     End Sub
@@ -33,7 +33,7 @@ Public Class Interface_Settings
 
     End Sub
 
-    Private Sub ComboBox1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ComboBox_BackColor.KeyPress
+    Private Sub ComboBox_BackColor_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ComboBox_BackColor.KeyPress
         e.Handled = True
 
     End Sub
@@ -63,13 +63,13 @@ Public Class Interface_Settings
         ComboBox_Font_Size.Text = Str(configuration_font_size)
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub Button_Apply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Apply.Click
         ' Apply leaves the window open, so it can be pressed again after more changes.
         procedures_generic.Initialize_Interface_Settings()
 
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+    Private Sub Button_OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_OK.Click
         ' Same call as Apply, made before Close so it runs while the window is still open.
         procedures_generic.Initialize_Interface_Settings()
         Me.Close()

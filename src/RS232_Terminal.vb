@@ -90,7 +90,7 @@ Public Class RS232_Terminal
     ''' receive box. Only the BytesToRead count taken at entry is read, so bytes that arrive during
     ''' the loop are left for the next DataReceived event.
     ''' </summary>
-    Private Sub Thread_ProgressBar1_Safe()
+    Private Sub Data_Received_Handler()
 
 
         Dim i As Integer
@@ -260,7 +260,7 @@ Public Class RS232_Terminal
         ' DataReceived is raised off the UI thread, and the controls may only be touched on the UI
         ' thread. Invoke is synchronous, so the port's event thread waits until the batch is
         ' drawn.
-        Me.Invoke(New EventHandler(AddressOf Thread_ProgressBar1_Safe))
+        Me.Invoke(New EventHandler(AddressOf Data_Received_Handler))
 
     End Sub
 
@@ -477,13 +477,13 @@ Public Class RS232_Terminal
 
     End Sub
 
-    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton_ClosePort.Click
+    Private Sub ToolStripButton_ClosePort_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton_ClosePort.Click
 
         RS232_ClosePort()
 
     End Sub
 
-    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton_OpenPort.Click
+    Private Sub ToolStripButton_OpenPort_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton_OpenPort.Click
 
         RS232_OpenPort()
 
@@ -798,7 +798,7 @@ Public Class RS232_Terminal
     ''' Typing into the receive box is blocked, while text appended by code still goes in. In
     ''' terminal mode each typed key is sent instead; the echo option decides what is shown.
     ''' </summary>
-    Private Sub Text_RX_Message_KeyPress1(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles fast_RX_Text.KeyPress
+    Private Sub fast_RX_Text_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles fast_RX_Text.KeyPress
 
         If ToolStripMenuItem_Terminal_Mode.Checked = True Then
             RS232_SendMessage(e.KeyChar)
@@ -808,7 +808,7 @@ Public Class RS232_Terminal
 
     End Sub
 
-    Private Sub Text_RX_Message_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fast_RX_Text.TextChanged
+    Private Sub fast_RX_Text_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fast_RX_Text.TextChanged
 
         ' Trim keeps Clear and Save disabled while the box holds only whitespace.
         If Trim(fast_RX_Text.Text) <> "" Then
@@ -866,7 +866,7 @@ Public Class RS232_Terminal
 
     End Sub
 
-    Private Sub ClearCounterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearCountersToolStripMenuItem.Click
+    Private Sub ClearCountersToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearCountersToolStripMenuItem.Click
 
         Initialize_Statistics()
     End Sub

@@ -78,7 +78,7 @@ Partial Class Tool_Check_Bits
         Me.SettingsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.KeepTheWindowFrontToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.Button_Send = New System.Windows.Forms.Button()
         Me.GroupBox4 = New System.Windows.Forms.GroupBox()
         Me.CheckBox_send_on_data_change = New System.Windows.Forms.CheckBox()
         Me.CheckBox_Prepend_Data = New System.Windows.Forms.CheckBox()
@@ -617,21 +617,21 @@ Partial Class Tool_Check_Bits
         '
         'GroupBox1
         '
-        Me.GroupBox1.Controls.Add(Me.Button1)
+        Me.GroupBox1.Controls.Add(Me.Button_Send)
         Me.GroupBox1.Location = New System.Drawing.Point(4, 406)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(379, 44)
         Me.GroupBox1.TabIndex = 3
         Me.GroupBox1.TabStop = False
         '
-        'Button1
+        'Button_Send
         '
-        Me.Button1.Location = New System.Drawing.Point(293, 13)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(75, 23)
-        Me.Button1.TabIndex = 0
-        Me.Button1.Text = "&Send"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.Button_Send.Location = New System.Drawing.Point(293, 13)
+        Me.Button_Send.Name = "Button_Send"
+        Me.Button_Send.Size = New System.Drawing.Size(75, 23)
+        Me.Button_Send.TabIndex = 0
+        Me.Button_Send.Text = "&Send"
+        Me.Button_Send.UseVisualStyleBackColor = True
         '
         'GroupBox4
         '
@@ -796,7 +796,7 @@ Partial Class Tool_Check_Bits
     Friend WithEvents ClearBitsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button_Send As System.Windows.Forms.Button
     Friend WithEvents SettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents KeepTheWindowFrontToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

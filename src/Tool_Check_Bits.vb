@@ -28,7 +28,7 @@ Public Class Tool_Check_Bits
 
     End Sub
 
-    Private Sub Tool_Check_Bit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub Tool_Check_Bits_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
         If (write_data_format) <> "HEX" Then
             MsgBox("Check Bits Tool only supports HEX format, while you are using " + write_data_format + " write data format. Write data format will be changed to HEX format.", MsgBoxStyle.Information)
@@ -209,7 +209,7 @@ Public Class Tool_Check_Bits
 
     End Sub
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button_Send_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Send.Click
 
         send_check_data()
 

@@ -36,7 +36,7 @@ Partial Class Tool_Data_Converter
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.Button_Add_to_Send_Text = New System.Windows.Forms.Button()
         Me.SettingsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.KeepTheWindowOnTopToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.GroupBox1.SuspendLayout()
@@ -210,14 +210,14 @@ Partial Class Tool_Data_Converter
         Me.ExitToolStripMenuItem.Size = New System.Drawing.Size(92, 22)
         Me.ExitToolStripMenuItem.Text = "&Exit"
         '
-        'Button1
+        'Button_Add_to_Send_Text
         '
-        Me.Button1.Location = New System.Drawing.Point(11, 201)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(286, 23)
-        Me.Button1.TabIndex = 8
-        Me.Button1.Text = "&Add to Send Text"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.Button_Add_to_Send_Text.Location = New System.Drawing.Point(11, 201)
+        Me.Button_Add_to_Send_Text.Name = "Button_Add_to_Send_Text"
+        Me.Button_Add_to_Send_Text.Size = New System.Drawing.Size(286, 23)
+        Me.Button_Add_to_Send_Text.TabIndex = 8
+        Me.Button_Add_to_Send_Text.Text = "&Add to Send Text"
+        Me.Button_Add_to_Send_Text.UseVisualStyleBackColor = True
         '
         'SettingsToolStripMenuItem
         '
@@ -239,7 +239,7 @@ Partial Class Tool_Data_Converter
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(305, 229)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.Button_Add_to_Send_Text)
         Me.Controls.Add(Me.GroupBox3)
         Me.Controls.Add(Me.GroupBox2)
         Me.Controls.Add(Me.GroupBox1)
@@ -278,7 +278,7 @@ Partial Class Tool_Data_Converter
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button_Add_to_Send_Text As System.Windows.Forms.Button
     Friend WithEvents SettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents KeepTheWindowOnTopToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 End Class

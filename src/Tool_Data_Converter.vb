@@ -47,29 +47,29 @@ Public Class Tool_Data_Converter
     End Sub
 
     Private Sub InputData_Text_TextChanged(sender As System.Object, e As System.EventArgs) Handles InputData_Text.TextChanged
-        DataConversertion()
+        DataConversion()
     End Sub
 
     Private Sub Output_Int_RadioButton_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles Output_Int_RadioButton.CheckedChanged
-        DataConversertion()
+        DataConversion()
         InputData_Text.Focus()
         OutputData_Text.CharacterCasing = CharacterCasing.Normal
     End Sub
 
     Private Sub Output_ASCII_RadioButton_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles Output_ASCII_RadioButton.CheckedChanged
-        DataConversertion()
+        DataConversion()
         InputData_Text.Focus()
         OutputData_Text.CharacterCasing = CharacterCasing.Normal
     End Sub
 
     Private Sub Output_HEX_RadioButton_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles Output_HEX_RadioButton.CheckedChanged
-        DataConversertion()
+        DataConversion()
         InputData_Text.Focus()
         OutputData_Text.CharacterCasing = CharacterCasing.Upper
     End Sub
 
     Private Sub Input_Int_RadioButton_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles Input_Int_RadioButton.CheckedChanged
-        DataConversertion()
+        DataConversion()
         ' Old text is cleared because it would be read in the new input format. Clearing fires
         ' TextChanged, which converts again.
         InputData_Text.Text = ""
@@ -78,14 +78,14 @@ Public Class Tool_Data_Converter
     End Sub
 
     Private Sub Input_ASCII_RadioButton_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles Input_ASCII_RadioButton.CheckedChanged
-        DataConversertion()
+        DataConversion()
         InputData_Text.Text = ""
         InputData_Text.Focus()
         InputData_Text.CharacterCasing = CharacterCasing.Normal
     End Sub
 
     Private Sub Input_HEX_RadioButton_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles Input_HEX_RadioButton.CheckedChanged
-        DataConversertion()
+        DataConversion()
         InputData_Text.Text = ""
         InputData_Text.Focus()
         InputData_Text.CharacterCasing = CharacterCasing.Upper
@@ -99,7 +99,7 @@ Public Class Tool_Data_Converter
         Me.Close()
     End Sub
 
-    Private Sub Button1_Click_1(sender As System.Object, e As System.EventArgs) Handles Button1.Click
+    Private Sub Button_Add_to_Send_Text_Click(sender As System.Object, e As System.EventArgs) Handles Button_Add_to_Send_Text.Click
         ' Nothing is sent or appended unless the chosen output format equals the terminal's write
         ' format, so the message never mixes formats.
         If (Variables.write_data_format = "ASCII" And Output_ASCII_RadioButton.Checked) Or (Variables.write_data_format = "HEX" And Output_HEX_RadioButton.Checked) Or (Variables.write_data_format = "INT" And Output_Int_RadioButton.Checked) Then

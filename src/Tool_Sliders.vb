@@ -168,7 +168,7 @@ Public Class Tool_Sliders
 
 
     End Sub
-    Private Sub Enable_Slider_1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_Slider_1_Enable.CheckedChanged
+    Private Sub CheckBox_Slider_1_Enable_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_Slider_1_Enable.CheckedChanged
         If CheckBox_Slider_1_Enable.Checked Then
             Slider_1.Enabled = True
         Else
@@ -176,7 +176,7 @@ Public Class Tool_Sliders
         End If
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_Slider_2_Enable.CheckedChanged
+    Private Sub CheckBox_Slider_2_Enable_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_Slider_2_Enable.CheckedChanged
         If CheckBox_Slider_2_Enable.Checked Then
             Slider_2.Enabled = True
         Else
@@ -419,7 +419,7 @@ Public Class Tool_Sliders
     ''' Clicking a slider's name swaps the label for an edit box holding the same text. Only Enter
     ''' in that box swaps back and keeps the new name.
     ''' </summary>
-    Private Sub Label14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Slider_1_Label.Click
+    Private Sub Slider_1_Label_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Slider_1_Label.Click
         Slider_1_TextBox.Visible = True
         Slider_1_Label.Visible = False
         Slider_1_TextBox.Text = Slider_1_Label.Text

@@ -1,18 +1,18 @@
 Module procedures_generic
 
     Public Sub Set_Active_Port()
-        Dim SerialPort As String
-        Dim NoofPorts() As String
+        Dim port_name As String
+        Dim port_names() As String
         With RS232_Terminal
             ' Cleared first so a refresh does not list the ports twice.
             .RS232_PortName.Items.Clear()
-            NoofPorts = System.IO.Ports.SerialPort.GetPortNames()
+            port_names = System.IO.Ports.SerialPort.GetPortNames()
             ' GetPortNames returns an empty array when no port exists, and indexing it throws. In
             ' Load_Initialization that jumps to the outer Catch, so the steps after the call
             ' there, including the startup settings file, are not run.
-            .RS232_PortName.Text = NoofPorts(LBound(NoofPorts))
-            For Each SerialPort In NoofPorts
-                .RS232_PortName.Items.Add(SerialPort)
+            .RS232_PortName.Text = port_names(LBound(port_names))
+            For Each port_name In port_names
+                .RS232_PortName.Items.Add(port_name)
             Next
             .SerialPort1.PortName = .RS232_PortName.Text
         End With
@@ -550,7 +550,7 @@ Module procedures_generic
         End Try
     End Sub
 
-    Public Sub DataConversertion()
+    Public Sub DataConversion()
         ' Any exception ends the conversion with no message, leaving the previous output in place.
         Try
 

@@ -7,7 +7,7 @@ Public Class SettingsTests
                       If f.Name <> "Interface_Settings" OrElse Not f.Visible Then Return False
                       Dim dialog = CType(f, RS232_Terminal.Interface_Settings)
                       change(dialog)
-                      dialog.Button3.PerformClick()
+                      dialog.Button_OK.PerformClick()
                       Return Not dialog.Visible
                   End Function)
         main.InterfaceToolStripMenuItem.PerformClick()

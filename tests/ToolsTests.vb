@@ -57,11 +57,11 @@ Public Class ToolsTests
 
                    main.RadioButton_ASCII_Write_Format.Checked = True
                    main.Text_TX_Message.Text = ""
-                   converter.Button1.PerformClick()
+                   converter.Button_Add_to_Send_Text.PerformClick()
                    Assert.Equal("B", main.Text_TX_Message.Text)
                    converter.Output_HEX_RadioButton.Checked = True
                    Assert.Equal("Identity", converter.OutputData_Text.Text)
-                   converter.Button1.PerformClick()
+                   converter.Button_Add_to_Send_Text.PerformClick()
                    Assert.Contains("not the same", UI.Messages(UI.Messages.Count - 1))
                    Assert.Equal("B", main.Text_TX_Message.Text)
                    converter.Close()
@@ -154,10 +154,10 @@ Public Class ToolsTests
                    bits.Show()
                    Assert.True(main.RadioButton_Hex_Write_Format.Checked)
                    bits.CheckBox_Bit_0.Checked = True
-                   bits.Button1.PerformClick()
+                   bits.Button_Send.PerformClick()
                    bits.CheckBox_Bit_3.Checked = True
                    bits.CheckBox_Bit_7.Checked = True
-                   bits.Button1.PerformClick()
+                   bits.Button_Send.PerformClick()
                    Assert.Equal({1, &H89}, Text.Encoding.GetEncoding(28591).GetBytes(Terminal.Received_At_Far()).Select(Function(b) CInt(b)).ToArray())
                    Assert.Equal(2UL, RS232_Terminal.TX_Data_Counter)
 
