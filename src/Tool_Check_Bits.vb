@@ -6,10 +6,7 @@
 Public Class Tool_Check_Bits
 
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
-        Dim Tool_Check_Bits As Tool_Check_Bits
-
-        Tool_Check_Bits = Me
-        Tool_Check_Bits.Close()
+        Me.Close()
     End Sub
 
     Private Sub CheckBox_Prepend_Data_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -254,9 +254,9 @@ Public Class Tool_Sliders
     End Sub
 
     Private Sub TextBox_Slider_2_Max_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox_Slider_2_Max.KeyPress
-        Dim temp As Int32
-        temp = Asc(e.KeyChar)
-        If ((temp > 57 Or temp < 48) And temp > 32) Then
+        Dim intChr As Int32
+        intChr = Asc(e.KeyChar)
+        If ((intChr > 57 Or intChr < 48) And intChr > 32) Then
             e.KeyChar = Chr(0)
             set_Wrong_Character_pressed()
         End If
@@ -276,9 +276,9 @@ Public Class Tool_Sliders
     End Sub
 
     Private Sub TextBox_Slider_3_Max_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox_Slider_3_Max.KeyPress
-        Dim temp As Int32
-        temp = Asc(e.KeyChar)
-        If ((temp > 57 Or temp < 48) And temp > 32) Then
+        Dim intChr As Int32
+        intChr = Asc(e.KeyChar)
+        If ((intChr > 57 Or intChr < 48) And intChr > 32) Then
             e.KeyChar = Chr(0)
             set_Wrong_Character_pressed()
         End If
@@ -298,9 +298,9 @@ Public Class Tool_Sliders
     End Sub
 
     Private Sub TextBox_Slider_4_Max_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox_Slider_4_Max.KeyPress
-        Dim temp As Int32
-        temp = Asc(e.KeyChar)
-        If ((temp > 57 Or temp < 48) And temp > 32) Then
+        Dim intChr As Int32
+        intChr = Asc(e.KeyChar)
+        If ((intChr > 57 Or intChr < 48) And intChr > 32) Then
             e.KeyChar = Chr(0)
             set_Wrong_Character_pressed()
         End If
@@ -320,9 +320,9 @@ Public Class Tool_Sliders
     End Sub
 
     Private Sub TextBox_Slider_2_Min_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox_Slider_2_Min.KeyPress
-        Dim temp As Int32
-        temp = Asc(e.KeyChar)
-        If ((temp > 57 Or temp < 48) And temp > 32) Then
+        Dim intChr As Int32
+        intChr = Asc(e.KeyChar)
+        If ((intChr > 57 Or intChr < 48) And intChr > 32) Then
             e.KeyChar = Chr(0)
             set_Wrong_Character_pressed()
         End If
@@ -338,9 +338,9 @@ Public Class Tool_Sliders
     End Sub
 
     Private Sub TextBox_Slider_3_Min_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox_Slider_3_Min.KeyPress
-        Dim temp As Int32
-        temp = Asc(e.KeyChar)
-        If ((temp > 57 Or temp < 48) And temp > 32) Then
+        Dim intChr As Int32
+        intChr = Asc(e.KeyChar)
+        If ((intChr > 57 Or intChr < 48) And intChr > 32) Then
             e.KeyChar = Chr(0)
             set_Wrong_Character_pressed()
         End If
@@ -356,9 +356,9 @@ Public Class Tool_Sliders
     End Sub
 
     Private Sub TextBox_Slider_4_Min_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox_Slider_4_Min.KeyPress
-        Dim temp As Int32
-        temp = Asc(e.KeyChar)
-        If ((temp > 57 Or temp < 48) And temp > 32) Then
+        Dim intChr As Int32
+        intChr = Asc(e.KeyChar)
+        If ((intChr > 57 Or intChr < 48) And intChr > 32) Then
             e.KeyChar = Chr(0)
             set_Wrong_Character_pressed()
         End If

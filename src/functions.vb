@@ -2,12 +2,10 @@ Imports System.IO.Ports
 Module functions
 
     Function getVersion() As String
-        Dim version As String
-        version = My.Application.Info.Version.Major & "." _
+        Return My.Application.Info.Version.Major & "." _
                   & My.Application.Info.Version.Minor & "." _
                   & My.Application.Info.Version.Build & "." _
                   & My.Application.Info.Version.Revision
-        getVersion = version
     End Function
 
     Function Convert_ASCII_to_Int(ByVal ascii_char As Char) As Integer
@@ -16,22 +14,18 @@ Module functions
     End Function
 
     Function Convert_Hex_to_Int(ByVal hex_data As String) As Integer
-        Dim response As Integer
-        response = Val(Convert_Hexa_to_int_step_1(hex_data))
-        Return response
+        Return Val(Convert_Hexa_to_int_step_1(hex_data))
     End Function
 
     Function Convert_Hexa_to_int_step_1(ByVal hex_data As String) As String
-        Dim eins As String
-        eins = hex_data
-        If Not (eins Is Nothing) Then
+        If Not (hex_data Is Nothing) Then
             ' The upper bound Ceiling(len / 2 - 1) gives one slot per two characters. Length 5
             ' gives bound 2, which holds three chunks: "ab", "cd", "e".
-            Dim strArr(Math.Ceiling((eins.Length / 2) - 1)) As String
+            Dim strArr(Math.Ceiling((hex_data.Length / 2) - 1)) As String
             Dim i As Integer = 0
-            While eins.Length > 0
-                strArr(i) = eins.Substring(0, If(eins.Length > 2, 2, eins.Length))
-                eins = eins.Substring(If(eins.Length > 2, 2, eins.Length))
+            While hex_data.Length > 0
+                strArr(i) = hex_data.Substring(0, If(hex_data.Length > 2, 2, hex_data.Length))
+                hex_data = hex_data.Substring(If(hex_data.Length > 2, 2, hex_data.Length))
                 i += 1
             End While
             Convert_Hexa_to_int_step_1 = (Convert_Hexa_to_int_step_2(strArr))

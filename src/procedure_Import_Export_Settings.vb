@@ -508,7 +508,7 @@ Module procedure_Import_Export_Settings
                .CheckBox_Auto_Send.Checked = False
             End If
          End If
-         If (parameter_type = "ENABLE_AUTO_SEND_ENABLE") Then
+         If (parameter_type = ENABLE_AUTO_SEND_ENABLE_C) Then
             If (parameter_value = "True") Then
                .CheckBox_Auto_Send.Enabled = True
             Else

@@ -156,10 +156,8 @@ Module procedure_fast_text
     ''' makes the Font constructor throw.
     ''' </summary>
     Public Sub set_font(ByVal font_type_value As String, ByVal font_size_value As Integer)
-        Dim tmp_font_size As Single
-        tmp_font_size = Convert.ToSingle(font_size_value)
-        RS232_Terminal.Text_TX_Message.Font = New Font(font_type_value, tmp_font_size, FontStyle.Regular)
-        RS232_Terminal.fast_RX_Text.Font = New Font(font_type_value, tmp_font_size, FontStyle.Regular)
+        RS232_Terminal.Text_TX_Message.Font = New Font(font_type_value, font_size_value, FontStyle.Regular)
+        RS232_Terminal.fast_RX_Text.Font = New Font(font_type_value, font_size_value, FontStyle.Regular)
     End Sub
 
     Public Sub RS232_Clear_RX_Buffer()

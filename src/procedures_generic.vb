@@ -31,7 +31,7 @@ Module procedures_generic
         check_license()
 
         'check if the Settings tabs have to be hidden 
-        If Get_hide_settings_tabs_value() = "HIDE_SETTINGS" Then
+        If Get_hide_settings_tabs_value() = HIDE_SETTING_TABS_TRUE_C Then
             set_hide_settings_tabs(True)
         Else
             set_hide_settings_tabs(False)
@@ -39,19 +39,19 @@ Module procedures_generic
 
         'Chek if terminal should operate in terminal mode and set the menu
         'to the right mode
-        If configuration_terminal_mode = "ENABLE_TERMINAL_MODE" Then
+        If configuration_terminal_mode = TERMINAL_MODE_TRUE_C Then
             set_Terminal_Mode(True)
         Else
             set_Terminal_Mode(False)
         End If
 
-        If configuration_autoscroll_rx_data = "ENABLE_AUTOSCROLL" Then
+        If configuration_autoscroll_rx_data = AUTOSCROLL_RX_DATA_TRUE_C Then
             Set_RX_Text_autoscroll(True)
         Else
             Set_RX_Text_autoscroll(False)
         End If
 
-        If configuration_show_line_numbers = "ENABLE_LINE_NUMBERS" Then
+        If configuration_show_line_numbers = SHOW_LINE_NUMBERS_TRUE_C Then
             RX_Text_set_line_number_enable(True)
         Else
             RX_Text_set_line_number_enable(False)
@@ -253,7 +253,7 @@ Module procedures_generic
                     ' file does not exist. Each line is split into a type and a value and applied
                     ' in file order after the defaults above, so the file overrides them and a
                     ' later line overrides an earlier one.
-                    If configuration_start_up_configuration <> "NO_FILE" Then
+                    If configuration_start_up_configuration <> NO_FILE_C Then
                         Dim file As String
                         Dim parameter_type As String
                         Dim parameter_value As String
@@ -917,9 +917,9 @@ Module procedures_generic
 
             'check if settings tabs have to be hidden
             If .CheckBox_Hide_Setting_Tabs.Checked = True Then
-                set_hide_settings_tabs("HIDE_SETTINGS")
+                set_hide_settings_tabs(HIDE_SETTING_TABS_TRUE_C)
             Else
-                set_hide_settings_tabs("SHOW_SETTINGS")
+                set_hide_settings_tabs(HIDE_SETTING_TABS_FALSE_C)
             End If
             RS232_Terminal.TabsToolStrip_Hide_Setting_Tabs.Checked = .CheckBox_Hide_Setting_Tabs.Checked
 
@@ -927,17 +927,17 @@ Module procedures_generic
             set_Terminal_Mode(.CheckBox_Terminal_Mode.Checked)
 
             If .CheckBox_Autoscroll_RX_Data.Checked = True Then
-                configuration_autoscroll_rx_data = "ENABLE_AUTOSCROLL"
+                configuration_autoscroll_rx_data = AUTOSCROLL_RX_DATA_TRUE_C
             Else
-                configuration_autoscroll_rx_data = "DISABLE_AUTOSCROLL"
+                configuration_autoscroll_rx_data = AUTOSCROLL_RX_DATA_FALSE_C
             End If
 
             'check if line numbers have to be shown
             If .CheckBox_Show_Line_Numbers.Checked = True Then
-                configuration_show_line_numbers = "ENABLE_LINE_NUMBERS"
+                configuration_show_line_numbers = SHOW_LINE_NUMBERS_TRUE_C
                 RX_Text_set_line_number_enable(True)
             Else
-                configuration_show_line_numbers = "DISABLE_LINE_NUMBERS"
+                configuration_show_line_numbers = SHOW_LINE_NUMBERS_FALSE_C
                 RX_Text_set_line_number_enable(False)
             End If
 
@@ -945,7 +945,7 @@ Module procedures_generic
             If System.IO.File.Exists(.TextBox_Settings_File.Text) Then
                 configuration_start_up_configuration = Trim(.TextBox_Settings_File.Text)
             Else
-                configuration_start_up_configuration = "NO_FILE"
+                configuration_start_up_configuration = NO_FILE_C
                 .TextBox_Settings_File.Text = ""
             End If
 

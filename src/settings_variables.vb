@@ -42,11 +42,11 @@ Module settings_variables
 
         If (state) Then
 
-                set_hide_settings_tabs("HIDE_SETTINGS")
+                set_hide_settings_tabs(HIDE_SETTING_TABS_TRUE_C)
 
         Else
 
-            set_hide_settings_tabs("SHOW_SETTINGS")
+            set_hide_settings_tabs(HIDE_SETTING_TABS_FALSE_C)
             ' Showing the tabs also expands the split panel; hiding leaves the panel as it is
             ' here.
             RS232_Terminal.SplitContainer1.Panel1Collapsed = False
@@ -76,12 +76,9 @@ Module settings_variables
     End Function
 
     Sub set_Terminal_Mode(ByVal setting_value As Boolean)
-        ' Uses the form's default instance under the same name as the form class.
-        Dim RS232_Terminal As RS232_Terminal = My.Forms.RS232_Terminal
-
         If Not setting_value Then
 
-            configuration_terminal_mode = "DISABLE_TERMINAL_MODE"
+            configuration_terminal_mode = TERMINAL_MODE_FALSE_C
 
             Dim data_point As New Drawing.Point
 
@@ -115,17 +112,12 @@ Module settings_variables
             RS232_Terminal.CheckBox_Send_As_You_Type.Enabled = True
             RS232_Terminal.CheckBox_Carriage_Return.Enabled = True
 
-            If (get_hide_settings_tabs_state() And Not RS232_Terminal.ToolStripButton_OpenPort.Enabled And RS232_Terminal.ToolStripMenuItem_Terminal_Mode.Checked) Then
-
-
-            End If
-
             ' The send box is enabled above, before it takes focus.
             RS232_Terminal.Text_TX_Message.Focus()
 
         Else
 
-            configuration_terminal_mode = "ENABLE_TERMINAL_MODE"
+            configuration_terminal_mode = TERMINAL_MODE_TRUE_C
 
             Dim data_point As New Drawing.Point
 
