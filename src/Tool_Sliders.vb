@@ -487,11 +487,11 @@ Public Class Tool_Sliders
             If OpenFileDialog1.FileName <> "" Then
                 FileOpen(1, OpenFileDialog1.FileName, OpenMode.Input)
 
-                Dim macro_file_imported_write_format As String
+                Dim slider_file_imported_write_format As String
                 ' The first line of the file is the version header written by the export. It is
                 ' read here only to skip it, and the variable is overwritten with the real format
                 ' from the last line.
-                macro_file_imported_write_format = Trim(LineInput(1))
+                slider_file_imported_write_format = Trim(LineInput(1))
 
                 Slider_1_Label.Text = Trim(LineInput(1))
                 Slider_2_Label.Text = Trim(LineInput(1))
@@ -562,17 +562,17 @@ Public Class Tool_Sliders
                 ' The last of the 23 lines holds the write format the settings were saved with.
                 ' The export writes the same 23 lines in the same order, so a change to one side
                 ' must be mirrored on the other.
-                macro_file_imported_write_format = Trim(LineInput(1))
+                slider_file_imported_write_format = Trim(LineInput(1))
 
 
                 ' A different saved format switches the main window's write-format radio buttons.
                 ' Terminal mode is turned off before the switch.
-                If macro_file_imported_write_format <> write_data_format Then
-                    MsgBox("The Macros you are try to open require " & macro_file_imported_write_format & " write data format, while the current format is " & write_data_format & ". Write settings will be changed!", MsgBoxStyle.Information, "Info")
+                If slider_file_imported_write_format <> write_data_format Then
+                    MsgBox("The Macros you are try to open require " & slider_file_imported_write_format & " write data format, while the current format is " & write_data_format & ". Write settings will be changed!", MsgBoxStyle.Information, "Info")
                     If RS232_Terminal.ToolStripMenuItem_Terminal_Mode.Checked Then set_Terminal_Mode(False)
-                    If macro_file_imported_write_format = "ASCII" Then RS232_Terminal.RadioButton_ASCII_Write_Format.Checked = True
-                    If macro_file_imported_write_format = "HEX" Then RS232_Terminal.RadioButton_Hex_Write_Format.Checked = True
-                    If macro_file_imported_write_format = "INT" Then RS232_Terminal.RadioButton_Int_Write_Format.Checked = True
+                    If slider_file_imported_write_format = "ASCII" Then RS232_Terminal.RadioButton_ASCII_Write_Format.Checked = True
+                    If slider_file_imported_write_format = "HEX" Then RS232_Terminal.RadioButton_Hex_Write_Format.Checked = True
+                    If slider_file_imported_write_format = "INT" Then RS232_Terminal.RadioButton_Int_Write_Format.Checked = True
                 End If
                 FileClose(1)
             End If
